@@ -1,0 +1,4 @@
+Partial Class KundenArtikel
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class Lieferantenstamm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SFDataDataSet As SimpleFakt.SFDataDataSet
+    Friend WithEvents LieferantenBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents LieferantenTableAdapter As SimpleFakt.SFDataDataSetTableAdapters.LieferantenTableAdapter
+    Friend WithEvents TableAdapterManager As SimpleFakt.SFDataDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents LieferantenDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents ButtonFilterReset As System.Windows.Forms.Button
+    Friend WithEvents EndeButton As System.Windows.Forms.Button
+    Friend WithEvents LieferantSuchButton As System.Windows.Forms.Button
+    Friend WithEvents LieferantKopierenButton As System.Windows.Forms.Button
+    Friend WithEvents LieferantLöschButton As System.Windows.Forms.Button
+    Friend WithEvents LieferantNeuButton As System.Windows.Forms.Button
+    Friend WithEvents LieferantSpeichernButton As System.Windows.Forms.Button
+    Friend WithEvents SuchBox As System.Windows.Forms.GroupBox
+    Friend WithEvents Fragment3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Fragment2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AbbruchButton As System.Windows.Forms.Button
+    Friend WithEvents Fragment1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LNrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OberbegriffTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Name1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Name2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AnredeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents StrasseTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LKZTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PLZTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OrtTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PLZPostfachTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PostfachTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Tel1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Tel2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FunkTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FaxTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MailTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WebTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents UstIdTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BruttoerfassungCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents StandardZBNrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SteuersatzNrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RabattTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EigenKnrTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ZBSuchButton As System.Windows.Forms.Button
+    Friend WithEvents STSuchButton As System.Windows.Forms.Button
+    Friend WithEvents FirmaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents FirmaTableAdapter As SimpleFakt.SFDataDataSetTableAdapters.FirmaTableAdapter
+    Friend WithEvents FirmaDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn24 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn25 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn26 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,57 @@
+Partial Class Lieferantenstamm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn22 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Web1Name As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Web1Domain As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents web1User As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Web1PW As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Web2Name As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Web2Domain As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents web2User As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Web2PW As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Web3Name As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Web3Domain As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents web3User As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Web3PW As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Web1NameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Web1DomainTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Web1UserTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Web1PWTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Web2NameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Web2DomainTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Web2UserTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Web2PWTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Web3NameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Web3DomainTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Web3UserTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Web3PWTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Web2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Web1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Web3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Web0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Clip2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Clip4 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,4 @@
+Partial Class Positionserfassung
+    Inherits System.Windows.Forms.Form
+
+End Class

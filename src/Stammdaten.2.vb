@@ -1,0 +1,4 @@
+Partial Public Class Stammdaten
+    Inherits System.Windows.Forms.Form
+
+End Class
