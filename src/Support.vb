@@ -49,12 +49,12 @@ Partial Public Class Support
     ''' </summary>
     Private Sub Support_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        DNG_Count = Support.Dongle_Count(85)
+        DNG_Count = Form1.Dongle_Count(85)
 
         ' A count of zero or less skips the read entirely, with no message and TextBox1 left
         ' empty.
         If DNG_Count > 0 Then
-            DNG_SerNr = Dongle_ReadSerNr(4226830, DNG_Nr, DNG_Port)
+            DNG_SerNr = Form1.Dongle_ReadSerNr(4226830, DNG_Nr, DNG_Port)
             ' A negative result is the only read error detected here.
             If (DNG_SerNr < 0) Then
                 MsgBox("Fehler beim Lesen der Serien-Nummer!")
