@@ -121,8 +121,6 @@ Namespace SFDataDataSetTableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "Kunden"
-            tableMapping.ColumnMappings.Add("ID", "ID")
-            tableMapping.ColumnMappings.Add("KNr", "KNr")
             tableMapping.ColumnMappings.Add("Oberbegriff", "Oberbegriff")
             tableMapping.ColumnMappings.Add("Name1", "Name1")
             tableMapping.ColumnMappings.Add("Name2", "Name2")
@@ -143,6 +141,8 @@ Namespace SFDataDataSetTableAdapters
             tableMapping.ColumnMappings.Add("Bruttoerfassung", "Bruttoerfassung")
             tableMapping.ColumnMappings.Add("StandardZBNr", "StandardZBNr")
             tableMapping.ColumnMappings.Add("SteuersatzNr", "SteuersatzNr")
+            tableMapping.ColumnMappings.Add("ID", "ID")
+            tableMapping.ColumnMappings.Add("KNr", "KNr")
             tableMapping.ColumnMappings.Add("Rabatt", "Rabatt")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand()
@@ -152,12 +152,11 @@ Namespace SFDataDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ID", Global.System.Data.DataRowVersion.Original, false, Nothing))
             Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO Kunden (KNr, Oberbegriff, Name1, Name2, Anrede, Strasse, LKZ, PLZ, O"& _ 
-                "rt, PLZPostfach, Postfach, Tel1, Tel2, Funk, Fax, Mail, Web, UstId, Bruttoerfass"& _ 
-                "ung, StandardZBNr, SteuersatzNr, Rabatt) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO Kunden (Oberbegriff, Name1, Name2, Anrede, Strasse, LKZ, PLZ, Ort, P"& _ 
+                "LZPostfach, Postfach, Tel1, Tel2, Funk, Fax, Mail, Web, UstId, Bruttoerfassung, "& _ 
+                "StandardZBNr, SteuersatzNr, KNr, Rabatt) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?"& _ 
                 ", ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("KNr", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "KNr", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Oberbegriff", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Oberbegriff", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Name1", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Name1", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Name2", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Name2", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -178,15 +177,15 @@ Namespace SFDataDataSetTableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Bruttoerfassung", Global.System.Data.OleDb.OleDbType.[Boolean], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Bruttoerfassung", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("StandardZBNr", Global.System.Data.OleDb.OleDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "StandardZBNr", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SteuersatzNr", Global.System.Data.OleDb.OleDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SteuersatzNr", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("KNr", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "KNr", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Rabatt", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Rabatt", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE Kunden SET KNr = ?, Oberbegriff = ?, Name1 = ?, Name2 = ?, Anrede = ?, St"& _ 
-                "rasse = ?, LKZ = ?, PLZ = ?, Ort = ?, PLZPostfach = ?, Postfach = ?, Tel1 = ?, T"& _ 
-                "el2 = ?, Funk = ?, Fax = ?, Mail = ?, Web = ?, UstId = ?, Bruttoerfassung = ?, S"& _ 
-                "tandardZBNr = ?, SteuersatzNr = ?, Rabatt = ? WHERE (ID = ?)"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE Kunden SET Oberbegriff = ?, Name1 = ?, Name2 = ?, Anrede = ?, Strasse = ?"& _ 
+                ", LKZ = ?, PLZ = ?, Ort = ?, PLZPostfach = ?, Postfach = ?, Tel1 = ?, Tel2 = ?, "& _ 
+                "Funk = ?, Fax = ?, Mail = ?, Web = ?, UstId = ?, Bruttoerfassung = ?, StandardZB"& _ 
+                "Nr = ?, SteuersatzNr = ?, KNr = ?, Rabatt = ? WHERE (ID = ?)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("KNr", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "KNr", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Oberbegriff", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Oberbegriff", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Name1", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Name1", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Name2", Global.System.Data.OleDb.OleDbType.WChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Name2", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -207,6 +206,7 @@ Namespace SFDataDataSetTableAdapters
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Bruttoerfassung", Global.System.Data.OleDb.OleDbType.[Boolean], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Bruttoerfassung", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("StandardZBNr", Global.System.Data.OleDb.OleDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "StandardZBNr", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SteuersatzNr", Global.System.Data.OleDb.OleDbType.SmallInt, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SteuersatzNr", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("KNr", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "KNr", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Rabatt", Global.System.Data.OleDb.OleDbType.[Double], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Rabatt", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "ID", Global.System.Data.DataRowVersion.Original, false, Nothing))
         End Sub
@@ -224,15 +224,15 @@ Namespace SFDataDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(3) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT ID, KNr, Oberbegriff, Name1, Name2, Anrede, Strasse, LKZ, PLZ, Ort, PLZPo"& _ 
-                "stfach, Postfach, Tel1, Tel2, Funk, Fax, Mail, Web, UstId, Bruttoerfassung, Stan"& _ 
-                "dardZBNr, SteuersatzNr, Rabatt FROM Kunden"
+            Me._commandCollection(0).CommandText = "SELECT Oberbegriff, Name1, Name2, Anrede, Strasse, LKZ, PLZ, Ort, PLZPostfach, P"& _ 
+                "ostfach, Tel1, Tel2, Funk, Fax, Mail, Web, UstId, Bruttoerfassung, StandardZBNr,"& _ 
+                " SteuersatzNr, ID, KNr, Rabatt FROM Kunden"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT ID, KNr, Oberbegriff, Name1, Name2, Anrede, Strasse, LKZ, PLZ, Ort, PLZPo"& _ 
-                "stfach, Postfach, Tel1, Tel2, Funk, Fax, Mail, Web, UstId, Bruttoerfassung, Stan"& _ 
-                "dardZBNr, SteuersatzNr, Rabatt FROM Kunden WHERE (KNr = ?)"
+            Me._commandCollection(1).CommandText = "SELECT Oberbegriff, Name1, Name2, Anrede, Strasse, LKZ, PLZ, Ort, PLZPostfach, P"& _ 
+                "ostfach, Tel1, Tel2, Funk, Fax, Mail, Web, UstId, Bruttoerfassung, StandardZBNr,"& _ 
+                " SteuersatzNr, ID, KNr, Rabatt FROM Kunden WHERE (KNr = ?)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("KNr", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "KNr", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(2) = New Global.System.Data.OleDb.OleDbCommand()
@@ -242,9 +242,9 @@ Namespace SFDataDataSetTableAdapters
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("KNr", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "KNr", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(3) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(3).Connection = Me.Connection
-            Me._commandCollection(3).CommandText = "SELECT ID, KNr, Oberbegriff, Name1, Name2, Anrede, Strasse, LKZ, PLZ, Ort, PLZPo"& _ 
-                "stfach, Postfach, Tel1, Tel2, Funk, Fax, Mail, Web, UstId, Bruttoerfassung, Stan"& _ 
-                "dardZBNr, SteuersatzNr, Rabatt FROM Kunden WHERE ((Oberbegriff LIKE '%' & ? & '%"& _ 
+            Me._commandCollection(3).CommandText = "SELECT Oberbegriff, Name1, Name2, Anrede, Strasse, LKZ, PLZ, Ort, PLZPostfach, P"& _ 
+                "ostfach, Tel1, Tel2, Funk, Fax, Mail, Web, UstId, Bruttoerfassung, StandardZBNr,"& _ 
+                " SteuersatzNr, ID, KNr, Rabatt FROM Kunden WHERE ((Oberbegriff LIKE '%' & ? & '%"& _ 
                 "') OR (Name1 LIKE '%' & ? & '%') OR (Name2 LIKE '%' & ? & '%') OR (Strasse LIKE "& _ 
                 "'%' & ? & '%') OR (PLZ LIKE '%' & ? & '%') OR (Ort LIKE '%' & ? & '%') OR (Tel1 "& _ 
                 "LIKE '%' & ? & '%') OR (Tel2 LIKE '%' & ? & '%') OR (Funk LIKE '%' & ? & '%') OR"& _ 
