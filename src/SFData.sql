@@ -616,3 +616,5 @@ INSERT INTO SteuerSaetze (ID, Nr, [Text], StSatz) VALUES (1, 1, '19 %', 19);
 
 INSERT INTO Zahlungsbedingungen (ID, [Text], TgNetto, TgSkto1, TgSkto2, FesterTag, ProzSkto1, ProzSkto2, Nr)
 VALUES (1, 'zahlbar sofort ohne Abzug', 0, 0, 0, 0, 0, 0, 1);
+
+INSERT INTO MEinheiten (ID, [Text], Nr) VALUES (1, 'Stück', 1);
