@@ -200,4 +200,85 @@ Partial Public Class Form1
     ''' </summary>
     Friend WithEvents WebC As System.Net.WebClient
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'MatriX-Dongle prüfen (wie Support_Load)
+        RetCode = Init_MatrixAPI()
+        DNG_Count = Dongle_Count(85)
+        If DNG_Count > 0 Then
+            DNG_SerNr = Dongle_ReadSerNr(4226830, DNG_Nr, DNG_Port)
+            Lizenz = (DNG_SerNr >= 0)
+        End If
+
+        Me.MailTableAdapter.Fill(Me.SFDataDataSet.Mail)
+        Me.BackupsTableAdapter.Fill(Me.SFDataDataSet.Backups)
+        Me.FirmaTableAdapter.Fill(Me.SFDataDataSet.Firma)
+        Me.ActiveUserTableAdapter.Fill(Me.SFDataDataSet.ActiveUser)
+        Me.LinksTableAdapter.Fill(Me.SFDataDataSet.Links)
+
+        'Arbeitsplätze laut Lizenz: einer, mit Netzwerkmodul dazu die Zusatzclients
+        Useranzahl = 1
+        If FirmaBindingSource.Current("Netzwerk").ToString = "JA" Then
+            Useranzahl = 1 + Val(FirmaBindingSource.Current("Zusatzclient").ToString)
+        End If
+
+        DateiToolStripMenuItem.Visible = False    'erst nach der Anmeldung sichtbar (Login)
+
+        Login.Show()
+
+        'Erinnerung an die Datensicherung
+        If DateDiff(DateInterval.Day, FirmaBindingSource.Current("letztesBackup"), Today) >= FirmaBindingSource.Current("BackupErinnerung") Then
+            MsgBox("Letztes Backup vom " & Format(FirmaBindingSource.Current("letztesBackup"), "dd.MM.yyyy") & ", bitte ein Backup erstellen!")
+        End If
+    End Sub
+
+    'Die Buttons der übrigen Fenster kommen mit ihren Fenstern hinzu:
+    'ButtonFaktura -> Faktura.Show(), ButtonKundenstamm -> Kundenstamm.Show(), ButtonArtikelstamm -> Artikelstamm.Show(),
+    'ButtonFirmenstamm -> Stammdaten.Show(), ButtonLieferantenstamm -> Lieferantenstamm.Show(), ButtonOP -> OP.Show(),
+    'ButtonDruckerkonfig -> Druckerkonfig.ShowDialog(), ButtonSupport -> Support.Show(),
+    'LizenzAnfordernToolStripMenuItem -> LizenzSource.Show(); vor Login.Show() in Form1_Load:
+    'If My.Computer.FileSystem.FileExists(Environment.CurrentDirectory & "\SFStruktur.mdb") Then UpdateDB.ShowDialog()
+
+    Private Sub ComboBoxLinks_SelectionChangeCommitted(sender As System.Object, e As System.EventArgs) Handles ComboBoxLinks.SelectionChangeCommitted
+
+        Dim liefert As String = ""
+        liefert = ComboBoxLinks.SelectedValue
+
+        If liefert = "" Then
+            Exit Sub
+        End If
+
+        Process.Start(liefert)
+    End Sub
+
+    Private Sub ButtonBackup_Click(sender As System.Object, e As System.EventArgs) Handles ButtonBackup.Click
+        Dim Backuppfad As String = FirmaBindingSource.Current("Backuppfad")
+        Dim DirName As String = Format(Now, "yyyy-MM-dd_HH-mm-ss")
+        Dim Datenpfad As String = AppDomain.CurrentDomain.GetData("DataDirectory")
+        If Datenpfad = "" Then Datenpfad = AppDomain.CurrentDomain.BaseDirectory
+
+        My.Computer.FileSystem.CreateDirectory(Backuppfad & "\" & DirName)
+        My.Computer.FileSystem.CopyFile(Datenpfad & "\SFData.mdb", Backuppfad & "\" & DirName & "\SFData.mdb", True)
+        Me.SFDataDataSet.Backups.AddBackupsRow(DirName, Now)
+        Me.BackupsTableAdapter.Update(Me.SFDataDataSet.Backups)
+
+        'nur die letzten AnzahlBackups Sicherungen behalten
+        Me.BackupsTableAdapter.Fill(Me.SFDataDataSet.Backups)
+        Do While Me.SFDataDataSet.Backups.Count > FirmaBindingSource.Current("AnzahlBackups")
+            If My.Computer.FileSystem.DirectoryExists(Backuppfad & "\" & Me.SFDataDataSet.Backups(0).DirName) Then
+                My.Computer.FileSystem.DeleteDirectory(Backuppfad & "\" & Me.SFDataDataSet.Backups(0).DirName, FileIO.DeleteDirectoryOption.DeleteAllContents)
+            End If
+            Me.SFDataDataSet.Backups(0).Delete()
+            Me.BackupsTableAdapter.Update(Me.SFDataDataSet.Backups)
+        Loop
+
+        FirmaTableAdapter.SchreibenBackupDatum(Today, FirmaBindingSource.Current("ID"))
+        MsgBox("Backup erstellt: " & Backuppfad & "\" & DirName)
+    End Sub
+
+    Private Sub ButtonEnde_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEnde.Click, EndeToolStripMenuItem.Click
+        ActiveUserTableAdapter.DeleteUser(My.Computer.Name, Environment.UserName)
+        Release_MatrixAPI()
+        End
+    End Sub
+
 End Class
