@@ -453,6 +453,7 @@ Partial Class Form1
         '
         'ActiveUserDataGridView
         '
+        Me.ActiveUserDataGridView.AllowUserToAddRows = False
         Me.ActiveUserDataGridView.AutoGenerateColumns = False
         Me.ActiveUserDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.ActiveUserDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
@@ -480,6 +481,7 @@ Partial Class Form1
         '
         'BackupsDataGridView
         '
+        Me.BackupsDataGridView.AllowUserToAddRows = False
         Me.BackupsDataGridView.AutoGenerateColumns = False
         Me.BackupsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BackupsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn4, Me.DirName, Me.DirDate})
@@ -507,6 +509,7 @@ Partial Class Form1
         '
         'FirmaDataGridView
         '
+        Me.FirmaDataGridView.AllowUserToAddRows = False
         Me.FirmaDataGridView.AutoGenerateColumns = False
         Me.FirmaDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.FirmaDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ID, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewCheckBoxColumn2, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.Bildpfad, Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30, Me.Formularpfad, Me.Auswertungpfad, Me.VorgangsArchivpfad, Me.Backuppfad, Me.letztesBackup, Me.BackupErinnerung, Me.AnzahlBackups, Me.DokumentenArchivpfad, Me.ErsteKundenNr, Me.ErsteLiefNr, Me.LetzteKundenNr, Me.LetzteLiefNr, Me.SFKundenNummer, Me.Grundmodul, Me.ModulAuswertungen, Me.Lieferanten, Me.OffenePosten, Me.Bestellwesen, Me.Lager, Me.Snr, Me.Netzwerk, Me.Zusatzclient, Me.NaechsteLizPruefung, Me.LetzteGueltLiz, Me.SFKundeName})
@@ -789,6 +792,7 @@ Partial Class Form1
         '
         'MailDataGridView
         '
+        Me.MailDataGridView.AllowUserToAddRows = False
         Me.MailDataGridView.AutoGenerateColumns = False
         Me.MailDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MailDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn31, Me.DataGridViewTextBoxColumn32, Me.DataGridViewTextBoxColumn33, Me.DataGridViewTextBoxColumn34, Me.DataGridViewCheckBoxColumn3, Me.DataGridViewTextBoxColumn35, Me.DataGridViewTextBoxColumn36, Me.DataGridViewTextBoxColumn37})
@@ -846,6 +850,7 @@ Partial Class Form1
         '
         'KundenDataGridView
         '
+        Me.KundenDataGridView.AllowUserToAddRows = False
         Me.KundenDataGridView.AutoGenerateColumns = False
         Me.KundenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.KundenDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn38, Me.FirmaKDB, Me.SFKundenNummerKDB, Me.GrundmodulKDB, Me.AuswertungenKDB, Me.LieferantenKDB, Me.OffenePostenKDB, Me.BestellwesenKDB, Me.LagerKDB, Me.SnrKDB, Me.NetzwerkKDB, Me.ZusatzclientKDB, Me.LizenzGesperrtKDB})
@@ -923,6 +928,7 @@ Partial Class Form1
         '
         'LizenzDataGridView
         '
+        Me.LizenzDataGridView.AllowUserToAddRows = False
         Me.LizenzDataGridView.AutoGenerateColumns = False
         Me.LizenzDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.LizenzDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn39, Me.SFKundenNummerLIZ, Me.GrundmodulLIZ, Me.AuswertungenLIZ, Me.LieferantenLIZ, Me.OffenePostenLIZ, Me.BestellwesenLIZ, Me.LagerLIZ, Me.SnrLIZ, Me.NetzwerkLIZ, Me.ZusatzclientLIZ, Me.LizenzGesperrtLIZ, Me.SFKundeNameLIZ, Me.NaechsteLizPruefungLIZ, Me.LetzteGueltLizLIZ, Me.ManipulationLIZ})
@@ -1016,7 +1022,7 @@ Partial Class Form1
         'StatusStrip1
         '
         Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1, Me.ToolStripStatusLabel2, Me.ToolStripStatusLabel3, Me.ToolStripStatusLabel4, Me.ToolStripStatusLabel5, Me.ToolStripStatusLabel6, Me.ToolStripStatusLabel7, Me.ToolStripStatusLabel8, Me.ToolStripStatusLabel9, Me.ToolStripStatusLabel10, Me.ToolStripStatusLabel11})
-        Me.StatusStrip1.Location = New System.Drawing.Point(0, 349)
+        Me.StatusStrip1.Location = New System.Drawing.Point(0, 378)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Size = New System.Drawing.Size(384, 22)
         Me.StatusStrip1.TabIndex = 20
@@ -1069,7 +1075,7 @@ Partial Class Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(384, 371)
+        Me.ClientSize = New System.Drawing.Size(384, 400)
         Me.ControlBox = False
         Me.Controls.Add(Me.LizenzDataGridView)
         Me.Controls.Add(Me.KundenDataGridView)
