@@ -6,18 +6,12 @@ Public Class StartTests
     Implements IDisposable
 
     Private Dir As String
-    Private Meldungen As New List(Of String)
-    ''' <summary>
-    ''' Ticks inside the modal loop of a MessageBox: keeps the text of Mono's message box window and
-    ''' closes it, so no test waits for a click.
-    ''' </summary>
-    Private WithEvents Schliesser As New Timer With {.Interval = 100}
+    Private Meldungen As New Dialoge("OK")
 
     Public Sub New()
         Dir = TestDb.Create()
         Dim firma As New SimpleFakt.SFDataDataSetTableAdapters.FirmaTableAdapter()
         firma.SchreibenBackupDatum(Today, 1)    'keine Backup-Erinnerung beim Laden
-        Schliesser.Start()
         Form1.Show()
     End Sub
 
@@ -32,15 +26,6 @@ Public Class StartTests
             Return Global.SimpleFakt.My.MyProject.Forms.Login
         End Get
     End Property
-
-    Private Sub Schliesser_Tick(sender As Object, e As EventArgs) Handles Schliesser.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name = "MessageBoxForm" Then
-                Meldungen.Add(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
-                f.Close()
-            End If
-        Next
-    End Sub
 
     Private Sub Anmelden(Kuerzel As String, Passwort As String)
         Login.KuerzelComboBox.Text = Kuerzel
@@ -57,7 +42,7 @@ Public Class StartTests
         Assert.True(Form1.Enabled)
         Assert.Equal("admin", Form1.ToolStripStatusLabel3.Text)
         Assert.Equal(1, New SimpleFakt.SFDataDataSetTableAdapters.ActiveUserTableAdapter().GetData().Count)
-        Assert.Empty(Meldungen)
+        Assert.Empty(Meldungen.Texte)
     End Sub
 
     <Theory>
@@ -67,7 +52,7 @@ Public Class StartTests
     Public Sub AnmeldungWirdAbgewiesen(Kuerzel As String, Passwort As String, Meldung As String)
         Anmelden(Kuerzel, Passwort)
 
-        Assert.Equal({Meldung}, Meldungen)
+        Assert.Equal({Meldung}, Meldungen.Texte)
         Assert.False(Form1.Enabled)
         Assert.Equal("", Form1.ToolStripStatusLabel3.Text)
     End Sub
@@ -84,7 +69,7 @@ Public Class StartTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Schliesser.Stop()
+        Meldungen.Dispose()
         Login.Dispose()
         Form1.Dispose()
     End Sub
