@@ -2315,7 +2315,7 @@ Partial Class Positionserfassung
         'BruttoKalkStammCheckBox
         '
         Me.BruttoKalkStammCheckBox.AutoSize = True
-        Me.BruttoKalkStammCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.KundenBindingSource, "Bruttoerfassung", True))
+        Me.BruttoKalkStammCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.KundenBindingSource, "Bruttoerfassung", True))
         Me.BruttoKalkStammCheckBox.Visible = False
         Me.BruttoKalkStammCheckBox.Location = New System.Drawing.Point(385, 18)
         Me.BruttoKalkStammCheckBox.Name = "BruttoKalkStammCheckBox"
@@ -2669,7 +2669,7 @@ Partial Class Positionserfassung
         'BruttoKalkCheckBox
         '
         Me.BruttoKalkCheckBox.AutoSize = True
-        Me.BruttoKalkCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.VorgaengeBindingSource, "BruttoKalk", True))
+        Me.BruttoKalkCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.VorgaengeBindingSource, "BruttoKalk", True))
         Me.BruttoKalkCheckBox.Location = New System.Drawing.Point(220, 44)
         Me.BruttoKalkCheckBox.Name = "BruttoKalkCheckBox"
         Me.BruttoKalkCheckBox.Size = New System.Drawing.Size(130, 17)
@@ -2679,7 +2679,7 @@ Partial Class Positionserfassung
         'GedrucktCheckBox
         '
         Me.GedrucktCheckBox.AutoSize = True
-        Me.GedrucktCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.VorgaengeBindingSource, "gedruckt", True))
+        Me.GedrucktCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.VorgaengeBindingSource, "gedruckt", True))
         Me.GedrucktCheckBox.Enabled = False
         Me.GedrucktCheckBox.Location = New System.Drawing.Point(6, 70)
         Me.GedrucktCheckBox.Name = "GedrucktCheckBox"
@@ -2862,7 +2862,7 @@ Partial Class Positionserfassung
         'MitVorschauCheckBox
         '
         Me.MitVorschauCheckBox.AutoSize = True
-        Me.MitVorschauCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PrintConfigBindingSource, "mitVorschau", True))
+        Me.MitVorschauCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PrintConfigBindingSource, "mitVorschau", True))
         Me.MitVorschauCheckBox.Location = New System.Drawing.Point(1010, 121)
         Me.MitVorschauCheckBox.Name = "MitVorschauCheckBox"
         Me.MitVorschauCheckBox.Size = New System.Drawing.Size(110, 17)
