@@ -57,6 +57,8 @@ Namespace Global.System.Data.OleDb
                     text = "@p" & parameterCount
                     parameterCount += 1
                 End If
+                ' Jet joins text with &, SQLite with ||.
+                If text = "&" Then text = "||"
                 result.Append(text)
                 If text.Trim() = "" Then Continue For
                 If comparison AndAlso (t.Value = "?" OrElse text.StartsWith("'") OrElse
