@@ -223,6 +223,11 @@ Partial Public Class Form1
 
         DateiToolStripMenuItem.Visible = False    'erst nach der Anmeldung sichtbar (Login)
 
+        'Datenbank-Struktur aktualisieren, wenn eine neue SFStruktur.mdb vorliegt
+        If My.Computer.FileSystem.FileExists(Environment.CurrentDirectory & "\SFStruktur.mdb") Then
+            UpdateDB.ShowDialog()
+        End If
+
         Login.Show()
 
         'Erinnerung an die Datensicherung
@@ -235,8 +240,7 @@ Partial Public Class Form1
     'ButtonFaktura -> Faktura.Show(), ButtonKundenstamm -> Kundenstamm.Show(), ButtonArtikelstamm -> Artikelstamm.Show(),
     'ButtonFirmenstamm -> Stammdaten.Show(), ButtonLieferantenstamm -> Lieferantenstamm.Show(), ButtonOP -> OP.Show(),
     'ButtonDruckerkonfig -> Druckerkonfig.ShowDialog(), ButtonSupport -> Support.Show(),
-    'LizenzAnfordernToolStripMenuItem -> LizenzSource.Show(); vor Login.Show() in Form1_Load:
-    'If My.Computer.FileSystem.FileExists(Environment.CurrentDirectory & "\SFStruktur.mdb") Then UpdateDB.ShowDialog()
+    'LizenzAnfordernToolStripMenuItem -> LizenzSource.Show()
 
     Private Sub ComboBoxLinks_SelectionChangeCommitted(sender As System.Object, e As System.EventArgs) Handles ComboBoxLinks.SelectionChangeCommitted
 
