@@ -85,4 +85,31 @@ Public Class DokumentAdapterTests
         Assert.Equal(1, CInt(buchungen.AnzahlOPFällig(Today)))
         Assert.Equal(119.0, buchungen.SummeOP().Value)
     End Sub
+
+    <Fact>
+    Public Sub UpdateAllSavesChangedRowsOfTheSetAdapters()
+        TestDb.Create()
+        Dim ds As New SFDataDataSet()
+        Dim firma As New FirmaTableAdapter()
+        Dim vorgaenge As New VorgaengeTableAdapter()
+        Dim manager As New TableAdapterManager()
+        manager.BackupDataSetBeforeUpdate = False
+        manager.FirmaTableAdapter = firma
+        manager.VorgaengeTableAdapter = vorgaenge
+        manager.UpdateOrder = TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        vorgaenge.InsertVorgangNeu("Auftrag")
+        firma.Fill(ds.Firma)
+        vorgaenge.Fill(ds.Vorgaenge)
+
+        ds.Firma.Rows(0)("nächsteArtNummer") = "2001"
+        ds.Vorgaenge.Rows(0)("Vortext") = "Wir liefern wie folgt:"
+        manager.UpdateAll(ds)
+
+        Dim neu As New SFDataDataSet()
+        firma.Fill(neu.Firma)
+        vorgaenge.Fill(neu.Vorgaenge)
+        Assert.Equal("2001", neu.Firma.Rows(0)("nächsteArtNummer"))
+        Assert.Equal("Wir liefern wie folgt:", neu.Vorgaenge.Rows(0)("Vortext"))
+        Assert.False(ds.HasChanges)
+    End Sub
 End Class
