@@ -55,10 +55,15 @@ Partial Public Class Stammdaten
             cryptedPW = cryptedPW & ChrW(AscW(Mid(UserPasswortTextBox.Text, i, 1)) + i)
         Next i
         CType(BenutzerBindingSource.Current, DataRowView)("Passwort") = cryptedPW
+        ' The Kürzel check on leaving the field must not find the row being saved right now, as
+        ' the message box of the save takes the focus away from the field.
+        Dim WarNeu As Boolean = ModusNeu
+        ModusNeu = False
         If Speichern(BenutzerBindingSource) Then
-            ModusNeu = False
             UserFelderEinAus(False)
             Me.BenutzerTableAdapter.Fill(Me.SFDataDataSet.Benutzer)
+        Else
+            ModusNeu = WarNeu
         End If
     End Sub
 

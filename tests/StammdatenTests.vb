@@ -52,6 +52,12 @@ Public Class StammdatenTests
 
     <Fact>
     Public Sub NeuerBenutzerKannSichAnmelden()
+        Dim firma As New FirmaTableAdapter()
+        firma.SchreibenBackupDatum(Today, 1)    'keine Backup-Erinnerung beim Laden
+        Dim Form1 As SimpleFakt.Form1 = Global.SimpleFakt.My.MyProject.Forms.Form1
+        Dim Login As SimpleFakt.Login = Global.SimpleFakt.My.MyProject.Forms.Login
+        Form1.Show()    'zeigt die Anmeldung
+
         Stammdaten.Tabcontrol1.SelectedTab = Stammdaten.Benutzer
         Application.DoEvents()
         Stammdaten.UserNeuButton.PerformClick()
@@ -61,20 +67,20 @@ Public Class StammdatenTests
         Stammdaten.UserPasswortTextBox.Text = "geheim"
         Stammdaten.UserSpeichernButton.PerformClick()
 
-        'so wie Login das Passwort prüft
-        Dim benutzer As New BenutzerTableAdapter()
-        Dim user As Integer = benutzer.BenutzerPruefen("mm")
-        Dim cryptedPW As String = benutzer.PasswortHolen(user)
-        Dim encryptedPW As String = ""
-        For i As Integer = 1 To Len(cryptedPW)
-            encryptedPW = encryptedPW & ChrW(Asc(Mid(cryptedPW, i, 1)) - i)
-        Next
-        Assert.Equal("geheim", encryptedPW)
-
-        'beim Auswählen wird es wieder lesbar angezeigt
+        'beim Auswählen wird das Passwort wieder lesbar angezeigt
         Stammdaten.DataGridView10.CurrentCell = Stammdaten.DataGridView10.Rows(0).Cells(0)
         Stammdaten.DataGridView10.CurrentCell = Stammdaten.DataGridView10.Rows(1).Cells(0)
         Assert.Equal("geheim", Stammdaten.UserPasswortTextBox.Text)
+
+        Login.KuerzelComboBox.Text = "mm"
+        Login.UserPasswortTextBox.Text = "geheim"
+        Login.OK.PerformClick()
+
+        Assert.True(Form1.Enabled)
+        Assert.Equal("mm", Form1.ToolStripStatusLabel3.Text)
+        Assert.Equal({"Speichern OK"}, Meldungen.Texte)
+        Login.Dispose()
+        Form1.Dispose()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
