@@ -23,6 +23,26 @@ Partial Public Class Stammdaten
         'Ohne Mailsatz hat der Mailer nichts zu lesen, also einen leeren Satz zum Ausfüllen anlegen
         If MailBindingSource.Count = 0 Then MailBindingSource.AddNew()
         ModusNeu = False
+        LeerAlsNullEinrichten(Me)
+    End Sub
+
+    ''' <summary>
+    ''' The boxes write into their rows as they change. A number column cannot take an empty or
+    ''' unfinished text, so such a text is stored as an empty value until a number is typed.
+    ''' </summary>
+    Private Sub LeerAlsNullEinrichten(ByVal Behälter As Control)
+        For Each Feld As Control In Behälter.Controls
+            For Each Bindung As Binding In Feld.DataBindings
+                AddHandler Bindung.Parse, AddressOf LeerAlsNull
+            Next
+            LeerAlsNullEinrichten(Feld)
+        Next
+    End Sub
+
+    Private Sub LeerAlsNull(sender As Object, e As ConvertEventArgs)
+        If TypeOf e.Value Is String AndAlso e.DesiredType IsNot GetType(String) AndAlso Not IsNumeric(e.Value) Then
+            e.Value = DBNull.Value
+        End If
     End Sub
 
     Private Sub EndeButton_Click(sender As Object, e As EventArgs) Handles EndeButton.Click
@@ -157,15 +177,15 @@ Partial Public Class Stammdaten
     End Sub
 
     Private Sub DataGridView8_CellDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView8.CellDoubleClick
-        SteuersatzNrTextBox.Text = SteuerSaetzeTableAdapter.NrHolen(DataGridView8.CurrentRow.Cells(0).GetEditedFormattedValue(DataGridView8.CurrentRow.Index, DataGridViewDataErrorContexts.Formatting))
-        StSatzTextBox.Text = SteuerSaetzeTableAdapter.SteuerSatzHolen(DataGridView8.CurrentRow.Cells(0).GetEditedFormattedValue(DataGridView8.CurrentRow.Index, DataGridViewDataErrorContexts.Formatting))
-        SteuerTextBox.Text = SteuerSaetzeTableAdapter.SteuerTextHolen(DataGridView8.CurrentRow.Cells(0).GetEditedFormattedValue(DataGridView8.CurrentRow.Index, DataGridViewDataErrorContexts.Formatting))
+        SteuersatzNrTextBox.Text = SteuerSaetzeTableAdapter.NrHolen(CInt(DataGridView8.CurrentRow.Cells(0).Value))
+        StSatzTextBox.Text = SteuerSaetzeTableAdapter.SteuerSatzHolen(CInt(DataGridView8.CurrentRow.Cells(0).Value))
+        SteuerTextBox.Text = SteuerSaetzeTableAdapter.SteuerTextHolen(CInt(DataGridView8.CurrentRow.Cells(0).Value))
         DataGridView8.Hide()
     End Sub
 
     Private Sub DataGridView9_CellDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView9.CellDoubleClick
-        StandardZBNrTextBox.Text = ZahlungsbedingungenTableAdapter.NrHolen(DataGridView9.CurrentRow.Cells(0).GetEditedFormattedValue(DataGridView9.CurrentRow.Index, DataGridViewDataErrorContexts.Formatting))
-        ZBTextBox.Text = ZahlungsbedingungenTableAdapter.ZBTextHolen(DataGridView9.CurrentRow.Cells(0).Value)
+        StandardZBNrTextBox.Text = ZahlungsbedingungenTableAdapter.NrHolen(CShort(DataGridView9.CurrentRow.Cells(0).Value))
+        ZBTextBox.Text = ZahlungsbedingungenTableAdapter.ZBTextHolen(CShort(DataGridView9.CurrentRow.Cells(0).Value))
         DataGridView9.Hide()
     End Sub
 

@@ -1399,7 +1399,7 @@ Partial Class Stammdaten
         '
         'LetztesBackupDateTimePicker
         '
-        Me.LetztesBackupDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FirmaBindingSource, "letztesBackup", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.LetztesBackupDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FirmaBindingSource, "letztesBackup", True))
         Me.LetztesBackupDateTimePicker.Location = New System.Drawing.Point(875, 166)
         Me.LetztesBackupDateTimePicker.Name = "LetztesBackupDateTimePicker"
         Me.LetztesBackupDateTimePicker.Size = New System.Drawing.Size(150, 20)
@@ -2182,7 +2182,7 @@ Partial Class Stammdaten
         '
         'RichTextBox1
         '
-        Me.RichTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TextbausteineBindingSource, "Text", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.RichTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TextbausteineBindingSource, "Text", True))
         Me.RichTextBox1.Location = New System.Drawing.Point(430, 40)
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(740, 300)
