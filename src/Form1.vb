@@ -227,7 +227,10 @@ Partial Public Class Form1
         If My.Computer.FileSystem.FileExists(Environment.CurrentDirectory & "\SFStruktur.mdb") Then
             UpdateDB.ShowDialog()
         End If
+    End Sub
 
+    'Anmeldung erst, wenn das Hauptfenster steht (Mono: ein schon im Load gesperrtes Fenster öffnet sein Menü nicht mehr)
+    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Login.Show()
 
         'Erinnerung an die Datensicherung
