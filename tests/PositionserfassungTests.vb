@@ -1,0 +1,81 @@
+Imports SimpleFakt
+Imports SimpleFakt.SFDataDataSetTableAdapters
+
+Public Class PositionserfassungTests
+
+    ''' <summary>
+    ''' A database with a customer, a printer setup for this PC and the report files in the company's
+    ''' Formularpfad; Faktura shown with Rechnung chosen.
+    ''' </summary>
+    Private Function FakturaMitRechnung() As Faktura
+        Dim dir As String = TestDb.Create()
+        For Each frx As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Formulare"))
+            File.Copy(frx, Path.Combine(dir, "Formulare", Path.GetFileName(frx)))
+        Next
+        Dim ds As New SFDataDataSet()
+        ds.Kunden.AddKundenRow("Müller", "Hans Müller", "", "Herr", "Hauptstr. 1", "D", "12345", "Berlin", "", "", "", "", "", "", "mueller@example.org", "", "", False, 1, 1, 10001, 0)
+        Dim kunden As New KundenTableAdapter()
+        kunden.Update(ds.Kunden)
+        ds.PrintConfig.AddPrintConfigRow(My.Computer.Name, "Rechnung", 0, "", 0, "", False)
+        Dim druck As New PrintConfigTableAdapter()
+        druck.Update(ds.PrintConfig)
+
+        Dim f As Faktura = SimpleFakt.My.MyProject.Forms.Faktura
+        f.Show()
+        f.ListBox1.ClearSelected()
+        f.ListBox1.SelectedItem = "Rechnung"
+        Return f
+    End Function
+
+    Private Sub Verlassen(ByVal Feld As TextBox, ByVal Wert As String)
+        Feld.Focus()
+        Feld.Text = Wert
+        SimpleFakt.My.MyProject.Forms.Positionserfassung.Bezeichnung2TextBox.Focus()
+    End Sub
+
+    <Fact>
+    Public Sub NewInvoiceGetsCustomerAndManualPositionAndIsSaved()
+        Dim f As Faktura = FakturaMitRechnung()
+        Using Antworten As New Dialoge("Nein")
+            f.VorgNeuButton.PerformClick()
+            Dim p As Positionserfassung = SimpleFakt.My.MyProject.Forms.Positionserfassung
+            Application.DoEvents()
+            Assert.True(p.DataGridViewKde.Visible)
+            Assert.Equal("1", p.VorgangsnummerTextBox.Text)
+
+            ' The customer is taken from the search grid by a double click.
+            p.Fragment1TextBox.Text = "Müller"
+            Assert.Equal(1, p.DataGridViewKde.RowCount)
+            p.DataGridViewKde.CurrentCell = p.DataGridViewKde.Rows(0).Cells(0)
+            GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                .Invoke(p.DataGridViewKde, {New DataGridViewCellEventArgs(0, 0)})
+            Assert.Equal("10001", p.KNrTextBox.Text)
+            Assert.Equal("19", p.StSatzTextBox.Text)
+
+            ' One manual position: 2 × 12.50 at 19 %.
+            p.PosNeuManButton.PerformClick()
+            Verlassen(p.Bezeichnung1TextBox, "Schraube")
+            Verlassen(p.MengeTextBox, "2")
+            Verlassen(p.VKNettoTextBox, "12,5")
+            p.VorgangswerteButton.PerformClick()
+            Assert.Equal(25.0, CDbl(p.VKSummeRabTextBox.Text))
+            Assert.Equal(29.75, CDbl(p.VKSummeBruttoTextBox.Text))
+
+            p.ButtonSpeichern.PerformClick()
+            p.Close()
+        End Using
+
+        Dim ds As New SFDataDataSet()
+        Dim vorgaenge As New VorgaengeTableAdapter()
+        vorgaenge.FillByVorgangsNrArt(ds.Vorgaenge, 1, "Rechnung")
+        Assert.Equal(10001, ds.Vorgaenge(0).KundenNr)
+        Assert.Equal(29.75, ds.Vorgaenge(0).Bruttobetrag)
+        Dim positionen As New VorgangsPositionenTableAdapter()
+        positionen.FillByVorgNrArt(ds.VorgangsPositionen, 1, "Rechnung")
+        Assert.Equal(1, ds.VorgangsPositionen.Count)
+        Assert.Equal("Schraube", ds.VorgangsPositionen(0).Bezeichnung1)
+        Assert.Equal(25.0, ds.VorgangsPositionen(0).VKNettoGesamt)
+        f.Close()
+    End Sub
+
+End Class
