@@ -2,6 +2,19 @@
 Partial Class OP
     Inherits System.Windows.Forms.Form
 
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Public Sub New()
+        InitializeComponent()
+        'Mono wandelt Boolean nicht selbst in CheckState um, die Bindung bräche beim Füllen ab
+        AddHandler ErledigtCheckBox.DataBindings("CheckState").Format, AddressOf JaNeinFormat
+        ZahlartenDataGridView.AllowUserToAddRows = False
+        BankenDataGridView.AllowUserToAddRows = False
+    End Sub
+
+    Private Sub JaNeinFormat(ByVal sender As Object, ByVal e As System.Windows.Forms.ConvertEventArgs)
+        If TypeOf e.Value Is Boolean Then e.Value = IIf(e.Value, CheckState.Checked, CheckState.Unchecked)
+    End Sub
+
     Private components As System.ComponentModel.IContainer
     Friend WithEvents Zahlart As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Panel2 As System.Windows.Forms.Panel

@@ -1,0 +1,42 @@
+Imports SimpleFakt
+Imports SimpleFakt.SFDataDataSetTableAdapters
+
+Public Class OPTests
+
+    <Fact>
+    Public Sub PaymentOfTheOpenAmountSettlesTheItem()
+        TestDb.Create()
+        Dim ds As New SFDataDataSet()
+        ds.Zahlarten.AddZahlartenRow("Überweisung")
+        Dim zahlarten As New ZahlartenTableAdapter()
+        zahlarten.Update(ds.Zahlarten)
+        Dim bank = ds.Banken.NewBankenRow()
+        bank.Oberbegriff = "Hausbank"
+        ds.Banken.AddBankenRow(bank)
+        Dim banken As New BankenTableAdapter()
+        banken.Update(ds.Banken)
+        ' The open item as Positionserfassung books a printed Rechnung.
+        Dim buchungen As New BuchungenTableAdapter()
+        Dim faellig As Date = Today.AddDays(-3)
+        buchungen.InsertBuchungNeu("Rechnung", 5, 10001, True, Today.AddDays(-17), False, "Offen", "admin", 50, 100, 100, False, 0, 1, False, True, False,
+                                   1, 19, 119, 19, "", 1, "14 Tage netto", 14, faellig, 119, 0, faellig, 0, 0, 0, faellig, 0, 0, 0, faellig, 119,
+                                   0, 0.0, 119, 0.0, False, False, "D")
+
+        Using d As New Dialoge("OK"), f As New OP()
+            f.Show()
+            Assert.Equal("119", f.TextBoxOPGesamt.Text)
+            f.ButtonÜ3.PerformClick()
+            f.BuchungstextTextBox.Focus()
+            Assert.True(f.ButtonSpeichern.Enabled)
+            f.ButtonSpeichern.PerformClick()
+        End Using
+
+        buchungen.FillByVorgArtNr(ds.Buchungen, "Rechnung", 5)
+        Assert.Equal("OK", ds.Buchungen(0).Status)
+        Assert.True(ds.Buchungen(0).erledigt)
+        Assert.Equal(119.0, ds.Buchungen(0).Zahlbetrag)
+        Assert.Equal("Hausbank", ds.Buchungen(0).Bank)
+        Assert.Null(buchungen.AnzahlOP())
+    End Sub
+
+End Class
