@@ -10,6 +10,7 @@ Partial Public Class Faktura
 
     Public Sub New()
         InitializeComponent()
+        CheckStateBindung.Anmelden(Me)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _
