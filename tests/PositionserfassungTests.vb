@@ -4,8 +4,8 @@ Imports SimpleFakt.SFDataDataSetTableAdapters
 Public Class PositionserfassungTests
 
     ''' <summary>
-    ''' A database with a customer, a printer setup for this PC and the report files in the company's
-    ''' Formularpfad; Faktura shown with Rechnung chosen.
+    ''' A database with a customer, a printer setup for this PC (no copies, no preview) and the report
+    ''' files in the company's Formularpfad; Faktura shown with Rechnung chosen.
     ''' </summary>
     Private Function FakturaMitRechnung() As Faktura
         Dim dir As String = TestDb.Create()
@@ -33,36 +33,44 @@ Public Class PositionserfassungTests
         SimpleFakt.My.MyProject.Forms.Positionserfassung.Bezeichnung2TextBox.Focus()
     End Sub
 
+    ''' <summary>
+    ''' A new Rechnung from Faktura: the customer taken from the search grid by a double click, one
+    ''' manual position of 2 × 12.50 at 19 %, the totals.
+    ''' </summary>
+    Private Function RechnungMitPosition(ByVal f As Faktura) As Positionserfassung
+        f.VorgNeuButton.PerformClick()
+        Dim p As Positionserfassung = SimpleFakt.My.MyProject.Forms.Positionserfassung
+        Assert.True(p.DataGridViewKde.Visible)
+        Assert.Equal("1", p.VorgangsnummerTextBox.Text)
+
+        p.Fragment1TextBox.Text = "Müller"
+        Assert.Equal(1, p.DataGridViewKde.RowCount)
+        p.DataGridViewKde.CurrentCell = p.DataGridViewKde.Rows(0).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(p.DataGridViewKde, {New DataGridViewCellEventArgs(0, 0)})
+        Assert.Equal("10001", p.KNrTextBox.Text)
+        Assert.Equal("19", p.StSatzTextBox.Text)
+
+        p.PosNeuManButton.PerformClick()
+        Verlassen(p.Bezeichnung1TextBox, "Schraube")
+        Verlassen(p.MengeTextBox, "2")
+        Verlassen(p.VKNettoTextBox, "12,5")
+        p.VorgangswerteButton.PerformClick()
+        Assert.Equal(25.0, CDbl(p.VKSummeRabTextBox.Text))
+        Assert.Equal(29.75, CDbl(p.VKSummeBruttoTextBox.Text))
+        Return p
+    End Function
+
     <Fact>
-    Public Sub NewInvoiceGetsCustomerAndManualPositionAndIsSaved()
+    Public Sub NewInvoiceWithManualPositionIsSavedPrintedToPdfAndBooked()
         Dim f As Faktura = FakturaMitRechnung()
+        Dim p As Positionserfassung
         Using Antworten As New Dialoge("Nein")
-            f.VorgNeuButton.PerformClick()
-            Dim p As Positionserfassung = SimpleFakt.My.MyProject.Forms.Positionserfassung
-            Application.DoEvents()
-            Assert.True(p.DataGridViewKde.Visible)
-            Assert.Equal("1", p.VorgangsnummerTextBox.Text)
-
-            ' The customer is taken from the search grid by a double click.
-            p.Fragment1TextBox.Text = "Müller"
-            Assert.Equal(1, p.DataGridViewKde.RowCount)
-            p.DataGridViewKde.CurrentCell = p.DataGridViewKde.Rows(0).Cells(0)
-            GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-                .Invoke(p.DataGridViewKde, {New DataGridViewCellEventArgs(0, 0)})
-            Assert.Equal("10001", p.KNrTextBox.Text)
-            Assert.Equal("19", p.StSatzTextBox.Text)
-
-            ' One manual position: 2 × 12.50 at 19 %.
-            p.PosNeuManButton.PerformClick()
-            Verlassen(p.Bezeichnung1TextBox, "Schraube")
-            Verlassen(p.MengeTextBox, "2")
-            Verlassen(p.VKNettoTextBox, "12,5")
-            p.VorgangswerteButton.PerformClick()
-            Assert.Equal(25.0, CDbl(p.VKSummeRabTextBox.Text))
-            Assert.Equal(29.75, CDbl(p.VKSummeBruttoTextBox.Text))
-
+            p = RechnungMitPosition(f)
             p.ButtonSpeichern.PerformClick()
-            p.Close()
+            Assert.Empty(Antworten.Texte)
+            p.DruckButton.PerformClick()
+            Assert.Equal({"Vorgang abgeschlossen ?"}, Antworten.Texte)
         End Using
 
         Dim ds As New SFDataDataSet()
@@ -70,11 +78,22 @@ Public Class PositionserfassungTests
         vorgaenge.FillByVorgangsNrArt(ds.Vorgaenge, 1, "Rechnung")
         Assert.Equal(10001, ds.Vorgaenge(0).KundenNr)
         Assert.Equal(29.75, ds.Vorgaenge(0).Bruttobetrag)
+        Assert.True(ds.Vorgaenge(0).gedruckt)
         Dim positionen As New VorgangsPositionenTableAdapter()
         positionen.FillByVorgNrArt(ds.VorgangsPositionen, 1, "Rechnung")
         Assert.Equal(1, ds.VorgangsPositionen.Count)
         Assert.Equal("Schraube", ds.VorgangsPositionen(0).Bezeichnung1)
         Assert.Equal(25.0, ds.VorgangsPositionen(0).VKNettoGesamt)
+
+        ' The PDF in the month's archive folder, the invoice as an open item.
+        Dim pdf As String = Path.Combine(Replace(p.FirmaTableAdapter.HolenVorgangArchivPfad, "\", "/"), CStr(Today.Year),
+                                         Format(Today.Month, "00") & "_" & MonthName(Today.Month), "Rechnung_Vorgang 1_Kde_10001.pdf")
+        Assert.True(File.Exists(pdf), pdf)
+        Dim buchungen As New BuchungenTableAdapter()
+        buchungen.FillByVorgArtNr(ds.Buchungen, "Rechnung", 1)
+        Assert.Equal(1, ds.Buchungen.Count)
+        Assert.Equal(29.75, ds.Buchungen(0).BetragOffen)
+        p.Close()
         f.Close()
     End Sub
 
