@@ -94,6 +94,18 @@ Public Class PositionserfassungTests
         Assert.Equal(1, ds.Buchungen.Count)
         Assert.Equal(29.75, ds.Buchungen(0).BetragOffen)
         p.Close()
+
+        ' The saved Rechnung opens again from Faktura with its position and totals.
+        Using Antworten As New Dialoge("Nein")
+            f.VorgBearbButton.PerformClick()
+            p = SimpleFakt.My.MyProject.Forms.Positionserfassung
+            Assert.Equal("Positionserfassung", p.Text)
+            Assert.Equal(1, p.DataGridViewPos.RowCount)
+            Assert.Equal("Schraube", p.Bezeichnung1TextBox.Text)
+            Assert.Equal(29.75, CDbl(p.VKSummeBruttoTextBox.Text))
+            p.Close()
+            Assert.Empty(Antworten.Texte)
+        End Using
         f.Close()
     End Sub
 
