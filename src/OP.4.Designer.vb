@@ -5,14 +5,10 @@ Partial Class OP
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         InitializeComponent()
-        'Mono wandelt Boolean nicht selbst in CheckState um, die Bindung bräche beim Füllen ab
-        AddHandler ErledigtCheckBox.DataBindings("CheckState").Format, AddressOf JaNeinFormat
+        CheckStateBindung.Anmelden(Me)
+        'Mono: leer gebundene Grids mit Eingabezeile hängen eine leere neue Zeile an die Liste
         ZahlartenDataGridView.AllowUserToAddRows = False
         BankenDataGridView.AllowUserToAddRows = False
-    End Sub
-
-    Private Sub JaNeinFormat(ByVal sender As Object, ByVal e As System.Windows.Forms.ConvertEventArgs)
-        If TypeOf e.Value Is Boolean Then e.Value = IIf(e.Value, CheckState.Checked, CheckState.Unchecked)
     End Sub
 
     Private components As System.ComponentModel.IContainer
