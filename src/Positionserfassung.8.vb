@@ -96,8 +96,6 @@ Partial Public Class Positionserfassung
 
             Label13.Visible = True
             ButtonAbschläge.Visible = True
-            ' A new document has no customer yet in Faktura's row, so there is nothing to look up.
-            If Not IsNumeric(SimpleFakt.Faktura.KundenNrTextBox.Text) Then Exit Sub
             AbschlägeTableAdapter.Fill(SFDataDataSet.Abschläge, SimpleFakt.Faktura.KundenNrTextBox.Text, SimpleFakt.Faktura.VorgangsnummerTextBox.Text,
                   SimpleFakt.Faktura.VorgangsnummerTextBox.Text)
             If AbschlägeBindingSource.Count > 0 Then

@@ -206,22 +206,22 @@ Namespace SFDataDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
-        Public Overloads Overridable Function Fill(ByVal dataTable As SFDataDataSet.AbschlägeDataTable, ByVal KundenNr As Global.System.Nullable(Of Integer), ByVal Schlussrechnung As Global.System.Nullable(Of Integer), ByVal Vorgangsnummer As Global.System.Nullable(Of Short)) As Integer
+        Public Overloads Overridable Function Fill(ByVal dataTable As SFDataDataSet.AbschlägeDataTable, ByVal KundenNr As String, ByVal Schlussrechnung As String, ByVal Vorgangsnummer As String) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            If (KundenNr.HasValue = true) Then
-                Me.Adapter.SelectCommand.Parameters(0).Value = CType(KundenNr.Value,Integer)
-            Else
+            If (KundenNr Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
-            End If
-            If (Schlussrechnung.HasValue = true) Then
-                Me.Adapter.SelectCommand.Parameters(1).Value = CType(Schlussrechnung.Value,Integer)
             Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(KundenNr,String)
+            End If
+            If (Schlussrechnung Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
-            End If
-            If (Vorgangsnummer.HasValue = true) Then
-                Me.Adapter.SelectCommand.Parameters(2).Value = CType(Vorgangsnummer.Value,Short)
             Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(Schlussrechnung,String)
+            End If
+            If (Vorgangsnummer Is Nothing) Then
                 Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(Vorgangsnummer,String)
             End If
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
