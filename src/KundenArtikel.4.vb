@@ -29,13 +29,15 @@ Partial Public Class KundenArtikel
         Label2.Visible = False
         ButtonÜbernehmen.Visible = False
         NeuGeclickt = True
-        Dim Artikel As DataRowView = KundenartikelBindingSource.AddNew()
+        'als fertige Zeile anfügen: ein AddNew der BindingSource verliert unter Mono seine Werte an das Grid
+        Dim Artikel As SFDataDataSet.KundenartikelRow = SFDataDataSet.Kundenartikel.NewKundenartikelRow()
         For Each Spalte As String In New String() {"Nr", "Oberbegriff", "Bezeichnung1", "Bezeichnung2", "Langtext", "Mengeneinheit", "SteuersatzNr", "EKNetto", "KalkFaktor", "VKNetto", "VKBrutto", "Ertrag", "EAN"}
             Artikel(Spalte) = Stamm(Spalte)
         Next
         Artikel("Kunde") = Kundenstamm.KundeNr
         Artikel("Menge") = 1
-        KundenartikelBindingSource.ResetCurrentItem()
+        SFDataDataSet.Kundenartikel.AddKundenartikelRow(Artikel)
+        KundenartikelBindingSource.Position = KundenartikelBindingSource.Find("ID", Artikel.ID)
         Bearbeiten()
     End Sub
 
