@@ -163,7 +163,7 @@ Partial Public Class Faktura
         If IsDBNull(Vorgang("Vorgangsnummer")) Then
             Me.VorgaengeTableAdapter.DeleteNeuUndLeer(Vorgang("ID"))
         Else
-            Me.VorgaengeTableAdapter.LoeschenVorgang(Vorgang("Vorgangsnummer"), Vorgang("Vorgangsart"), IIf(IsDBNull(Vorgang("KundenNr")), Nothing, Vorgang("KundenNr")))
+            Me.VorgaengeTableAdapter.LoeschenVorgang(CInt(Vorgang("Vorgangsnummer")), Vorgang("Vorgangsart"), If(IsDBNull(Vorgang("KundenNr")), New Integer?, CInt(Vorgang("KundenNr"))))
         End If
         VorgaengeFuellen()
     End Sub

@@ -15,7 +15,10 @@ Public Class Dialoge
                     If Dialog.GetType().Name <> "MessageBoxForm" Then Continue For
                     Texte.Add(Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Dialog))
                     Dim Ziel = Dialog.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text = Knopf)
-                    If Ziel Is Nothing Then Ziel = Dialog.Controls.OfType(Of Button).First()
+                    If Ziel Is Nothing Then
+                        Texte.Add("kein Knopf " & Knopf)
+                        Ziel = Dialog.Controls.OfType(Of Button).First()
+                    End If
                     Ziel.PerformClick()
                 Next
             End Sub

@@ -65,7 +65,7 @@ Public Class PositionserfassungTests
     Public Sub NewInvoiceWithManualPositionIsSavedPrintedToPdfAndBooked()
         Dim f As Faktura = FakturaMitRechnung()
         Dim p As Positionserfassung
-        Using Antworten As New Dialoge("Nein")
+        Using Antworten As New Dialoge("No")
             p = RechnungMitPosition(f)
             p.ButtonSpeichern.PerformClick()
             Assert.Empty(Antworten.Texte)
@@ -96,7 +96,7 @@ Public Class PositionserfassungTests
         p.Close()
 
         ' The saved Rechnung opens again from Faktura with its position and totals.
-        Using Antworten As New Dialoge("Nein")
+        Using Antworten As New Dialoge("No")
             f.VorgBearbButton.PerformClick()
             p = SimpleFakt.My.MyProject.Forms.Positionserfassung
             Assert.Equal("Positionserfassung", p.Text)
