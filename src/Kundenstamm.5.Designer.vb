@@ -672,7 +672,7 @@ Partial Class Kundenstamm
         '
         'KNrTextBox
         '
-        Me.KNrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "KNr", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.KNrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "KNr", True))
         Me.KNrTextBox.Location = New System.Drawing.Point(102, 6)
         Me.KNrTextBox.Name = "KNrTextBox"
         Me.KNrTextBox.ReadOnly = True
@@ -689,7 +689,7 @@ Partial Class Kundenstamm
         '
         'OberbegriffTextBox
         '
-        Me.OberbegriffTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Oberbegriff", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.OberbegriffTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Oberbegriff", True))
         Me.OberbegriffTextBox.Location = New System.Drawing.Point(102, 32)
         Me.OberbegriffTextBox.Name = "OberbegriffTextBox"
         Me.OberbegriffTextBox.Size = New System.Drawing.Size(146, 20)
@@ -705,7 +705,7 @@ Partial Class Kundenstamm
         '
         'AnredeTextBox
         '
-        Me.AnredeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Anrede", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.AnredeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Anrede", True))
         Me.AnredeTextBox.Location = New System.Drawing.Point(102, 58)
         Me.AnredeTextBox.Name = "AnredeTextBox"
         Me.AnredeTextBox.Size = New System.Drawing.Size(146, 20)
@@ -721,7 +721,7 @@ Partial Class Kundenstamm
         '
         'Name1TextBox
         '
-        Me.Name1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Name1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.Name1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Name1", True))
         Me.Name1TextBox.Location = New System.Drawing.Point(102, 84)
         Me.Name1TextBox.Name = "Name1TextBox"
         Me.Name1TextBox.Size = New System.Drawing.Size(146, 20)
@@ -737,7 +737,7 @@ Partial Class Kundenstamm
         '
         'Name2TextBox
         '
-        Me.Name2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Name2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.Name2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Name2", True))
         Me.Name2TextBox.Location = New System.Drawing.Point(102, 110)
         Me.Name2TextBox.Name = "Name2TextBox"
         Me.Name2TextBox.Size = New System.Drawing.Size(146, 20)
@@ -753,7 +753,7 @@ Partial Class Kundenstamm
         '
         'StrasseTextBox
         '
-        Me.StrasseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Strasse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.StrasseTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Strasse", True))
         Me.StrasseTextBox.Location = New System.Drawing.Point(102, 136)
         Me.StrasseTextBox.Name = "StrasseTextBox"
         Me.StrasseTextBox.Size = New System.Drawing.Size(146, 20)
@@ -769,7 +769,7 @@ Partial Class Kundenstamm
         '
         'LKZTextBox
         '
-        Me.LKZTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "LKZ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.LKZTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "LKZ", True))
         Me.LKZTextBox.Location = New System.Drawing.Point(102, 162)
         Me.LKZTextBox.Name = "LKZTextBox"
         Me.LKZTextBox.Size = New System.Drawing.Size(146, 20)
@@ -785,7 +785,7 @@ Partial Class Kundenstamm
         '
         'PLZTextBox
         '
-        Me.PLZTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "PLZ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PLZTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "PLZ", True))
         Me.PLZTextBox.Location = New System.Drawing.Point(102, 188)
         Me.PLZTextBox.Name = "PLZTextBox"
         Me.PLZTextBox.Size = New System.Drawing.Size(146, 20)
@@ -801,7 +801,7 @@ Partial Class Kundenstamm
         '
         'OrtTextBox
         '
-        Me.OrtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Ort", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.OrtTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Ort", True))
         Me.OrtTextBox.Location = New System.Drawing.Point(102, 214)
         Me.OrtTextBox.Name = "OrtTextBox"
         Me.OrtTextBox.Size = New System.Drawing.Size(146, 20)
@@ -817,7 +817,7 @@ Partial Class Kundenstamm
         '
         'PLZPostfachTextBox
         '
-        Me.PLZPostfachTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "PLZPostfach", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PLZPostfachTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "PLZPostfach", True))
         Me.PLZPostfachTextBox.Location = New System.Drawing.Point(102, 240)
         Me.PLZPostfachTextBox.Name = "PLZPostfachTextBox"
         Me.PLZPostfachTextBox.Size = New System.Drawing.Size(146, 20)
@@ -833,7 +833,7 @@ Partial Class Kundenstamm
         '
         'PostfachTextBox
         '
-        Me.PostfachTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Postfach", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PostfachTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Postfach", True))
         Me.PostfachTextBox.Location = New System.Drawing.Point(102, 266)
         Me.PostfachTextBox.Name = "PostfachTextBox"
         Me.PostfachTextBox.Size = New System.Drawing.Size(146, 20)
@@ -849,7 +849,7 @@ Partial Class Kundenstamm
         '
         'StandardZBNrTextBox
         '
-        Me.StandardZBNrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "StandardZBNr", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.StandardZBNrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "StandardZBNr", True))
         Me.StandardZBNrTextBox.Location = New System.Drawing.Point(102, 291)
         Me.StandardZBNrTextBox.Name = "StandardZBNrTextBox"
         Me.StandardZBNrTextBox.Size = New System.Drawing.Size(26, 20)
@@ -865,7 +865,7 @@ Partial Class Kundenstamm
         '
         'Tel1TextBox
         '
-        Me.Tel1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Tel1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.Tel1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Tel1", True))
         Me.Tel1TextBox.Location = New System.Drawing.Point(327, 6)
         Me.Tel1TextBox.Name = "Tel1TextBox"
         Me.Tel1TextBox.Size = New System.Drawing.Size(146, 20)
@@ -881,7 +881,7 @@ Partial Class Kundenstamm
         '
         'Tel2TextBox
         '
-        Me.Tel2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Tel2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.Tel2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Tel2", True))
         Me.Tel2TextBox.Location = New System.Drawing.Point(327, 32)
         Me.Tel2TextBox.Name = "Tel2TextBox"
         Me.Tel2TextBox.Size = New System.Drawing.Size(146, 20)
@@ -897,7 +897,7 @@ Partial Class Kundenstamm
         '
         'FunkTextBox
         '
-        Me.FunkTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Funk", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.FunkTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Funk", True))
         Me.FunkTextBox.Location = New System.Drawing.Point(327, 58)
         Me.FunkTextBox.Name = "FunkTextBox"
         Me.FunkTextBox.Size = New System.Drawing.Size(146, 20)
@@ -913,7 +913,7 @@ Partial Class Kundenstamm
         '
         'FaxTextBox
         '
-        Me.FaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Fax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.FaxTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Fax", True))
         Me.FaxTextBox.Location = New System.Drawing.Point(327, 84)
         Me.FaxTextBox.Name = "FaxTextBox"
         Me.FaxTextBox.Size = New System.Drawing.Size(146, 20)
@@ -929,7 +929,7 @@ Partial Class Kundenstamm
         '
         'MailTextBox
         '
-        Me.MailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Mail", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.MailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Mail", True))
         Me.MailTextBox.Location = New System.Drawing.Point(327, 110)
         Me.MailTextBox.Name = "MailTextBox"
         Me.MailTextBox.Size = New System.Drawing.Size(146, 20)
@@ -945,7 +945,7 @@ Partial Class Kundenstamm
         '
         'WebTextBox
         '
-        Me.WebTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Web", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.WebTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Web", True))
         Me.WebTextBox.Location = New System.Drawing.Point(327, 136)
         Me.WebTextBox.Name = "WebTextBox"
         Me.WebTextBox.Size = New System.Drawing.Size(146, 20)
@@ -961,7 +961,7 @@ Partial Class Kundenstamm
         '
         'UstIdTextBox
         '
-        Me.UstIdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "UstId", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.UstIdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "UstId", True))
         Me.UstIdTextBox.Location = New System.Drawing.Point(327, 162)
         Me.UstIdTextBox.Name = "UstIdTextBox"
         Me.UstIdTextBox.Size = New System.Drawing.Size(146, 20)
@@ -977,7 +977,7 @@ Partial Class Kundenstamm
         '
         'RabattTextBox
         '
-        Me.RabattTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Rabatt", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.RabattTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "Rabatt", True))
         Me.RabattTextBox.Location = New System.Drawing.Point(368, 191)
         Me.RabattTextBox.Name = "RabattTextBox"
         Me.RabattTextBox.Size = New System.Drawing.Size(83, 20)
@@ -993,7 +993,7 @@ Partial Class Kundenstamm
         '
         'BruttoerfassungCheckBox
         '
-        Me.BruttoerfassungCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.KundenBindingSource, "Bruttoerfassung", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
+        Me.BruttoerfassungCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.KundenBindingSource, "Bruttoerfassung", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.BruttoerfassungCheckBox.Location = New System.Drawing.Point(368, 212)
         Me.BruttoerfassungCheckBox.Name = "BruttoerfassungCheckBox"
         Me.BruttoerfassungCheckBox.Size = New System.Drawing.Size(19, 24)
@@ -1009,7 +1009,7 @@ Partial Class Kundenstamm
         '
         'SteuersatzNrTextBox
         '
-        Me.SteuersatzNrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "SteuersatzNr", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.SteuersatzNrTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.KundenBindingSource, "SteuersatzNr", True))
         Me.SteuersatzNrTextBox.Location = New System.Drawing.Point(368, 243)
         Me.SteuersatzNrTextBox.Name = "SteuersatzNrTextBox"
         Me.SteuersatzNrTextBox.Size = New System.Drawing.Size(26, 20)
