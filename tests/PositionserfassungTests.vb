@@ -89,6 +89,8 @@ Public Class PositionserfassungTests
         Dim pdf As String = Path.Combine(Replace(p.FirmaTableAdapter.HolenVorgangArchivPfad, "\", "/"), CStr(Today.Year),
                                          Format(Today.Month, "00") & "_" & MonthName(Today.Month), "Rechnung_Vorgang 1_Kde_10001.pdf")
         Assert.True(File.Exists(pdf), pdf)
+        Assert.Contains("(Rechnung Nr. 1 vom " & Today.ToShortDateString, File.ReadAllText(pdf))
+        Assert.Contains("Schraube", File.ReadAllText(pdf))
         Dim buchungen As New BuchungenTableAdapter()
         buchungen.FillByVorgArtNr(ds.Buchungen, "Rechnung", 1)
         Assert.Equal(1, ds.Buchungen.Count)
