@@ -65,7 +65,7 @@ Public Class PositionserfassungTests
     Public Sub NewInvoiceWithManualPositionIsSavedPrintedToPdfAndBooked()
         Dim f As Faktura = FakturaMitRechnung()
         Dim p As Positionserfassung
-        Using Antworten As New Dialoge("Nein")
+        Using Antworten As New Dialoge("No")
             p = RechnungMitPosition(f)
             p.ButtonSpeichern.PerformClick()
             Assert.Empty(Antworten.Texte)
@@ -89,6 +89,8 @@ Public Class PositionserfassungTests
         Dim pdf As String = Path.Combine(Replace(p.FirmaTableAdapter.HolenVorgangArchivPfad, "\", "/"), CStr(Today.Year),
                                          Format(Today.Month, "00") & "_" & MonthName(Today.Month), "Rechnung_Vorgang 1_Kde_10001.pdf")
         Assert.True(File.Exists(pdf), pdf)
+        Assert.Contains("(Rechnung Nr. 1 vom " & Today.ToShortDateString, File.ReadAllText(pdf))
+        Assert.Contains("Schraube", File.ReadAllText(pdf))
         Dim buchungen As New BuchungenTableAdapter()
         buchungen.FillByVorgArtNr(ds.Buchungen, "Rechnung", 1)
         Assert.Equal(1, ds.Buchungen.Count)
@@ -96,7 +98,7 @@ Public Class PositionserfassungTests
         p.Close()
 
         ' The saved Rechnung opens again from Faktura with its position and totals.
-        Using Antworten As New Dialoge("Nein")
+        Using Antworten As New Dialoge("No")
             f.VorgBearbButton.PerformClick()
             p = SimpleFakt.My.MyProject.Forms.Positionserfassung
             Assert.Equal("Positionserfassung", p.Text)
