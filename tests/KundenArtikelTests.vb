@@ -44,7 +44,10 @@ Public Class KundenArtikelTests
 
             f.KArtLöschButton.PerformClick()
             Assert.Equal({"Speichern OK", "Wirklich löschen?"}, d.Texte)
+            f.EndeButton.PerformClick()
         End Using
+        Assert.True(Global.SimpleFakt.My.MyProject.Forms.Kundenstamm.Enabled)
+        Global.SimpleFakt.My.MyProject.Forms.Kundenstamm = Nothing
         Assert.Null(kundenartikel.PrüfenObKundenartikel("1001", 10001))
     End Sub
 
