@@ -1,0 +1,23 @@
+''' <summary>
+''' The code writes a row added with BindingSource.AddNew through the grid's CurrentRow right
+''' afterwards, as .NET makes the added row the current one. Mono's BindingSource keeps its position
+''' and its grid gives the new row no current cell. Anmelden makes an added row current in the grid;
+''' it turns off the grid's own row for new entries, which Mono's grid takes the added row for.
+''' </summary>
+Friend Module NeueZeile
+
+    Friend Sub Anmelden(ByVal Tabelle As DataGridView)
+        Dim Quelle As BindingSource = Tabelle.DataSource
+        Tabelle.AllowUserToAddRows = False
+        AddHandler Quelle.ListChanged,
+            Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+                If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded OrElse e.NewIndex < 0 OrElse e.NewIndex >= Quelle.Count Then Exit Sub
+                If Quelle(e.NewIndex).IsNew = False Then Exit Sub
+                Quelle.Position = e.NewIndex
+                If Tabelle.CurrentRow Is Nothing AndAlso e.NewIndex < Tabelle.RowCount Then
+                    Tabelle.CurrentCell = Tabelle.Rows(e.NewIndex).Cells.Cast(Of DataGridViewCell).First(Function(Zelle) Zelle.Visible)
+                End If
+            End Sub
+    End Sub
+
+End Module
