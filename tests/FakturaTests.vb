@@ -17,6 +17,8 @@ Public Class FakturaTests
         kopf("VorgangsDatum") = New Date(2026, 1, 2)
         kopf("VKSummeRab") = 25.0
         kopf("EKSumme") = 10.0
+        kopf("SteuerSatzNr") = 1
+        kopf("ZBNr") = 1
         ds.Vorgaenge.Rows.Add(kopf)
         Dim vorgaenge As New VorgaengeTableAdapter()
         vorgaenge.Update(ds.Vorgaenge)
@@ -29,6 +31,9 @@ Public Class FakturaTests
         ds.VorgangsPositionen.Rows.Add(position)
         Dim positionen As New VorgangsPositionenTableAdapter()
         positionen.Update(ds.VorgangsPositionen)
+        ds.PrintConfig.AddPrintConfigRow(My.Computer.Name, "Angebot", 0, "", 0, "", False)
+        Dim druck As New PrintConfigTableAdapter()
+        druck.Update(ds.PrintConfig)
 
         Dim f As Faktura = SimpleFakt.My.MyProject.Forms.Faktura
         f.Show()
@@ -84,6 +89,26 @@ Public Class FakturaTests
         Dim positionen As New VorgangsPositionenTableAdapter()
         positionen.FillByVorgNrArt(ds.VorgangsPositionen, 7, "Angebot")
         Assert.Equal(0, ds.VorgangsPositionen.Count)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ProtectedDocumentOpensReadOnlyAndFragmentFiltersTheList()
+        Dim f As Faktura = FakturaMitAngebot()
+        f.FragmentTextBox.Text = "Meier"
+        Assert.Equal(0, f.DataGridViewVorg.RowCount)
+        f.FragmentTextBox.Text = "Müller"
+        Assert.Equal(1, f.DataGridViewVorg.RowCount)
+
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.ROCheckBox, {EventArgs.Empty})
+        Assert.True(f.ROW)
+        Using Antworten As New Dialoge("No")
+            f.VorgBearbButton.PerformClick()
+            Dim p As Positionserfassung = SimpleFakt.My.MyProject.Forms.Positionserfassung
+            Dim Titel As String = p.Text
+            p.Close()
+            Assert.Equal("Positionserfassung - Vorgang ist gesperrt", Titel)
+        End Using
         f.Close()
     End Sub
 
