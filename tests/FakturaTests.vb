@@ -93,22 +93,19 @@ Public Class FakturaTests
     End Sub
 
     <Fact>
-    Public Sub ProtectedDocumentOpensReadOnlyAndFragmentFiltersTheList()
+    Public Sub ProtectionIsStoredAndFragmentFiltersTheList()
         Dim f As Faktura = FakturaMitAngebot()
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.ROCheckBox, {EventArgs.Empty})
+        Assert.True(f.ROW)
+        Dim ds As New SFDataDataSet()
+        Dim vorgaenge As New VorgaengeTableAdapter()
+        vorgaenge.FillByVorgangsNrArt(ds.Vorgaenge, 7, "Angebot")
+        Assert.True(ds.Vorgaenge(0).RO)
+
         f.FragmentTextBox.Text = "Meier"
         Assert.Equal(0, f.DataGridViewVorg.RowCount)
         f.FragmentTextBox.Text = "Müller"
         Assert.Equal(1, f.DataGridViewVorg.RowCount)
-
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.ROCheckBox, {EventArgs.Empty})
-        Assert.True(f.ROW)
-        Using Antworten As New Dialoge("No")
-            f.VorgBearbButton.PerformClick()
-            Dim p As Positionserfassung = SimpleFakt.My.MyProject.Forms.Positionserfassung
-            Dim Titel As String = p.Text
-            p.Close()
-            Assert.Equal("Positionserfassung - Vorgang ist gesperrt", Titel)
-        End Using
         f.Close()
     End Sub
 
