@@ -111,4 +111,39 @@ Public Class PositionserfassungTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub PositionFromTheArticleListTakesTheArticlesValues()
+        Dim f As Faktura = FakturaMitRechnung()
+        Dim ds As New SFDataDataSet()
+        ds.Artikel.AddArtikelRow("A-1", "Schrauben", "Holzschraube", "4 x 40", "verzinkt", "1", 1, 2, 5, 10, 11.9, 5, "", 4001234567890D)
+        Dim artikel As New ArtikelTableAdapter()
+        artikel.Update(ds.Artikel)
+        Dim p As Positionserfassung
+        Using Antworten As New Dialoge("No")
+            p = RechnungMitPosition(f)
+            p.PosNeuButton.PerformClick()
+            Assert.True(p.DataGridViewArtDB.Visible)
+            p.FragmentArt1TextBox.Text = "Holz"
+            Assert.Equal(1, p.DataGridViewArtDB.RowCount)
+            p.DataGridViewArtDB.CurrentCell = p.DataGridViewArtDB.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+            p.ArtOKButton.PerformClick()
+            Assert.Equal(2, p.DataGridViewPos.RowCount)
+            Assert.Equal("Holzschraube", p.Bezeichnung1TextBox.Text)
+            Assert.Equal("Stück", p.MengeneinheitTextBox.Text)
+            Assert.Equal("A-1", p.DFArtikelNrTextBox.Text)
+            Verlassen(p.MengeTextBox, "3")
+            p.VorgangswerteButton.PerformClick()
+            Assert.Equal(55.0, CDbl(p.VKSummeRabTextBox.Text))
+            p.ButtonSpeichern.PerformClick()
+            Assert.Empty(Antworten.Texte)
+        End Using
+        Dim positionen As New VorgangsPositionenTableAdapter()
+        positionen.FillByVorgNrArt(ds.VorgangsPositionen, 1, "Rechnung")
+        Assert.Equal({"Schraube", "Holzschraube"}, ds.VorgangsPositionen.Select(Function(r) r.Bezeichnung1).ToArray())
+        Assert.Equal(30.0, ds.VorgangsPositionen(1).VKNettoGesamt)
+        p.Close()
+        Assert.True(p.IsDisposed)
+        f.Close()
+    End Sub
+
 End Class
