@@ -24,6 +24,8 @@ Partial Public Class Artikelstamm
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        'Mono: das verborgene, leer gebundene Firmengrid hinge sonst eine leere Zeile an und hätte keine aktuelle Zeile
+        FirmaDataGridView.AllowUserToAddRows = False
     End Sub
 
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
