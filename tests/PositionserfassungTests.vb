@@ -37,11 +37,11 @@ Public Class PositionserfassungTests
     ''' A new Rechnung from Faktura: the customer taken from the search grid by a double click, one
     ''' manual position of 2 × 12.50 at 19 %, the totals.
     ''' </summary>
-    Private Function RechnungMitPosition(ByVal f As Faktura) As Positionserfassung
+    Private Function RechnungMitPosition(ByVal f As Faktura, Optional ByVal Nummer As String = "1") As Positionserfassung
         f.VorgNeuButton.PerformClick()
         Dim p As Positionserfassung = SimpleFakt.My.MyProject.Forms.Positionserfassung
         Assert.True(p.DataGridViewKde.Visible)
-        Assert.Equal("1", p.VorgangsnummerTextBox.Text)
+        Assert.Equal(Nummer, p.VorgangsnummerTextBox.Text)
 
         p.Fragment1TextBox.Text = "Müller"
         Assert.Equal(1, p.DataGridViewKde.RowCount)
@@ -143,6 +143,51 @@ Public Class PositionserfassungTests
         Assert.Equal(30.0, ds.VorgangsPositionen(1).VKNettoGesamt)
         p.Close()
         Assert.True(p.IsDisposed)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PartialPaymentIsDeductedWhenTheFinalInvoiceIsBooked()
+        Dim f As Faktura = FakturaMitRechnung()
+        Dim p As Positionserfassung
+        Dim Summe As String = ""
+        Using Antworten As New Dialoge("No")
+            p = RechnungMitPosition(f)
+            p.ButtonSpeichern.PerformClick()
+            p.DruckButton.PerformClick()
+            p.Close()
+
+            ' The final invoice of 4 × 12.50, opened again, takes the first one (25 net) as its partial payment.
+            p = RechnungMitPosition(f, "2")
+            Verlassen(p.MengeTextBox, "4")
+            p.ButtonSpeichern.PerformClick()
+            p.Close()
+            f.VorgBearbButton.PerformClick()
+            p = SimpleFakt.My.MyProject.Forms.Positionserfassung
+            Assert.Equal("Es sind keine Abschläge vorhanden", p.Label13.Text)
+            Dim d As Abschläge = SimpleFakt.My.MyProject.Forms.Abschläge
+            AddHandler d.Shown,
+                Sub()
+                    Assert.Equal(1, d.BuchungenDataGridView.RowCount)
+                    d.ButtonÜbernahme.PerformClick()
+                    Summe = d.Label7.Text
+                    d.ButtonEnde.PerformClick()
+                End Sub
+            p.ButtonAbschläge.PerformClick()
+            Assert.Equal("Summe : 25", Summe)
+            Assert.Equal("Es sind Abschläge vorhanden", p.Label13.Text)
+            Assert.Equal(25.0, CDbl(p.TextBoxAbschläge.Text))
+            p.DruckButton.PerformClick()
+            Assert.Equal({"Vorgang abgeschlossen ?", "Vorgang abgeschlossen ?"}, Antworten.Texte)
+        End Using
+
+        ' 59.50 gross less the partial payment grossed up (29.75) stays open.
+        Dim ds As New SFDataDataSet()
+        Dim buchungen As New BuchungenTableAdapter()
+        buchungen.FillByVorgArtNr(ds.Buchungen, "Rechnung", 2)
+        Assert.Equal(59.5, ds.Buchungen(0).Bruttobetrag)
+        Assert.Equal(29.75, ds.Buchungen(0).BetragOffen)
+        p.Close()
         f.Close()
     End Sub
 
