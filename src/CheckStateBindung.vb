@@ -2,6 +2,8 @@
 ''' The designers bind check boxes through CheckState to Yes/No columns. .NET turns the column's
 ''' Boolean into a CheckState; Mono's Binding throws InvalidCastException instead. Anmelden gives
 ''' every such binding of a form the conversion (the way back, CheckState to Boolean, Mono does).
+''' .NET also parses an empty text box bound to a number or date column as an empty value; Mono's
+''' Binding fails on it and keeps the form from closing, so the text bindings get that parse too.
 ''' </summary>
 Friend Module CheckStateBindung
 
@@ -9,6 +11,7 @@ Friend Module CheckStateBindung
         For Each Element As Control In Behaelter.Controls
             For Each Bindung As Binding In Element.DataBindings
                 If Bindung.PropertyName = "CheckState" Then AddHandler Bindung.Format, AddressOf Formatieren
+                If Bindung.PropertyName = "Text" Then AddHandler Bindung.Parse, AddressOf LeerAlsNull
             Next
             Anmelden(Element)
         Next
@@ -16,6 +19,10 @@ Friend Module CheckStateBindung
 
     Private Sub Formatieren(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If TypeOf e.Value Is Boolean Then e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
+    End Sub
+
+    Private Sub LeerAlsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If e.DesiredType IsNot GetType(String) AndAlso TypeOf e.Value Is String AndAlso e.Value = "" Then e.Value = DBNull.Value
     End Sub
 
 End Module

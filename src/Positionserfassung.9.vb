@@ -23,25 +23,10 @@ Partial Public Class Positionserfassung
         Next
     End Sub
 
-    ''' <summary>
-    ''' .NET parses an empty box bound to a number or date column as an empty value; Mono's Binding
-    ''' fails on it, and a box showing a value the document does not have yet (such as the tax
-    ''' amount of a new one) would then keep the form from closing.
-    ''' </summary>
+    ' An empty box bound to a number column (the tax amount of a new document) would keep the
+    ' form from closing under Mono: the shared binding mends parse it as an empty value.
     Private Sub LeerAlsNullAnmelden(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        For Each Feld As Control In Elemente(Me)
-            For Each Bindung As Binding In Feld.DataBindings
-                AddHandler Bindung.Parse, AddressOf LeerAlsNull
-            Next
-        Next
-    End Sub
-
-    Private Function Elemente(ByVal Element As Control) As IEnumerable(Of Control)
-        Return {Element}.Concat(Element.Controls.Cast(Of Control)().SelectMany(AddressOf Elemente))
-    End Function
-
-    Private Sub LeerAlsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
-        If e.DesiredType IsNot GetType(String) AndAlso TypeOf e.Value Is String AndAlso e.Value = "" Then e.Value = DBNull.Value
+        CheckStateBindung.Anmelden(Me)
     End Sub
 
 End Class
