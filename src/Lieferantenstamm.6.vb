@@ -4,6 +4,9 @@ Partial Public Class Lieferantenstamm
     Public Sub New()
         InitializeComponent()
         CheckStateBindung.Anmelden(Me)
+        'Mono: verborgene, leer gebundene Grids hingen sonst eine leere Zeile an und hätten keine aktuelle Zeile
+        FirmaDataGridView.AllowUserToAddRows = False
+        DokArtenDataGridView.AllowUserToAddRows = False
     End Sub
 
 End Class
