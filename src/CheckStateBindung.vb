@@ -19,6 +19,8 @@ Friend Module CheckStateBindung
 
     Private Sub Formatieren(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If TypeOf e.Value Is Boolean Then e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
+        'ein neuer Satz hat noch keinen Wert: wie unter .NET unbestimmt
+        If IsDBNull(e.Value) Then e.Value = CheckState.Indeterminate
     End Sub
 
     Private Sub LeerAlsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)

@@ -7,6 +7,7 @@ Partial Public Class Lieferantenstamm
         'Mono: verborgene, leer gebundene Grids hingen sonst eine leere Zeile an und hätten keine aktuelle Zeile
         FirmaDataGridView.AllowUserToAddRows = False
         DokArtenDataGridView.AllowUserToAddRows = False
+        NeueZeile.Anmelden(LieferantenDataGridView)
     End Sub
 
 End Class
