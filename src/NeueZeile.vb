@@ -2,7 +2,8 @@
 ''' The code writes a row added with BindingSource.AddNew through the grid's CurrentRow right
 ''' afterwards, as .NET makes the added row the current one. Mono's BindingSource keeps its position
 ''' and its grid gives the new row no current cell. Anmelden makes an added row current in the grid;
-''' it turns off the grid's own row for new entries, which Mono's grid takes the added row for.
+''' it turns off the grid's own row for new entries, which Mono's grid takes the added row for. A
+''' hidden grid that Mono fills gets no current row at all: the first row of a filled list becomes it.
 ''' </summary>
 Friend Module NeueZeile
 
@@ -11,6 +12,9 @@ Friend Module NeueZeile
         Tabelle.AllowUserToAddRows = False
         AddHandler Quelle.ListChanged,
             Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+                If e.ListChangedType = System.ComponentModel.ListChangedType.Reset AndAlso Tabelle.CurrentRow Is Nothing AndAlso Tabelle.RowCount > 0 Then
+                    Tabelle.CurrentCell = Tabelle.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(Zelle) Zelle.Visible)
+                End If
                 If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded OrElse e.NewIndex < 0 OrElse e.NewIndex >= Quelle.Count Then Exit Sub
                 If Quelle(e.NewIndex).IsNew = False Then Exit Sub
                 Quelle.Position = e.NewIndex
