@@ -64,7 +64,7 @@ Partial Public Class KundenArtikel
     End Sub
 
     Private Sub DataGridView3_RowStateChanged(sender As System.Object, e As System.Windows.Forms.DataGridViewRowStateChangedEventArgs) Handles DataGridView3.RowStateChanged
-        If KEKNettoTextBox.Text <> "" AndAlso Val(KEKNettoTextBox.Text) <> 0 AndAlso KKalkFaktorTextBox.Text <> "" Then
+        If KEKNettoTextBox.Text <> "" AndAlso Zahl(KEKNettoTextBox.Text) <> 0 AndAlso KKalkFaktorTextBox.Text <> "" Then
             PreiseNachEK()
         End If
     End Sub
@@ -95,8 +95,8 @@ Partial Public Class KundenArtikel
             KSTSuchButton.PerformClick()
             Exit Sub
         End If
-        If Val(KVKNettoTextBox.Text) = 0 Then Exit Sub
-        If Val(KEKNettoTextBox.Text) <> 0 Then KKalkFaktorTextBox.Text = CDbl(KVKNettoTextBox.Text) / CDbl(KEKNettoTextBox.Text)
+        If Zahl(KVKNettoTextBox.Text) = 0 Then Exit Sub
+        If Zahl(KEKNettoTextBox.Text) <> 0 Then KKalkFaktorTextBox.Text = CDbl(KVKNettoTextBox.Text) / CDbl(KEKNettoTextBox.Text)
         BruttoSetzen()
         ErtragSetzen()
     End Sub
@@ -106,7 +106,7 @@ Partial Public Class KundenArtikel
         If KVKBruttoTextBox.Focused = False Or KStSatzTextBox.Text = "" Or Not IsNumeric(KVKBruttoTextBox.Text) Then Exit Sub
         KArtSpeichernButton.Enabled = True
         KVKNettoTextBox.Text = Math.Round(CDbl(KVKBruttoTextBox.Text) / (CDbl(KStSatzTextBox.Text) / 100 + 1), 2)
-        If Val(KEKNettoTextBox.Text) <> 0 Then KKalkFaktorTextBox.Text = CDbl(KVKNettoTextBox.Text) / CDbl(KEKNettoTextBox.Text)
+        If Zahl(KEKNettoTextBox.Text) <> 0 Then KKalkFaktorTextBox.Text = CDbl(KVKNettoTextBox.Text) / CDbl(KEKNettoTextBox.Text)
         ErtragSetzen()
     End Sub
 
@@ -115,12 +115,18 @@ Partial Public Class KundenArtikel
     End Sub
 
     Private Sub BruttoSetzen()
-        KVKBruttoTextBox.Text = Math.Round(CDbl(KVKNettoTextBox.Text) * (Val(KStSatzTextBox.Text) / 100 + 1), 2)
+        KVKBruttoTextBox.Text = Math.Round(CDbl(KVKNettoTextBox.Text) * (Zahl(KStSatzTextBox.Text) / 100 + 1), 2)
     End Sub
+
+    'Zahl eines Eingabefelds, leer = 0 (Val liest kein Dezimalkomma)
+    Private Function Zahl(ByVal Text As String) As Double
+        If IsNumeric(Text) Then Return CDbl(Text)
+        Return 0
+    End Function
 
     'Ertrag einfärben , Wenn negativ dann Rot
     Private Sub ErtragSetzen()
-        Dim Ertrag As Double = Val(KVKNettoTextBox.Text) - Val(KEKNettoTextBox.Text)
+        Dim Ertrag As Double = Zahl(KVKNettoTextBox.Text) - Zahl(KEKNettoTextBox.Text)
         If Ertrag < 0 Then
             KErtragTextBox.ForeColor = Color.Red
         Else
@@ -181,6 +187,10 @@ Partial Public Class KundenArtikel
     Private Sub KArtSpeichernButton_Click(sender As System.Object, e As System.EventArgs) Handles KArtSpeichernButton.Click
         Try
             Me.Validate()
+            'auch die berechneten Preisfelder übernehmen (EndEdit tut das unter Mono nicht)
+            For Each Bindung As Binding In KundenartikelBindingSource.CurrencyManager.Bindings
+                Bindung.WriteValue()
+            Next
             Me.KundenartikelBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.SFDataDataSet)
             My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Exclamation)

@@ -32,14 +32,13 @@ Public Class KundenArtikelTests
             f.KEKNettoTextBox.Text = "0,3"
             f.KKalkFaktorTextBox.Focus()
             Assert.Equal("0,6", f.KVKNettoTextBox.Text)
-            f.KVKNettoTextBox.Focus()
-            f.KVKBruttoTextBox.Focus()
             f.KArtSpeichernButton.PerformClick()
 
             Dim ID As Integer = kundenartikel.PrüfenObKundenartikel("1001", 10001)
             kundenartikel.FillByKundenartikelID(ds.Kundenartikel, ID)
             Assert.Equal(0.3, ds.Kundenartikel.Single().EKNetto)
             Assert.Equal(0.6, ds.Kundenartikel.Single().VKNetto)
+            Assert.Equal(0.3, ds.Kundenartikel.Single().Ertrag, 6)
             Assert.Equal(0.4, artikel.GetData().Single().VKNetto)
 
             f.KArtLöschButton.PerformClick()
