@@ -239,11 +239,42 @@ Partial Public Class Form1
         End If
     End Sub
 
-    'Die Buttons der übrigen Fenster kommen mit ihren Fenstern hinzu:
-    'ButtonFaktura -> Faktura.Show(), ButtonKundenstamm -> Kundenstamm.Show(), ButtonArtikelstamm -> Artikelstamm.Show(),
-    'ButtonFirmenstamm -> Stammdaten.Show(), ButtonLieferantenstamm -> Lieferantenstamm.Show(), ButtonOP -> OP.Show(),
-    'ButtonDruckerkonfig -> Druckerkonfig.ShowDialog(), ButtonSupport -> Support.Show(),
-    'LizenzAnfordernToolStripMenuItem -> LizenzSource.Show()
+    Private Sub ButtonFaktura_Click(sender As System.Object, e As System.EventArgs) Handles ButtonFaktura.Click
+        Faktura.Show()
+    End Sub
+
+    Private Sub ButtonKundenstamm_Click(sender As System.Object, e As System.EventArgs) Handles ButtonKundenstamm.Click
+        Kundenstamm.Show()
+    End Sub
+
+    Private Sub ButtonArtikelstamm_Click(sender As System.Object, e As System.EventArgs) Handles ButtonArtikelstamm.Click
+        Artikelstamm.Show()
+    End Sub
+
+    Private Sub ButtonFirmenstamm_Click(sender As System.Object, e As System.EventArgs) Handles ButtonFirmenstamm.Click
+        Stammdaten.Show()
+    End Sub
+
+    Private Sub ButtonLieferantenstamm_Click(sender As System.Object, e As System.EventArgs) Handles ButtonLieferantenstamm.Click
+        Lieferantenstamm.Show()
+    End Sub
+
+    'Offene Posten und Mahnwesen, ENDE schließt den Dialog (DialogResult Cancel)
+    Private Sub ButtonOP_Click(sender As System.Object, e As System.EventArgs) Handles ButtonOP.Click
+        OP.ShowDialog()
+    End Sub
+
+    Private Sub ButtonDruckerkonfig_Click(sender As System.Object, e As System.EventArgs) Handles ButtonDruckerkonfig.Click
+        Druckerkonfig.ShowDialog()
+    End Sub
+
+    Private Sub ButtonSupport_Click(sender As System.Object, e As System.EventArgs) Handles ButtonSupport.Click
+        Support.Show()
+    End Sub
+
+    Private Sub LizenzAnfordernToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles LizenzAnfordernToolStripMenuItem.Click
+        LizenzSource.Show()
+    End Sub
 
     Private Sub ComboBoxLinks_SelectionChangeCommitted(sender As System.Object, e As System.EventArgs) Handles ComboBoxLinks.SelectionChangeCommitted
 
