@@ -1,19 +1,11 @@
 Partial Public Class Kundenstamm
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Under Mono a DataGridView gets no current row when AddNew puts the first row into an empty
-    ''' list, so the handlers that fill the new row through CurrentRow would find Nothing. The grid
-    ''' is moved onto the added row here.
-    ''' </summary>
-    Private Sub ErsteZeile_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles KundenBindingSource.ListChanged, AnsprechpartnerKundeBindingSource.ListChanged, DokArchivBindingSource.ListChanged, BindingSourceFiles.ListChanged
-        Dim Grid As DataGridView = DataGridView1
-        If sender Is AnsprechpartnerKundeBindingSource Then Grid = DataGridView2
-        If sender Is DokArchivBindingSource Then Grid = DokArchivDataGridView
-        If sender Is BindingSourceFiles Then Grid = DataGridViewFiles
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso Grid.CurrentCell Is Nothing AndAlso e.NewIndex < Grid.Rows.Count Then
-            Grid.CurrentCell = Grid.Rows(e.NewIndex).Cells(0)
-        End If
+    ' Rows added with AddNew become current under Mono as well (NeueZeile), once the grids are bound.
+    Private Sub NeueZeileAnmelden(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        For Each Grid As DataGridView In {DataGridView1, DataGridView2, DokArchivDataGridView, DataGridViewFiles}
+            NeueZeile.Anmelden(Grid)
+        Next
     End Sub
 
     ''' <summary>
