@@ -191,4 +191,45 @@ Public Class PositionserfassungTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub TextModuleGoesIntoThePositionAndIntroAndClosingTextsAreSaved()
+        Dim f As Faktura = FakturaMitRechnung()
+        Dim ds As New SFDataDataSet()
+        ds.Textbausteine.AddTextbausteineRow("Arial", False, False, False, 10, "Lieferung frei Haus", "0", "Lieferung")
+        Dim bausteine As New TextbausteineTableAdapter()
+        bausteine.Update(ds.Textbausteine)
+        Dim p As Positionserfassung
+        Using Antworten As New Dialoge("No")
+            p = RechnungMitPosition(f)
+            Dim t As Textbausteine = SimpleFakt.My.MyProject.Forms.Textbausteine
+            AddHandler t.Shown,
+                Sub()
+                    t.ButtonÜbernahme.PerformClick()
+                    t.ButtonSpeichern.PerformClick()
+                End Sub
+            p.ButtonTXBaustein.PerformClick()
+            Assert.Equal("Lieferung frei Haus", p.LangtextTextBox.Text)
+
+            p.TexteButton.PerformClick()
+            Dim v As Vorgangstexte = SimpleFakt.My.MyProject.Forms.Vorgangstexte
+            Assert.False(p.Enabled)
+            v.VortextUebernahmeButton.PerformClick()
+            v.EndTextUebernahmeButton.PerformClick()
+            v.TextSpeichButton.PerformClick()
+            Assert.True(p.Enabled)
+            p.ButtonSpeichern.PerformClick()
+            Assert.Empty(Antworten.Texte)
+        End Using
+        Dim vorgaenge As New VorgaengeTableAdapter()
+        vorgaenge.FillByVorgangsNrArt(ds.Vorgaenge, 1, "Rechnung")
+        Assert.Equal("Lieferung frei Haus", ds.Vorgaenge(0).Vortext)
+        Assert.Equal("Lieferung frei Haus", ds.Vorgaenge(0).Endtext)
+        Assert.Equal("Arial", ds.Vorgaenge(0).SchriftartVT)
+        Dim positionen As New VorgangsPositionenTableAdapter()
+        positionen.FillByVorgNrArt(ds.VorgangsPositionen, 1, "Rechnung")
+        Assert.Equal("Lieferung frei Haus", ds.VorgangsPositionen(0).Langtext)
+        p.Close()
+        f.Close()
+    End Sub
+
 End Class
