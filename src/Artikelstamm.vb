@@ -24,6 +24,7 @@ Partial Public Class Artikelstamm
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        CheckStateBindung.Anmelden(Me)
         'Mono: das verborgene, leer gebundene Firmengrid hinge sonst eine leere Zeile an und hätte keine aktuelle Zeile
         FirmaDataGridView.AllowUserToAddRows = False
     End Sub

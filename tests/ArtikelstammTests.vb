@@ -1,0 +1,35 @@
+Imports SimpleFakt
+Imports SimpleFakt.SFDataDataSetTableAdapters
+
+Public Class ArtikelstammTests
+
+    <Fact>
+    Public Sub NewArticleIsSavedWithItsComputedPrices()
+        TestDb.Create()
+        Using d As New Dialoge("OK"), f As New Artikelstamm()
+            f.Show()
+            f.ArtNeuButton.PerformClick()
+            f.OberbegriffTextBox.Focus()
+            f.OberbegriffTextBox.Text = "Schraube"
+            f.SteuersatzNrTextBox.Focus()
+            f.SteuersatzNrTextBox.Text = "1"
+            f.EKNettoTextBox.Focus()
+            f.EKNettoTextBox.Text = "2"
+            f.KalkFaktorTextBox.Focus()
+            f.KalkFaktorTextBox.Text = "1,5"
+            ' Leaving the factor prices the article; the computed boxes are never entered.
+            f.OberbegriffTextBox.Focus()
+            Assert.Equal("1", f.ErtragTextBox.Text)
+            f.ArtSpeichernButton.PerformClick()
+            Assert.Equal({"Speichern OK"}, d.Texte)
+            f.EndeButton.PerformClick()
+        End Using
+        Dim artikel = New ArtikelTableAdapter().GetData().Single()
+        Assert.Equal("1001", artikel.Nr)
+        Assert.Equal(3.0, artikel.VKNetto)
+        Assert.Equal(3.57, artikel.VKBrutto)
+        Assert.Equal(1.0, artikel.Ertrag)
+        Assert.Equal(1001, CInt(New FirmaTableAdapter().GetData()(0).nächsteArtNummer))
+    End Sub
+
+End Class

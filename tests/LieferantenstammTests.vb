@@ -1,0 +1,33 @@
+Imports SimpleFakt
+Imports SimpleFakt.SFDataDataSetTableAdapters
+
+Public Class LieferantenstammTests
+
+    <Fact>
+    Public Sub SupplierIsCopied()
+        TestDb.Create()
+        Dim ds As New SFDataDataSet()
+        Dim lieferant = ds.Lieferanten.NewLieferantenRow()
+        lieferant.LNr = 70000
+        lieferant.Oberbegriff = "Holz"
+        lieferant.Name1 = "Holz Meier"
+        lieferant.Ort = "Bonn"
+        lieferant.Bruttoerfassung = False
+        ds.Lieferanten.AddLieferantenRow(lieferant)
+        Dim lieferanten As New LieferantenTableAdapter()
+        lieferanten.Update(ds.Lieferanten)
+
+        Using d As New Dialoge("OK"), f As New Lieferantenstamm()
+            f.Show()
+            f.LieferantKopierenButton.PerformClick()
+            Assert.Equal("70001", f.LNrTextBox.Text)
+            f.LieferantSpeichernButton.PerformClick()
+            Assert.Equal({"Speichern OK"}, d.Texte)
+            f.EndeButton.PerformClick()
+        End Using
+        Dim kopie = lieferanten.GetData().Single(Function(l) l.LNr = 70001)
+        Assert.Equal("Holz Meier", kopie.Name1)
+        Assert.Equal("Bonn", kopie.Ort)
+    End Sub
+
+End Class
