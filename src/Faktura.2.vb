@@ -11,6 +11,8 @@ Partial Public Class Faktura
     Public Sub New()
         InitializeComponent()
         CheckStateBindung.Anmelden(Me)
+        ' Positionserfassung reads the other PC's name from the current row of the hidden lock grid.
+        NeueZeile.Anmelden(NetLocksDataGridView)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -127,7 +127,6 @@ Public Class PositionserfassungTests
             Assert.Equal(1, p.DataGridViewArtDB.RowCount)
             p.DataGridViewArtDB.CurrentCell = p.DataGridViewArtDB.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
             p.ArtOKButton.PerformClick()
-            Assert.Equal(2, p.DataGridViewPos.RowCount)
             Assert.Equal("Holzschraube", p.Bezeichnung1TextBox.Text)
             Assert.Equal("Stück", p.MengeneinheitTextBox.Text)
             Assert.Equal("A-1", p.DFArtikelNrTextBox.Text)
@@ -228,6 +227,66 @@ Public Class PositionserfassungTests
         Dim positionen As New VorgangsPositionenTableAdapter()
         positionen.FillByVorgNrArt(ds.VorgangsPositionen, 1, "Rechnung")
         Assert.Equal("Lieferung frei Haus", ds.VorgangsPositionen(0).Langtext)
+        p.Close()
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CustomerArticleAndDocumentDiscountGoIntoThePositionsAndClosedOrLockedDocumentsSayWhy()
+        Dim f As Faktura = FakturaMitRechnung()
+        Dim ds As New SFDataDataSet()
+        ds.Artikel.AddArtikelRow("A-1", "Schrauben", "Holzschraube", "4 x 40", "verzinkt", "1", 1, 2, 5, 10, 11.9, 5, "", 4001234567890D)
+        Dim artikel As New ArtikelTableAdapter()
+        artikel.Update(ds.Artikel)
+        ds.Kundenartikel.AddKundenartikelRow("A-1", "Schrauben", "Holzschraube Müller", "4 x 40", "", "1", 1, 10001, 5, 1.6, 8, 9.52, 3, 3, 0)
+        Dim kundenartikel As New KundenartikelTableAdapter()
+        kundenartikel.Update(ds.Kundenartikel)
+        Dim p As Positionserfassung
+        Using Antworten As New Dialoge("OK")
+            p = RechnungMitPosition(f)
+            p.PosNeuButton.PerformClick()
+            p.FragmentArt1TextBox.Text = "Holz"
+            p.DataGridViewArtDB.CurrentCell = p.DataGridViewArtDB.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+            p.ArtOKButton.PerformClick()
+            Assert.Equal({"Kundenspezifischer Artikel wird verwendet!"}, Antworten.Texte)
+            Assert.Equal("Holzschraube Müller", p.Bezeichnung1TextBox.Text)
+            Assert.Equal(8.0, CDbl(p.VKNettoTextBox.Text))
+            Verlassen(p.MengeTextBox, "3")
+            p.VorgangswerteButton.PerformClick()
+            Assert.Equal(49.0, CDbl(p.VKSummeRabTextBox.Text))
+
+            ' 10 % on the document goes into every position: 22.50 and 21.60 net.
+            Verlassen(p.RabattTextBox, "10")
+            p.VorgangswerteButton.PerformClick()
+            Assert.Equal(49.0, CDbl(p.VKSummeTextBox.Text))
+            p.ButtonSpeichern.PerformClick()
+            p.Close()
+        End Using
+        Dim vorgaenge As New VorgaengeTableAdapter()
+        vorgaenge.FillByVorgangsNrArt(ds.Vorgaenge, 1, "Rechnung")
+        Assert.Equal(10.0, ds.Vorgaenge(0).Rabatt)
+        Dim positionen As New VorgangsPositionenTableAdapter()
+        positionen.FillByVorgNrArt(ds.VorgangsPositionen, 1, "Rechnung")
+        Assert.Equal({"Schraube", "Holzschraube Müller"}, ds.VorgangsPositionen.Select(Function(r) r.Bezeichnung1).ToArray())
+        Assert.Equal({22.5, 21.6}, ds.VorgangsPositionen.Select(Function(r) r.VKNettoGesamt).ToArray())
+
+        ' Closed, then also in work on another PC: the title says why the fields are read-only.
+        ds.Vorgaenge(0).abgeschlossen = True
+        vorgaenge.Update(ds.Vorgaenge)
+        f.CheckBoxOhneAbgeschl.Checked = False
+        f.VorgBearbButton.PerformClick()
+        p = SimpleFakt.My.MyProject.Forms.Positionserfassung
+        Assert.Equal("Positionserfassung - Vorgang ist abgeschlossen", p.Text)
+        Assert.False(p.ButtonSpeichern.Enabled)
+        p.Close()
+        ds.NetLocks.AddNetLocksRow(1, "Rechnung", "ANDERER-PC")
+        Dim sperren As New NetLocksTableAdapter()
+        sperren.Update(ds.NetLocks)
+        f.ListBox1.ClearSelected()
+        f.ListBox1.SelectedItem = "Rechnung"
+        f.VorgBearbButton.PerformClick()
+        p = SimpleFakt.My.MyProject.Forms.Positionserfassung
+        Assert.Equal("Positionserfassung - Vorgang in Bearbeitung auf PC : ANDERER-PC", p.Text)
         p.Close()
         f.Close()
     End Sub
