@@ -32,4 +32,31 @@ Public Class ArtikelstammTests
         Assert.Equal(1001, CInt(New FirmaTableAdapter().GetData()(0).nächsteArtNummer))
     End Sub
 
+    <Fact>
+    Public Sub ArticleIsCopied()
+        TestDb.Create()
+        Dim ds As New SFDataDataSet()
+        Dim stamm = ds.Artikel.NewArtikelRow()
+        stamm.Nr = "1001"
+        stamm.Oberbegriff = "Schraube"
+        stamm.SteuersatzNr = 1
+        stamm.EKNetto = 2
+        stamm.KalkFaktor = 1.5
+        stamm.VKNetto = 3
+        ds.Artikel.AddArtikelRow(stamm)
+        Dim artikel As New ArtikelTableAdapter()
+        artikel.Update(ds.Artikel)
+        Using d As New Dialoge("OK"), f As New Artikelstamm()
+            f.Show()
+            f.ArtKopierenButton.PerformClick()
+            Assert.Equal("1002", f.NrTextBox.Text)
+            f.ArtSpeichernButton.PerformClick()
+            Assert.Equal({"Speichern OK"}, d.Texte)
+            f.EndeButton.PerformClick()
+        End Using
+        Dim kopie = artikel.GetData().Single(Function(a) a.Nr = "1002")
+        Assert.Equal("Schraube", kopie.Oberbegriff)
+        Assert.Equal(3.0, kopie.VKNetto)
+    End Sub
+
 End Class
