@@ -252,13 +252,29 @@ Public Class PositionserfassungTests
             Assert.Equal("Holzschraube Müller", p.Bezeichnung1TextBox.Text)
             Assert.Equal(8.0, CDbl(p.VKNettoTextBox.Text))
             Verlassen(p.MengeTextBox, "3")
-            p.VorgangswerteButton.PerformClick()
-            Assert.Equal(49.0, CDbl(p.VKSummeRabTextBox.Text))
 
-            ' 10 % on the document goes into every position: 22.50 and 21.60 net.
+            ' With two versions of the customer the chosen one is taken by a double click.
+            ds.Kundenartikel.AddKundenartikelRow("A-1", "Schrauben", "Holzschraube Müller lang", "4 x 60", "", "1", 1, 10001, 5, 1.4, 7, 8.33, 2, 4, 0)
+            kundenartikel.Update(ds.Kundenartikel)
+            p.PosNeuButton.PerformClick()
+            p.FragmentArt1TextBox.Text = "Holz"
+            p.DataGridViewArtDB.CurrentCell = p.DataGridViewArtDB.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+            p.ArtOKButton.PerformClick()
+            Assert.True(p.DataGridViewKdeArt.Visible)
+            Assert.Equal(2, p.DataGridViewKdeArt.RowCount)
+            p.DataGridViewKdeArt.CurrentCell = p.DataGridViewKdeArt.Rows(1).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+            GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                .Invoke(p.DataGridViewKdeArt, {New DataGridViewCellEventArgs(0, 1)})
+            Assert.Equal("Holzschraube Müller lang", p.Bezeichnung1TextBox.Text)
+            Assert.Equal(4.0, CDbl(p.MengeTextBox.Text))
+            Verlassen(p.MengeTextBox, "4")
+            p.VorgangswerteButton.PerformClick()
+            Assert.Equal(77.0, CDbl(p.VKSummeRabTextBox.Text))
+
+            ' 10 % on the document goes into every position: 22.50, 21.60 and 25.20 net.
             Verlassen(p.RabattTextBox, "10")
             p.VorgangswerteButton.PerformClick()
-            Assert.Equal(49.0, CDbl(p.VKSummeTextBox.Text))
+            Assert.Equal(77.0, CDbl(p.VKSummeTextBox.Text))
             p.ButtonSpeichern.PerformClick()
             p.Close()
         End Using
@@ -267,8 +283,8 @@ Public Class PositionserfassungTests
         Assert.Equal(10.0, ds.Vorgaenge(0).Rabatt)
         Dim positionen As New VorgangsPositionenTableAdapter()
         positionen.FillByVorgNrArt(ds.VorgangsPositionen, 1, "Rechnung")
-        Assert.Equal({"Schraube", "Holzschraube Müller"}, ds.VorgangsPositionen.Select(Function(r) r.Bezeichnung1).ToArray())
-        Assert.Equal({22.5, 21.6}, ds.VorgangsPositionen.Select(Function(r) r.VKNettoGesamt).ToArray())
+        Assert.Equal({"Schraube", "Holzschraube Müller", "Holzschraube Müller lang"}, ds.VorgangsPositionen.Select(Function(r) r.Bezeichnung1).ToArray())
+        Assert.Equal({22.5, 21.6, 25.2}, ds.VorgangsPositionen.Select(Function(r) r.VKNettoGesamt).ToArray())
 
         ' Closed, then also in work on another PC: the title says why the fields are read-only.
         ds.Vorgaenge(0).abgeschlossen = True
