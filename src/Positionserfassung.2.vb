@@ -349,7 +349,7 @@ Partial Public Class Positionserfassung
             If VorgangsPositionenBindingSource.Count > 0 Then
                 VorgangsPositionenBindingSource.MoveFirst()
                 For i = 1 To VorgangsPositionenBindingSource.Count
-                    DataGridViewPos.CurrentRow.Cells("Rabatt").Value = RabattTextBox.Text
+                    DataGridViewPos.CurrentRow.Cells("RabattPos").Value = RabattTextBox.Text
                     VorgangsPositionenBindingSource.MoveNext()
                 Next
             End If
@@ -393,7 +393,7 @@ Partial Public Class Positionserfassung
                     If VorgangsPositionenBindingSource.Count > 0 Then
                         VorgangsPositionenBindingSource.MoveFirst()
                         For i = 1 To VorgangsPositionenBindingSource.Count Step 1
-                            DataGridViewPos.CurrentRow.Cells("SteuerSatz").Value = SteuerSatzNrTextBox.Text
+                            DataGridViewPos.CurrentRow.Cells("SteuersatzNrPos").Value = SteuerSatzNrTextBox.Text
                             ' Gross equals discounted net times (1 + rate / 100), rounded to 2
                             ' places. For example, 10.55 at 7 gives 11.2885, which becomes 11.29.
                             DataGridViewPos.CurrentRow.Cells("vkbruttoGesamt").Value = Math.Round(DataGridViewPos.CurrentRow.Cells("vknettorab").Value * ((StSatzTextBox.Text / 100) + 1), 2)
