@@ -4,6 +4,8 @@
 ''' and its grid gives the new row no current cell. Anmelden makes an added row current in the grid;
 ''' it turns off the grid's own row for new entries, which Mono's grid takes the added row for. A
 ''' hidden grid that Mono fills gets no current row at all: the first row of a filled list becomes it.
+''' Mono's list reports an added row a second time once it is committed (by the next AddNew or EndEdit)
+''' and its grid shows it twice: a grid with more rows than its list is bound anew.
 ''' </summary>
 Friend Module NeueZeile
 
@@ -15,6 +17,7 @@ Friend Module NeueZeile
                 If e.ListChangedType = System.ComponentModel.ListChangedType.Reset AndAlso Tabelle.CurrentRow Is Nothing AndAlso Tabelle.RowCount > 0 Then
                     Tabelle.CurrentCell = Tabelle.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(Zelle) Zelle.Visible)
                 End If
+                If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso Tabelle.RowCount > Quelle.Count Then Quelle.ResetBindings(False)
                 If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded OrElse e.NewIndex < 0 OrElse e.NewIndex >= Quelle.Count Then Exit Sub
                 If Quelle(e.NewIndex).IsNew = False Then Exit Sub
                 Quelle.Position = e.NewIndex

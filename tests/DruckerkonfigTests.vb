@@ -9,6 +9,7 @@ Public Class DruckerkonfigTests
         Using Antworten As New Dialoge("OK"), f As New Druckerkonfig()
             f.Show()
             Assert.Equal(5, f.SFDataDataSet.PrintConfig.Count)
+            Assert.Equal(5, f.PrintConfigDataGridView.RowCount)
             f.ButtonSpeichern.PerformClick()
             Assert.Empty(Antworten.Texte)
         End Using
