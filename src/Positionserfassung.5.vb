@@ -49,9 +49,9 @@ Partial Public Class Positionserfassung
         DataGridViewVorg.CurrentRow.Cells("EKSumme").Value = EKSummeVorgangTextBox.Text
         DataGridViewVorg.CurrentRow.Cells("VKSumme").Value = VKSummeTextBox.Text
         DataGridViewVorg.CurrentRow.Cells("VKSummeRab").Value = VKSummeRabTextBox.Text
-        ' The tax amount is gross minus the undiscounted net text. For example, 119 and 100 give
+        ' The tax amount is gross minus the discounted net text. For example, 119 and 100 give
         ' 19.
-        DataGridViewVorg.CurrentRow.Cells("Steuerbetrag").Value = CDbl(VKSummeBruttoTextBox.Text - CDbl(VKSummeTextBox.Text))
+        DataGridViewVorg.CurrentRow.Cells("Steuerbetrag").Value = CDbl(VKSummeBruttoTextBox.Text - CDbl(VKSummeRabTextBox.Text))
         DataGridViewVorg.CurrentRow.Cells("Bruttobetrag").Value = VKSummeBruttoTextBox.Text
         DataGridViewVorg.CurrentRow.Cells("Steuersatz").Value = StSatzTextBox.Text
         DataGridViewVorg.CurrentRow.Cells("Mail").Value = MailTextBox.Text
@@ -321,7 +321,7 @@ Partial Public Class Positionserfassung
             DataGridViewVorg.CurrentRow.Cells("VKSummeRab").Value = VKSummeRabTextBox.Text
             DataGridViewVorg.CurrentRow.Cells("Bruttobetrag").Value = VKSummeBruttoTextBox.Text
             DataGridViewVorg.CurrentRow.Cells("EKSumme").Value = EKSummeVorgangTextBox.Text
-            DataGridViewVorg.CurrentRow.Cells("Steuerbetrag").Value = CDbl(VKSummeBruttoTextBox.Text) - CDbl(VKSummeTextBox.Text)
+            DataGridViewVorg.CurrentRow.Cells("Steuerbetrag").Value = CDbl(VKSummeBruttoTextBox.Text) - CDbl(VKSummeRabTextBox.Text)
             DataGridViewVorg.CurrentRow.Cells("Steuersatz").Value = StSatzTextBox.Text
 
             ' Factor is discounted sales over purchase, and Ertrag is their difference. For

@@ -27,7 +27,7 @@ Partial Public Class Positionserfassung
         DataGridViewPos.CurrentRow.Cells("RabattPos").Value = RabattTextBox1.Text
         DataGridViewPos.CurrentRow.Cells("VKNettoRab").Value = VKNettoRabTextBox.Text
         DataGridViewPos.CurrentRow.Cells("VKNettoGesamt").Value = Math.Round(VKNettoRabTextBox.Text * MengeTextBox.Text, 2)
-        DataGridViewPos.CurrentRow.Cells("VKNettoRabGesamt").Value = Math.Round(VKNettoTextBox.Text * MengeTextBox.Text, 2)
+        DataGridViewPos.CurrentRow.Cells("VKNettoRabGesamt").Value = Math.Round(VKNettoRabTextBox.Text * MengeTextBox.Text, 2)
         DataGridViewPos.CurrentRow.Cells("VKBruttoGesamt").Value = VKBruttoGesamtTextBox.Text
         DataGridViewPos.CurrentRow.Cells("Ertrag").Value = DFErtragTextBox.Text
         DataGridViewPos.CurrentRow.Cells("StatusPos").Value = TextBoxPosStatus.Text

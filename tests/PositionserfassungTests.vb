@@ -146,6 +146,45 @@ Public Class PositionserfassungTests
     End Sub
 
     <Fact>
+    Public Sub DiscountedSumsAndTaxAreSavedPrintedAndBookedWithTheSkontoAmounts()
+        Dim f As Faktura = FakturaMitRechnung()
+        Dim ds As New SFDataDataSet()
+        Dim bedingungen As New ZahlungsbedingungenTableAdapter()
+        bedingungen.Fill(ds.Zahlungsbedingungen)
+        ds.Zahlungsbedingungen(0).ProzSkto1 = 3
+        ds.Zahlungsbedingungen(0).ProzSkto2 = 2
+        bedingungen.Update(ds.Zahlungsbedingungen)
+        Dim p As Positionserfassung
+        Using Antworten As New Dialoge("No")
+            ' 2 × 12.00 with 10 % and 4 × 25.00 at 19 %.
+            p = RechnungMitPosition(f)
+            Verlassen(p.VKNettoTextBox, "12")
+            Verlassen(p.RabattTextBox1, "10")
+            p.PosNeuManButton.PerformClick()
+            Verlassen(p.Bezeichnung1TextBox, "Mutter")
+            Verlassen(p.MengeTextBox, "4")
+            Verlassen(p.VKNettoTextBox, "25")
+            p.VorgangswerteButton.PerformClick()
+            Assert.Equal(121.6, CDbl(p.VKSummeRabTextBox.Text))
+            Assert.Equal(144.7, CDbl(p.VKSummeBruttoTextBox.Text))
+            p.ButtonSpeichern.PerformClick()
+            p.DruckButton.PerformClick()
+        End Using
+        Dim vorgaenge As New VorgaengeTableAdapter()
+        vorgaenge.FillByVorgangsNrArt(ds.Vorgaenge, 1, "Rechnung")
+        Assert.Equal({124.0, 121.6, 144.7, 23.1}, {ds.Vorgaenge(0).VKSumme, ds.Vorgaenge(0).VKSummeRab, ds.Vorgaenge(0).Bruttobetrag, Math.Round(ds.Vorgaenge(0).Steuerbetrag, 2)})
+        Dim pdf As String = Directory.GetFiles(Replace(p.FirmaTableAdapter.HolenVorgangArchivPfad, "\", "/"), "*.pdf", SearchOption.AllDirectories).Single()
+        Assert.Contains("Summe netto: 121,6", File.ReadAllText(pdf))
+
+        ' The first booking holds the amounts to pay with Skonto: 144.70 less 3 % and less 2 %.
+        Dim buchungen As New BuchungenTableAdapter()
+        buchungen.FillByVorgArtNr(ds.Buchungen, "Rechnung", 1)
+        Assert.Equal({140.36, 141.81}, {ds.Buchungen(0).BetragSkto1, ds.Buchungen(0).BetragSkto2})
+        p.Close()
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub PartialPaymentIsDeductedWhenTheFinalInvoiceIsBooked()
         Dim f As Faktura = FakturaMitRechnung()
         Dim p As Positionserfassung
@@ -275,6 +314,7 @@ Public Class PositionserfassungTests
             Verlassen(p.RabattTextBox, "10")
             p.VorgangswerteButton.PerformClick()
             Assert.Equal(77.0, CDbl(p.VKSummeTextBox.Text))
+            Assert.Equal(69.3, CDbl(p.VKSummeRabTextBox.Text))
             p.ButtonSpeichern.PerformClick()
             p.Close()
         End Using
