@@ -66,6 +66,7 @@ Partial Public Class Faktura
         ROW = False
         VorgAbgeschlossen = False
         NetLock = False
+        AbgeschlossenCheckBox.Enabled = False
         ErtragTextBox.Text = ""
         KFTextBox.Text = ""
         If Vorgang Is Nothing OrElse IsDBNull(Vorgang("Vorgangsnummer")) Then
@@ -77,6 +78,8 @@ Partial Public Class Faktura
         Me.VorgangsPositionenTableAdapter.FillByVorgNrArt(Me.SFDataDataSet.VorgangsPositionen, Vorgang("Vorgangsnummer"), Vorgang("Vorgangsart"))
         ROW = (Vorgang("RO") Is DBNull.Value = False) AndAlso Vorgang("RO") = True
         VorgAbgeschlossen = (Vorgang("abgeschlossen") Is DBNull.Value = False) AndAlso Vorgang("abgeschlossen") = True
+        ' abschließen geht nur in eine Richtung
+        AbgeschlossenCheckBox.Enabled = Not VorgAbgeschlossen
         ' gesperrt ist ein Vorgang, den ein anderer PC in Bearbeitung hat
         NetLocksBindingSource.Filter = "Vorgangsnummer = " & Vorgang("Vorgangsnummer") & " AND Vorgangsart = '" & Vorgang("Vorgangsart") &
             "' AND LockPC <> '" & Replace(My.Computer.Name, "'", "''") & "'"
@@ -155,6 +158,11 @@ Partial Public Class Faktura
     Private Sub VorgLöschButton_Click(sender As System.Object, e As System.EventArgs) Handles VorgLöschButton.Click
         Dim Vorgang As DataRowView = VorgaengeBindingSource.Current
         If Vorgang Is Nothing Then Exit Sub
+        ' was Bearbeiten nur lesend öffnet, wird nicht gelöscht
+        If NetLock Or ROW Or VorgAbgeschlossen Then
+            MsgBox("Löschen nicht möglich - Vorgang ist schreibgeschützt, abgeschlossen oder auf einem anderen PC in Bearbeitung!")
+            Exit Sub
+        End If
         If MsgBox(VArt & " " & Vorgang("Vorgangsnummer").ToString & " löschen ?", MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Exit Sub
         For Each Position As DataRow In Me.SFDataDataSet.VorgangsPositionen.Select()
             Position.Delete()

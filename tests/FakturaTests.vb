@@ -93,6 +93,25 @@ Public Class FakturaTests
     End Sub
 
     <Fact>
+    Public Sub ClosedDocumentLeavesTheOpenListAndIsNotDeleted()
+        Dim f As Faktura = FakturaMitAngebot()
+        Assert.True(f.AbgeschlossenCheckBox.Enabled)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.AbgeschlossenCheckBox, {EventArgs.Empty})
+        Assert.Equal(0, f.DataGridViewVorg.RowCount)
+        f.CheckBoxOhneAbgeschl.Checked = False
+        Assert.True(f.VorgAbgeschlossen)
+        Assert.False(f.AbgeschlossenCheckBox.Enabled)
+
+        Using Antworten As New Dialoge("OK")
+            f.VorgLöschButton.PerformClick()
+            Assert.Equal({"Löschen nicht möglich - Vorgang ist schreibgeschützt, abgeschlossen oder auf einem anderen PC in Bearbeitung!"}, Antworten.Texte)
+        End Using
+        Assert.Equal(1, f.DataGridViewVorg.RowCount)
+        Assert.Equal(1, f.DataGridViewPos.RowCount)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub ProtectionIsStoredAndFragmentFiltersTheList()
         Dim f As Faktura = FakturaMitAngebot()
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.ROCheckBox, {EventArgs.Empty})
