@@ -12,12 +12,15 @@ Partial Public Class OP
     Dim Design As Boolean
    
     Private Sub ButtonMahnDruck_Click_1(sender As Object, e As EventArgs) Handles ButtonMahnDruck.Click
-        If CheckBoxKontoAuszug.Checked = True Or CheckBoxrechtsfall.Checked = True Then
-            TextBoxMSNeu.Text = MahnstufeTextBox.Text
-        Else
-            MahnstufeTextBox.Text = TextBoxMSNeu.Text
+        ' The level and dunning date change only when a letter is made, not from the Designer button.
+        If Design = False Then
+            If CheckBoxKontoAuszug.Checked = True Or CheckBoxrechtsfall.Checked = True Then
+                TextBoxMSNeu.Text = MahnstufeTextBox.Text
+            Else
+                MahnstufeTextBox.Text = TextBoxMSNeu.Text
+            End If
+            BuchungenTableAdapter.UpdateOPMahnstufe(MahnstufeTextBox.Text, Today.Date, DataGridViewMW.CurrentRow.Cells("DataGridViewTextBoxColumn4").Value)
         End If
-        BuchungenTableAdapter.UpdateOPMahnstufe(MahnstufeTextBox.Text, Today.Date, DataGridViewMW.CurrentRow.Cells("DataGridViewTextBoxColumn4").Value)
         ReportParamErmittelnSetzen()
 
 
