@@ -3,7 +3,8 @@
 ' <TextObject Text="..."/>. A band with DataSource="Table" repeats its text objects once per row
 ' of that table in the registered data. [Table.Column] is filled from the band's row (else the
 ' table's first row), [Name] from SetParameterValue. Each text object gives one plain text line.
-' Show previews the lines, Print prints them, Export writes them as a PDF, Design edits the .frx.
+' Show previews the lines (its buttons print them and save them as PDF through Print and Export),
+' Print prints them, Export writes them as a PDF, Design edits the .frx.
 Imports System.ComponentModel
 Imports System.Drawing.Printing
 Imports System.IO
@@ -60,10 +61,21 @@ Namespace Global.FastReport
         End Sub
 
         Public Sub Show()
+            Prepare()
             Dim Vorschau As New Form With {.Text = "Vorschau", .Width = 800, .Height = 900}
             Vorschau.Controls.Add(New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Both,
                 .WordWrap = False, .Dock = DockStyle.Fill, .Font = New Font(FontFamily.GenericMonospace, 10),
-                .Text = String.Join(vbCrLf, Rendern())})
+                .Text = String.Join(vbCrLf, Zeilen)})
+            Dim Drucken As New Button With {.Text = "Drucken", .Dock = DockStyle.Bottom}
+            AddHandler Drucken.Click, Sub() Print()
+            Dim Pdf As New Button With {.Text = "Als PDF speichern", .Dock = DockStyle.Bottom}
+            AddHandler Pdf.Click,
+                Sub()
+                    Dim Dialog As New SaveFileDialog With {.Filter = "PDF|*.pdf", .DefaultExt = "pdf"}
+                    If Dialog.ShowDialog() = DialogResult.OK Then Export(New Global.FastReport.Export.Pdf.PDFExport, Dialog.FileName)
+                End Sub
+            Vorschau.Controls.Add(Drucken)
+            Vorschau.Controls.Add(Pdf)
             Vorschau.ShowDialog()
         End Sub
 
