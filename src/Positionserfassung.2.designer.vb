@@ -3006,7 +3006,7 @@ Partial Class Positionserfassung
         Me.GroupBoxButtons.Controls.Add(Me.ButtonEND)
         Me.GroupBoxButtons.Controls.Add(Me.NumButton)
         Me.GroupBoxButtons.Controls.Add(Me.Übknopf)
-        Me.GroupBoxButtons.Location = New System.Drawing.Point(3, 236)
+        Me.GroupBoxButtons.Location = New System.Drawing.Point(3, 729)
         Me.GroupBoxButtons.Name = "GroupBoxButtons"
         Me.GroupBoxButtons.Size = New System.Drawing.Size(600, 55)
         Me.GroupBoxButtons.TabIndex = 98
@@ -3116,7 +3116,7 @@ Partial Class Positionserfassung
         'LabelVorgangswerte
         '
         Me.LabelVorgangswerte.AutoSize = True
-        Me.LabelVorgangswerte.Location = New System.Drawing.Point(606, 241)
+        Me.LabelVorgangswerte.Location = New System.Drawing.Point(618, 241)
         Me.LabelVorgangswerte.Name = "LabelVorgangswerte"
         Me.LabelVorgangswerte.Size = New System.Drawing.Size(90, 13)
         Me.LabelVorgangswerte.TabIndex = 110
@@ -3126,7 +3126,7 @@ Partial Class Positionserfassung
         '
         Me.VKSummeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VorgaengeBindingSource, "VKSumme", True))
         Me.VKSummeTextBox.ReadOnly = True
-        Me.VKSummeTextBox.Location = New System.Drawing.Point(700, 238)
+        Me.VKSummeTextBox.Location = New System.Drawing.Point(712, 238)
         Me.VKSummeTextBox.Name = "VKSummeTextBox"
         Me.VKSummeTextBox.Size = New System.Drawing.Size(70, 20)
         Me.VKSummeTextBox.TabIndex = 111
@@ -3136,7 +3136,7 @@ Partial Class Positionserfassung
         '
         Me.VKSummeRabTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VorgaengeBindingSource, "VKSummeRab", True))
         Me.VKSummeRabTextBox.ReadOnly = True
-        Me.VKSummeRabTextBox.Location = New System.Drawing.Point(773, 238)
+        Me.VKSummeRabTextBox.Location = New System.Drawing.Point(785, 238)
         Me.VKSummeRabTextBox.Name = "VKSummeRabTextBox"
         Me.VKSummeRabTextBox.Size = New System.Drawing.Size(70, 20)
         Me.VKSummeRabTextBox.TabIndex = 112
@@ -3146,7 +3146,7 @@ Partial Class Positionserfassung
         '
         Me.VKSummeBruttoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VorgaengeBindingSource, "Bruttobetrag", True))
         Me.VKSummeBruttoTextBox.ReadOnly = True
-        Me.VKSummeBruttoTextBox.Location = New System.Drawing.Point(846, 238)
+        Me.VKSummeBruttoTextBox.Location = New System.Drawing.Point(858, 238)
         Me.VKSummeBruttoTextBox.Name = "VKSummeBruttoTextBox"
         Me.VKSummeBruttoTextBox.Size = New System.Drawing.Size(70, 20)
         Me.VKSummeBruttoTextBox.TabIndex = 113
@@ -3156,7 +3156,7 @@ Partial Class Positionserfassung
         '
         Me.SteuerbetragTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VorgaengeBindingSource, "Steuerbetrag", True))
         Me.SteuerbetragTextBox.ReadOnly = True
-        Me.SteuerbetragTextBox.Location = New System.Drawing.Point(919, 238)
+        Me.SteuerbetragTextBox.Location = New System.Drawing.Point(931, 238)
         Me.SteuerbetragTextBox.Name = "SteuerbetragTextBox"
         Me.SteuerbetragTextBox.Size = New System.Drawing.Size(70, 20)
         Me.SteuerbetragTextBox.TabIndex = 114
@@ -3165,7 +3165,7 @@ Partial Class Positionserfassung
         'LabelEKSummeVorgang
         '
         Me.LabelEKSummeVorgang.AutoSize = True
-        Me.LabelEKSummeVorgang.Location = New System.Drawing.Point(606, 267)
+        Me.LabelEKSummeVorgang.Location = New System.Drawing.Point(618, 267)
         Me.LabelEKSummeVorgang.Name = "LabelEKSummeVorgang"
         Me.LabelEKSummeVorgang.Size = New System.Drawing.Size(22, 13)
         Me.LabelEKSummeVorgang.TabIndex = 115
@@ -3175,7 +3175,7 @@ Partial Class Positionserfassung
         '
         Me.EKSummeVorgangTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.VorgaengeBindingSource, "EKSumme", True))
         Me.EKSummeVorgangTextBox.ReadOnly = True
-        Me.EKSummeVorgangTextBox.Location = New System.Drawing.Point(630, 264)
+        Me.EKSummeVorgangTextBox.Location = New System.Drawing.Point(642, 264)
         Me.EKSummeVorgangTextBox.Name = "EKSummeVorgangTextBox"
         Me.EKSummeVorgangTextBox.Size = New System.Drawing.Size(65, 20)
         Me.EKSummeVorgangTextBox.TabIndex = 116
@@ -3183,7 +3183,7 @@ Partial Class Positionserfassung
         'Label28
         '
         Me.Label28.AutoSize = True
-        Me.Label28.Location = New System.Drawing.Point(700, 267)
+        Me.Label28.Location = New System.Drawing.Point(712, 267)
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(22, 13)
         Me.Label28.TabIndex = 117
@@ -3192,7 +3192,7 @@ Partial Class Positionserfassung
         'KFVorgangTextBox
         '
         Me.KFVorgangTextBox.ReadOnly = True
-        Me.KFVorgangTextBox.Location = New System.Drawing.Point(722, 264)
+        Me.KFVorgangTextBox.Location = New System.Drawing.Point(734, 264)
         Me.KFVorgangTextBox.Name = "KFVorgangTextBox"
         Me.KFVorgangTextBox.Size = New System.Drawing.Size(50, 20)
         Me.KFVorgangTextBox.TabIndex = 118
@@ -3200,7 +3200,7 @@ Partial Class Positionserfassung
         'Label30
         '
         Me.Label30.AutoSize = True
-        Me.Label30.Location = New System.Drawing.Point(777, 267)
+        Me.Label30.Location = New System.Drawing.Point(789, 267)
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(38, 13)
         Me.Label30.TabIndex = 119
@@ -3209,14 +3209,14 @@ Partial Class Positionserfassung
         'ErtragVorgangTextBox
         '
         Me.ErtragVorgangTextBox.ReadOnly = True
-        Me.ErtragVorgangTextBox.Location = New System.Drawing.Point(815, 264)
+        Me.ErtragVorgangTextBox.Location = New System.Drawing.Point(827, 264)
         Me.ErtragVorgangTextBox.Name = "ErtragVorgangTextBox"
         Me.ErtragVorgangTextBox.Size = New System.Drawing.Size(65, 20)
         Me.ErtragVorgangTextBox.TabIndex = 120
         '
         'VorgangswerteButton
         '
-        Me.VorgangswerteButton.Location = New System.Drawing.Point(885, 262)
+        Me.VorgangswerteButton.Location = New System.Drawing.Point(897, 262)
         Me.VorgangswerteButton.Name = "VorgangswerteButton"
         Me.VorgangswerteButton.Size = New System.Drawing.Size(60, 23)
         Me.VorgangswerteButton.TabIndex = 121
@@ -3225,7 +3225,7 @@ Partial Class Positionserfassung
         '
         'AusblendButton
         '
-        Me.AusblendButton.Location = New System.Drawing.Point(948, 262)
+        Me.AusblendButton.Location = New System.Drawing.Point(960, 262)
         Me.AusblendButton.Name = "AusblendButton"
         Me.AusblendButton.Size = New System.Drawing.Size(25, 23)
         Me.AusblendButton.TabIndex = 122
@@ -4098,9 +4098,9 @@ Partial Class Positionserfassung
         'Positionserfassung
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.CancelButton = Me.ButtonEnde
-        Me.ClientSize = New System.Drawing.Size(1268, 730)
+        Me.ClientSize = New System.Drawing.Size(1268, 787)
         Me.Controls.Add(Me.AnsprechpartnerKundeDataGridView)
         Me.Controls.Add(Me.DataGridViewKdeArt)
         Me.Controls.Add(Me.DataGridViewArtDB)
