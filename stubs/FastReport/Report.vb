@@ -3,7 +3,7 @@
 ' <TextObject Text="..."/>. A band with DataSource="Table" repeats its text objects once per row
 ' of that table in the registered data. [Table.Column] is filled from the band's row (else the
 ' table's first row), [Name] from SetParameterValue. Each text object gives one plain text line.
-' Show previews the lines (its buttons print them and save them as PDF through Print and Export),
+' Show previews the lines (its buttons print them and save them as PDF through Print and Export, or close it),
 ' Print prints them, Export writes them as a PDF, Design edits the .frx.
 Imports System.ComponentModel
 Imports System.Drawing.Printing
@@ -76,6 +76,7 @@ Namespace Global.FastReport
                 End Sub
             Vorschau.Controls.Add(Drucken)
             Vorschau.Controls.Add(Pdf)
+            Vorschau.Controls.Add(New Button With {.Text = "Schließen", .Dock = DockStyle.Bottom, .DialogResult = DialogResult.Cancel})
             Vorschau.ShowDialog()
         End Sub
 
@@ -115,6 +116,7 @@ Namespace Global.FastReport
                 End Sub
             Editor.Controls.Add(Quelltext)
             Editor.Controls.Add(Speichern)
+            Editor.Controls.Add(New Button With {.Text = "Schließen", .Dock = DockStyle.Bottom, .DialogResult = DialogResult.Cancel})
             Editor.ShowDialog()
         End Sub
 
