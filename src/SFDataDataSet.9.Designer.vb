@@ -164,6 +164,8 @@ Partial Public Class SFDataDataSet
             MyBase.Columns.Add(Me.columnEAN)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
             Me.columnID.AutoIncrement = true
+            Me.columnID.AutoIncrementSeed = -1
+            Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
             Me.columnVorgangsnummer.DefaultValue = CType(0,Short)

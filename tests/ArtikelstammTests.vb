@@ -58,5 +58,25 @@ Public Class ArtikelstammTests
         Assert.Equal("Schraube", kopie.Oberbegriff)
         Assert.Equal(3.0, kopie.VKNetto)
     End Sub
+    <Fact>
+    Public Sub NewArticleIsChangedAndSavedAgain()
+        TestDb.Create()
+        Using d As New Dialoge("OK"), f As New Artikelstamm()
+            f.Show()
+            f.ArtNeuButton.PerformClick()
+            f.OberbegriffTextBox.Focus()
+            f.OberbegriffTextBox.Text = "Schraube"
+            f.ArtSpeichernButton.PerformClick()
+            f.Bezeichnung2TextBox.Focus()
+            f.Bezeichnung2TextBox.Text = "verzinkt"
+            f.OberbegriffTextBox.Focus()
+            f.ArtSpeichernButton.PerformClick()
+            Assert.Equal({"Speichern OK", "Speichern OK"}, d.Texte)
+            f.EndeButton.PerformClick()
+        End Using
+        Dim artikel = New ArtikelTableAdapter().GetData().Single()
+        Assert.Equal("Schraube", artikel.Oberbegriff)
+        Assert.Equal("verzinkt", artikel.Bezeichnung2)
+    End Sub
 
 End Class

@@ -307,4 +307,33 @@ Public Class PositionserfassungTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub DocumentSavedTwiceHoldsEachPositionOnceAndLeavesOtherDocumentsAlone()
+        Dim f As Faktura = FakturaMitRechnung()
+        Dim p As Positionserfassung
+        Dim ds As New SFDataDataSet()
+        Dim positionen As New VorgangsPositionenTableAdapter()
+        Using Antworten As New Dialoge("Yes")
+            p = RechnungMitPosition(f)
+            p.ButtonSpeichern.PerformClick()
+            ' Another document's position is stored meanwhile, with the next number.
+            Dim fremd As DataRow = ds.VorgangsPositionen.NewRow
+            fremd("Vorgangsart") = "Angebot"
+            fremd("Vorgangsnummer") = 1
+            fremd("Bezeichnung1") = "Dübel"
+            ds.VorgangsPositionen.Rows.Add(fremd)
+            positionen.Update(ds.VorgangsPositionen)
+            p.PosNeuManButton.PerformClick()
+            Verlassen(p.Bezeichnung1TextBox, "Mutter")
+            p.ButtonSpeichern.PerformClick()
+            p.ButtonEnde.PerformClick()
+            Assert.Equal({"Vorgang Speichern ?"}, Antworten.Texte)
+        End Using
+        positionen.FillByVorgNrArt(ds.VorgangsPositionen, 1, "Rechnung")
+        Assert.Equal({"Schraube", "Mutter"}, ds.VorgangsPositionen.Select(Function(r) r.Bezeichnung1).ToArray())
+        positionen.FillByVorgNrArt(ds.VorgangsPositionen, 1, "Angebot")
+        Assert.Equal({"Dübel"}, ds.VorgangsPositionen.Select(Function(r) r.Bezeichnung1).ToArray())
+        f.Close()
+    End Sub
+
 End Class
