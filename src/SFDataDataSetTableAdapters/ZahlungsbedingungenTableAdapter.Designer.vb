@@ -272,13 +272,9 @@ Namespace SFDataDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overridable Function NrHolen(ByVal Nr As Global.System.Nullable(Of Short)) As Object
+        Public Overridable Function NrHolen(ByVal Nr As Short) As Object
             Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(2)
-            If (Nr.HasValue = true) Then
-                command.Parameters(0).Value = CType(Nr.Value,Short)
-            Else
-                command.Parameters(0).Value = Global.System.DBNull.Value
-            End If
+            command.Parameters(0).Value = CType(Nr,Short)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
@@ -303,13 +299,9 @@ Namespace SFDataDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overridable Function ZBTextHolen(ByVal Nr As Global.System.Nullable(Of Short)) As Object
+        Public Overridable Function ZBTextHolen(ByVal Nr As Short) As Object
             Dim command As Global.System.Data.OleDb.OleDbCommand = Me.CommandCollection(3)
-            If (Nr.HasValue = true) Then
-                command.Parameters(0).Value = CType(Nr.Value,Short)
-            Else
-                command.Parameters(0).Value = Global.System.DBNull.Value
-            End If
+            command.Parameters(0).Value = CType(Nr,Short)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
