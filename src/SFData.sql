@@ -163,7 +163,7 @@ CREATE TABLE Artikel (
   VKBrutto DOUBLE,
   Ertrag DOUBLE,
   Bildpfad TEXT(255),
-  EAN DECIMAL
+  EAN DECIMAL DEFAULT 0
 );
 
 CREATE TABLE Kundenartikel (
@@ -182,7 +182,7 @@ CREATE TABLE Kundenartikel (
   VKBrutto DOUBLE,
   Ertrag DOUBLE,
   Menge DOUBLE,
-  EAN DECIMAL
+  EAN DECIMAL DEFAULT 0
 );
 
 CREATE TABLE VorgangsPositionen (
@@ -578,8 +578,8 @@ CREATE TABLE Lieferanten (
   Web TEXT(50),
   UstId TEXT(50),
   Bruttoerfassung YESNO NOT NULL ON CONFLICT REPLACE DEFAULT 0,
-  StandardZBNr SMALLINT,
-  SteuersatzNr SMALLINT,
+  StandardZBNr SMALLINT DEFAULT 0,
+  SteuersatzNr SMALLINT DEFAULT 0,
   Rabatt DOUBLE,
   eigenKnr INT,
   Web1Name TEXT(255),

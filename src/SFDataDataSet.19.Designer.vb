@@ -226,6 +226,8 @@ Partial Public Class SFDataDataSet
             Me.columnMail.MaxLength = 50
             Me.columnWeb.MaxLength = 50
             Me.columnUstId.MaxLength = 50
+            Me.columnStandardZBNr.DefaultValue = CType(0,Short)
+            Me.columnSteuersatzNr.DefaultValue = CType(0,Short)
             Me.columnWeb1Name.MaxLength = 255
             Me.columnWeb1Domain.MaxLength = 255
             Me.columnweb1User.MaxLength = 255

@@ -1130,6 +1130,7 @@ Partial Public Class SFDataDataSet
             Me.columnLangtext.MaxLength = 536870910
             Me.columnMengeneinheit.MaxLength = 50
             Me.columnBildpfad.MaxLength = 255
+            Me.columnEAN.DefaultValue = CType(0,Decimal)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1587,6 +1588,7 @@ Partial Public Class SFDataDataSet
             Me.columnBezeichnung2.MaxLength = 50
             Me.columnLangtext.MaxLength = 536870910
             Me.columnMengeneinheit.MaxLength = 50
+            Me.columnEAN.DefaultValue = CType(0,Decimal)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -336,4 +336,40 @@ Public Class PositionserfassungTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub ArticleWithoutEanIsTakenIntoTheDocument()
+        Dim f As Faktura = FakturaMitRechnung()
+        Dim ds As New SFDataDataSet()
+        Dim stamm = ds.Artikel.NewArtikelRow()
+        stamm.Nr = "A-2"
+        stamm.Oberbegriff = "Dübel"
+        stamm.Bezeichnung1 = "Dübel 6 mm"
+        stamm.Bezeichnung2 = ""
+        stamm.Mengeneinheit = "1"
+        stamm.SteuersatzNr = 1
+        stamm.KalkFaktor = 2
+        stamm.EKNetto = 1
+        stamm.VKNetto = 2
+        stamm.VKBrutto = 2.38
+        ds.Artikel.AddArtikelRow(stamm)
+        Dim artikel As New ArtikelTableAdapter()
+        artikel.Update(ds.Artikel)
+        Dim p As Positionserfassung
+        Using Antworten As New Dialoge("No")
+            p = RechnungMitPosition(f)
+            p.PosNeuButton.PerformClick()
+            p.FragmentArt1TextBox.Text = "Dübel"
+            p.DataGridViewArtDB.CurrentCell = p.DataGridViewArtDB.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+            p.ArtOKButton.PerformClick()
+            Assert.Equal("0", p.EANTextBox.Text)
+            p.ButtonSpeichern.PerformClick()
+            Assert.Empty(Antworten.Texte)
+        End Using
+        Dim positionen As New VorgangsPositionenTableAdapter()
+        positionen.FillByVorgNrArt(ds.VorgangsPositionen, 1, "Rechnung")
+        Assert.Equal({"Schraube", "Dübel 6 mm"}, ds.VorgangsPositionen.Select(Function(r) r.Bezeichnung1).ToArray())
+        p.Close()
+        f.Close()
+    End Sub
+
 End Class
