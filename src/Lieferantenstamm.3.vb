@@ -12,4 +12,24 @@ Partial Public Class Lieferantenstamm
         Web2PWTextBox.SelectAll()
         Web2PWTextBox.Copy()
     End Sub
+
+    'Löschen
+    Private Sub LieferantLöschButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LieferantLöschButton.Click
+        My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Exclamation)
+        If MsgBox("Wirklich löschen?", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
+            ' RemoveAt only marks the row as deleted; UpdateAll removes it from the database.
+            LieferantenBindingSource.RemoveAt(LieferantenBindingSource.Position)
+            Try
+                Me.Validate()
+                Me.LieferantenBindingSource.EndEdit()
+                Me.TableAdapterManager.UpdateAll(Me.SFDataDataSet)
+                My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Exclamation)
+                MsgBox("Satz gelöscht")
+            Catch ex As Exception
+                My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Exclamation)
+                MsgBox("Löschen fehlgeschlagen")
+            End Try
+            Me.LieferantenTableAdapter.Fill(Me.SFDataDataSet.Lieferanten)
+        End If
+    End Sub
 End Class

@@ -30,4 +30,25 @@ Public Class LieferantenstammTests
         Assert.Equal("Bonn", kopie.Ort)
     End Sub
 
+    <Fact>
+    Public Sub SupplierIsDeleted()
+        TestDb.Create()
+        Dim ds As New SFDataDataSet()
+        Dim lieferant = ds.Lieferanten.NewLieferantenRow()
+        lieferant.LNr = 70000
+        lieferant.Name1 = "Holz Meier"
+        lieferant.Bruttoerfassung = False
+        ds.Lieferanten.AddLieferantenRow(lieferant)
+        Dim lieferanten As New LieferantenTableAdapter()
+        lieferanten.Update(ds.Lieferanten)
+
+        Using d As New Dialoge("OK"), f As New Lieferantenstamm()
+            f.Show()
+            f.LieferantLöschButton.PerformClick()
+            Assert.Equal({"Wirklich löschen?", "Satz gelöscht"}, d.Texte)
+            f.EndeButton.PerformClick()
+        End Using
+        Assert.Empty(lieferanten.GetData())
+    End Sub
+
 End Class
