@@ -115,6 +115,23 @@ Public Class KundenstammTests
     End Sub
 
     <Fact>
+    Public Sub UmsatzVonHeuteImVoreingestelltenZeitraum()
+        NeuerKunde("Muster")
+        Dim Historie As New SFDataDataSet.HistorieDataTable()
+        Dim Zeile = Historie.NewHistorieRow()
+        Zeile.Kunde = 10000
+        Zeile.Datum = Today
+        Zeile.VKNettoRabGesamt = 100
+        Zeile.PositionsIndex = 1
+        Historie.AddHistorieRow(Zeile)
+        Kundenstamm.HistorieTableAdapter.Update(Historie)
+
+        Kundenstamm.ButtonFiltern.PerformClick()    'von heute bis heute, wie vorgegeben
+
+        Assert.Equal("100", Kundenstamm.TextBoxSummeNettoZeitraum.Text)
+    End Sub
+
+    <Fact>
     Public Sub DateiImArchivWirdGeoeffnet()
         NeuerKunde("Muster")
         My.Computer.FileSystem.CreateDirectory(Archiv)

@@ -292,7 +292,7 @@ Namespace SFDataDataSetTableAdapters
                 "chnung1, Bezeichnung2, Langtext, Mengeneinheit, SteuersatzNr, EKNetto, KalkFakto"& _ 
                 "r, VKNetto, VKNettoRab, VKNettoGesamt, VKNettoRabGesamt, VKBruttoGesamt, Ertrag,"& _ 
                 " Status, Rabatt, Kunde, Bildpfad, EAN, EingangOderAusgang, Datum, PositionsIndex"& _ 
-                ", Menge FROM Historie WHERE (Kunde = ?) AND (Datum >= ?) AND (Datum <= ?)"
+                ", Menge FROM Historie WHERE (Kunde = ?) AND (date(Datum) BETWEEN date(?) AND date(?))"
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Kunde", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Kunde", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Datum", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Datum", Global.System.Data.DataRowVersion.Current, false, Nothing))
@@ -317,7 +317,7 @@ Namespace SFDataDataSetTableAdapters
                 "chnung1, Bezeichnung2, Langtext, Mengeneinheit, SteuersatzNr, EKNetto, KalkFakto"& _ 
                 "r, VKNetto, VKNettoRab, VKNettoGesamt, VKNettoRabGesamt, VKBruttoGesamt, Ertrag,"& _ 
                 " Status, Rabatt, Kunde, Bildpfad, EAN, EingangOderAusgang, Datum, PositionsIndex"& _ 
-                ", Menge FROM Historie WHERE (Kunde = ?) AND (Datum >= ?) AND (Datum <= ?) AND (("& _ 
+                ", Menge FROM Historie WHERE (Kunde = ?) AND (date(Datum) BETWEEN date(?) AND date(?)) AND (("& _ 
                 "InStr(ArtikelNr, ?) > 0) OR (InStr(Oberbegriff, ?) > 0) OR (InStr(Bezeichnung1, "& _ 
                 "?) > 0) OR (InStr(Bezeichnung2, ?) > 0) OR (InStr(Langtext, ?) > 0) OR (InStr(Vo"& _ 
                 "rgangsart, ?) > 0) OR (InStr(Mengeneinheit, ?) > 0))"
@@ -334,8 +334,8 @@ Namespace SFDataDataSetTableAdapters
             Me._commandCollection(8).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Mengeneinheit", Global.System.Data.OleDb.OleDbType.WChar, 50, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Mengeneinheit", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(9) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(9).Connection = Me.Connection
-            Me._commandCollection(9).CommandText = "SELECT SUM(VKNettoRabGesamt) AS Expr1 FROM Historie WHERE (Kunde = ?) AND (Datum"& _ 
-                " >= ?) AND (Datum <= ?)"
+            Me._commandCollection(9).CommandText = "SELECT SUM(VKNettoRabGesamt) AS Expr1 FROM Historie WHERE (Kunde = ?) AND (date(D"& _ 
+                "atum) BETWEEN date(?) AND date(?))"
             Me._commandCollection(9).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(9).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Kunde", Global.System.Data.OleDb.OleDbType.[Integer], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Kunde", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(9).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Datum", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Datum", Global.System.Data.DataRowVersion.Current, false, Nothing))
