@@ -309,6 +309,15 @@ Partial Public Class Stammdaten
         SperrKZBindingSource.Sort = "Nr"
     End Sub
 
+    Private Sub ZANeuButton_Click(sender As Object, e As EventArgs) Handles ZANeuButton.Click
+        ZahlartenBindingSource.AddNew()
+        ZahlartenBindingSource.MoveLast()
+    End Sub
+
+    Private Sub ZASpeichernButton_Click(sender As Object, e As EventArgs) Handles ZASpeichernButton.Click
+        If Speichern(ZahlartenBindingSource) Then Me.ZahlartenTableAdapter.Fill(Me.SFDataDataSet.Zahlarten)
+    End Sub
+
 #End Region
 
 End Class

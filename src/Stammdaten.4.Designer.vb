@@ -265,6 +265,8 @@ Partial Class Stammdaten
         Me.ZahlartenDataGridView = New System.Windows.Forms.DataGridView()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn18 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ZANeuButton = New System.Windows.Forms.Button()
+        Me.ZASpeichernButton = New System.Windows.Forms.Button()
         Me.ButtonSortieren = New System.Windows.Forms.Button()
         Me.DataGridView10 = New System.Windows.Forms.DataGridView()
         Me.ID = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -779,6 +781,8 @@ Partial Class Stammdaten
         Me.Einheiten.Controls.Add(Me.SKZAbbruchButton)
         Me.Einheiten.Controls.Add(Me.Label4)
         Me.Einheiten.Controls.Add(Me.ZahlartenDataGridView)
+        Me.Einheiten.Controls.Add(Me.ZANeuButton)
+        Me.Einheiten.Controls.Add(Me.ZASpeichernButton)
         Me.Einheiten.Controls.Add(Me.ButtonSortieren)
         Me.Einheiten.Location = New System.Drawing.Point(4, 22)
         Me.Einheiten.Name = "Einheiten"
@@ -1979,6 +1983,20 @@ Partial Class Stammdaten
         Me.DataGridViewTextBoxColumn18.DataPropertyName = "Zahlart"
         Me.DataGridViewTextBoxColumn18.HeaderText = "Zahlart"
         Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
+        '
+        'ZANeuButton
+        '
+        Me.ZANeuButton.Location = New System.Drawing.Point(770, 505)
+        Me.ZANeuButton.Name = "ZANeuButton"
+        Me.ZANeuButton.Size = New System.Drawing.Size(85, 23)
+        Me.ZANeuButton.Text = "Neu"
+        '
+        'ZASpeichernButton
+        '
+        Me.ZASpeichernButton.Location = New System.Drawing.Point(860, 505)
+        Me.ZASpeichernButton.Name = "ZASpeichernButton"
+        Me.ZASpeichernButton.Size = New System.Drawing.Size(85, 23)
+        Me.ZASpeichernButton.Text = "Speichern"
         '
         'ButtonSortieren
         '

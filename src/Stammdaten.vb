@@ -24,6 +24,8 @@ Partial Public Class Stammdaten
     Friend WithEvents ZahlartenDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ZANeuButton As System.Windows.Forms.Button
+    Friend WithEvents ZASpeichernButton As System.Windows.Forms.Button
     Friend WithEvents NrDataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ID As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Kuerzel As System.Windows.Forms.DataGridViewTextBoxColumn
