@@ -319,4 +319,21 @@ Partial Public Class Form1
         End
     End Sub
 
+    'Hilfe: die Dokumente liegen im Programmordner, wie ReadmeFirst.pdf für die Hilfe der Anmeldung
+    Private Sub HilfeAnzeigenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HilfeAnzeigenToolStripMenuItem.Click
+        Oeffnen.Anzeigen(Environment.CurrentDirectory + "\ReadmeFirst.pdf")
+    End Sub
+
+    Private Sub FastReportBeschreibungToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FastReportBeschreibungToolStripMenuItem.Click
+        Oeffnen.Anzeigen(Environment.CurrentDirectory + "\Formularbeschreibung.pdf")
+    End Sub
+
+    Private Sub ÄnderungsdokumenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ÄnderungsdokumenToolStripMenuItem.Click
+        Oeffnen.Anzeigen(Environment.CurrentDirectory + "\Aenderungsdokument.pdf")
+    End Sub
+
+    Private Sub InfoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles InfoToolStripMenuItem.Click
+        MsgBox(My.Application.Info.ProductName & vbNewLine & "Version " & My.Application.Info.Version.ToString, MsgBoxStyle.Information, "Info")
+    End Sub
+
 End Class
