@@ -3,15 +3,35 @@
 ''' writes what the bound boxes show into their rows, values the code computed into a box too.
 ''' Mono's ContainerControl.Validate only prints "not yet implemented", and a box reaches its row
 ''' only when the user leaves it. Schreiben writes every binding of a form's controls.
+''' .NET's EndEdit and a move to another row write the bindings whose box changed since the binding
+''' filled it; Verfolgen notes those changes for a form, Schreiben(…, True) writes only them. It turns
+''' on the bindings' formatting as the designer asks (Mono's constructor drops it): a binding then
+''' reports each fill and write (BindingComplete), and a text that does not parse leaves the row as is.
 ''' </summary>
 Friend Module Eingaben
 
-    Friend Sub Schreiben(ByVal Behaelter As Control)
+    Private ReadOnly Geaendert As New HashSet(Of Binding)
+
+    Friend Sub Schreiben(ByVal Behaelter As Control, Optional ByVal NurGeaenderte As Boolean = False)
         For Each Element As Control In Behaelter.Controls
             For Each Bindung As Binding In Element.DataBindings
+                If NurGeaenderte AndAlso Not Geaendert.Contains(Bindung) Then Continue For
                 If Bindung.IsBinding AndAlso Bindung.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then Bindung.WriteValue()
             Next
-            Schreiben(Element)
+            Schreiben(Element, NurGeaenderte)
+        Next
+    End Sub
+
+    Friend Sub Verfolgen(ByVal Behaelter As Control)
+        For Each Element As Control In Behaelter.Controls
+            For Each Bindung As Binding In Element.DataBindings
+                Dim Eine As Binding = Bindung
+                System.ComponentModel.TypeDescriptor.GetEvents(Element)(Eine.PropertyName & "Changed")?.AddEventHandler(Element, New EventHandler(Sub() Geaendert.Add(Eine)))
+                AddHandler Eine.BindingComplete, Sub() Geaendert.Remove(Eine)
+                AddHandler Element.Disposed, Sub() Geaendert.Remove(Eine)
+                Eine.FormattingEnabled = True
+            Next
+            Verfolgen(Element)
         Next
     End Sub
 

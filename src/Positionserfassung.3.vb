@@ -273,6 +273,8 @@ Partial Public Class Positionserfassung
     End Sub
 
     Private Sub PosRefresh()
+        ' .NET's move first writes the boxes changed by the code (the status) into the row; Mono's doesn't.
+        Validate()
         Dim AnzahlPos As Integer = VorgangsPositionenBindingSource.Count
         ' Moving away and back makes the binding source re-read the current row. On the last
         ' row MoveNext would not move, so that case goes back one row first.

@@ -14,4 +14,26 @@ Partial Public Class Positionserfassung
         CheckStateBindung.Anmelden(Me)
     End Sub
 
+    ' What the code or the user puts into a bound box reaches its row under Mono as well (Eingaben).
+    Private Sub EingabenVerfolgen(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Eingaben.Verfolgen(Me)
+        AddHandler VKNettoGesamtTextBox.Validating, AddressOf StatuswortSchliesstNicht
+    End Sub
+
+    ' The net total box shows the status of a position that isn't counted ("alternativ") and is then
+    ' disabled. Mono validates every box when the form closes, .NET only the active one: the word,
+    ' which is no number, must not keep the form open (added after the binding's own check).
+    Private Sub StatuswortSchliesstNicht(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If Not VKNettoGesamtTextBox.Enabled Then e.Cancel = False
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono, Validate writes nothing: the boxes changed since their row was shown are written
+    ''' into it here, as .NET's Validate and EndEdit do (Eingaben).
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Eingaben.Schreiben(Me, True)
+        Return MyBase.Validate()
+    End Function
+
 End Class

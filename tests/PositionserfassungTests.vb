@@ -307,4 +307,35 @@ Public Class PositionserfassungTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub AlternativePositionIsStoredAndLeftOutOfTheSums()
+        Dim f As Faktura = FakturaMitRechnung()
+        Dim p As Positionserfassung
+        Using Antworten As New Dialoge("No")
+            p = RechnungMitPosition(f)
+            p.PosNeuManButton.PerformClick()
+            Verlassen(p.Bezeichnung1TextBox, "Mutter")
+            Verlassen(p.MengeTextBox, "1")
+            Verlassen(p.VKNettoTextBox, "10")
+            p.VorgangswerteButton.PerformClick()
+            Assert.Equal(35.0, CDbl(p.VKSummeRabTextBox.Text))
+            GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.CheckBoxAL, {EventArgs.Empty})
+            Assert.Equal("alternativ", p.TextBoxPosStatus.Text)
+            Assert.Equal(25.0, CDbl(p.VKSummeRabTextBox.Text))
+            p.ButtonSpeichern.PerformClick()
+            p.Close()
+            Assert.True(p.IsDisposed)
+            Assert.Empty(Antworten.Texte)
+        End Using
+        Dim ds As New SFDataDataSet()
+        Dim positionen As New VorgangsPositionenTableAdapter()
+        positionen.FillByVorgNrArt(ds.VorgangsPositionen, 1, "Rechnung")
+        Assert.Equal({"normal", "alternativ"}, ds.VorgangsPositionen.Select(Function(r) r.Status).ToArray())
+        Dim vorgaenge As New VorgaengeTableAdapter()
+        vorgaenge.FillByVorgangsNrArt(ds.Vorgaenge, 1, "Rechnung")
+        Assert.Equal(25.0, ds.Vorgaenge(0).VKSummeRab)
+        Assert.Equal(29.75, ds.Vorgaenge(0).Bruttobetrag)
+        f.Close()
+    End Sub
+
 End Class
