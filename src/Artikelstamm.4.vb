@@ -56,8 +56,7 @@ Partial Public Class Artikelstamm
         ' search once the browser is open.
         Clipboard.SetText(EANTextBox.Text)
 
-        ' Style 1 opens the browser window in normal size with focus.
-        Call Shell(My.Computer.FileSystem.SpecialDirectories.ProgramFiles & "\Internet Explorer\iexplore.exe www.icecat.de", 1)
+        Oeffnen.Anzeigen("www.icecat.de")
 
     End Sub
 

@@ -116,7 +116,7 @@ Public Class DokArch
     End Sub
 
     Private Sub ButtonÖffnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonÖffnen.Click
-        Process.Start(Kundenstamm.KundeArchiv & "\" & DateinameTextBox.Text)
+        Oeffnen.Anzeigen(Kundenstamm.KundeArchiv & "\" & DateinameTextBox.Text)
     End Sub
 
     Private Sub ButtonDokNeu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDokNeu.Click
@@ -128,7 +128,7 @@ Public Class DokArch
         Vorlage = ListBoxVorlagen.SelectedItem
         ' Without overwrite, this throws if the target file already exists.
         My.Computer.FileSystem.CopyFile(Verzeichnis & "\Vorlagen\" & Vorlage, Verzeichnis & "\Kunden\" & KNrTextBox.Text & "\" & DateinameTextBox.Text)
-        Process.Start(Verzeichnis & "\Kunden\" & KNrTextBox.Text & "\" & DateinameTextBox.Text)
+        Oeffnen.Anzeigen(Verzeichnis & "\Kunden\" & KNrTextBox.Text & "\" & DateinameTextBox.Text)
         Kundenstamm.DokNeu = False
         ButtonÖffnen.Show()
         ButtonDokNeu.Hide()

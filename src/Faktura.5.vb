@@ -307,7 +307,7 @@ Partial Public Class Faktura
         If liefert = "" Then
             Exit Sub
         End If
-        Process.Start(liefert)
+        Oeffnen.Anzeigen(liefert)
     End Sub
 
     Private Sub ButtonEnde_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEnde.Click

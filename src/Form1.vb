@@ -285,7 +285,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        Process.Start(liefert)
+        Oeffnen.Anzeigen(liefert)
     End Sub
 
     Private Sub ButtonBackup_Click(sender As System.Object, e As System.EventArgs) Handles ButtonBackup.Click

@@ -42,7 +42,7 @@ Partial Class Kundenstamm
     End Sub
 
     Private Sub DataGridViewFiles_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewFiles.CellDoubleClick
-        System.Diagnostics.Process.Start(DataGridViewFiles.CurrentRow.Cells("Speicherort").Value.ToString & "\" & DataGridViewFiles.CurrentRow.Cells("Dateiname").Value)
+        Oeffnen.Anzeigen(DataGridViewFiles.CurrentRow.Cells("Speicherort").Value.ToString & "\" & DataGridViewFiles.CurrentRow.Cells("Dateiname").Value)
 
     End Sub
 
@@ -262,7 +262,7 @@ Partial Class Kundenstamm
         Dim TeileDerUrl As String
 
         TeileDerUrl = "http://maps.google.de/maps?saddr=" & FirmaStrasse & FirmaOrt & "+Germany" & "&daddr=" & Strasse & Trim(PLZTextBox.Text) & "+" & Ort & ",+Germany)"
-        System.Diagnostics.Process.Start(TeileDerUrl)
+        Oeffnen.Anzeigen(TeileDerUrl)
 
     End Sub
 

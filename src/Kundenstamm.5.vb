@@ -154,7 +154,7 @@ Partial Public Class Kundenstamm
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Opens the attachment with the program associated with its file type.
-        System.Diagnostics.Process.Start(MailJournalDataGridView.CurrentRow.Cells("Anlage").Value)
+        Oeffnen.Anzeigen(MailJournalDataGridView.CurrentRow.Cells("Anlage").Value)
 
 
     End Sub

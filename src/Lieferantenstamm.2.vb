@@ -359,7 +359,7 @@ Partial Public Class Lieferantenstamm
         ' daddr=Bergstrasse+1,50667+K%C3%B6ln,+Germany).
         Dim Komplett As String = Url & FirmaStrasse & FirmaOrt & "+Germany&daddr=" & Strasse & Trim(PLZTextBox.Text) & "+" & Ort & ",+Germany)"
 
-        Process.Start(Komplett)
+        Oeffnen.Anzeigen(Komplett)
 
     End Sub
 
@@ -440,15 +440,15 @@ Partial Public Class Lieferantenstamm
     Private Sub Web1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Web1.MouseClick
         ' The domain text is handed to the shell as typed, so it opens with whatever handler
         ' Windows picks for it.
-        Process.Start(Web1DomainTextBox.Text)
+        Oeffnen.Anzeigen(Web1DomainTextBox.Text)
     End Sub
 
     Private Sub Web2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Web2.MouseClick
-        Process.Start(Web2DomainTextBox.Text)
+        Oeffnen.Anzeigen(Web2DomainTextBox.Text)
     End Sub
 
     Private Sub Web3_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Web3.MouseClick
-        Process.Start(Web3DomainTextBox.Text)
+        Oeffnen.Anzeigen(Web3DomainTextBox.Text)
     End Sub
 
     Private Sub Web1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Web1.MouseMove, Web2.MouseMove, Web3.MouseMove, Web0.MouseMove
@@ -460,7 +460,7 @@ Partial Public Class Lieferantenstamm
     End Sub
 
     Private Sub Web0_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Web0.MouseClick
-        Process.Start(WebTextBox.Text)
+        Oeffnen.Anzeigen(WebTextBox.Text)
     End Sub
 
     Private Sub Clip2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Clip2.MouseMove, Clip4.MouseMove, Clip3.MouseMove, Clip5.MouseMove, Clip6.MouseMove, Clip7.MouseMove

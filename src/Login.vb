@@ -93,7 +93,7 @@ Public Class Login
 
     Private Sub ButtonHelp_Click(sender As Object, e As EventArgs) Handles ButtonHelp.Click
         Dim mypath As String = Environment.CurrentDirectory
-        Process.Start(mypath + "\ReadmeFirst.pdf")
+        Oeffnen.Anzeigen(mypath + "\ReadmeFirst.pdf")
 
     End Sub
 End Class

@@ -13,7 +13,7 @@ Friend Module Oeffnen
         End If
         If Not Ziel.Contains(":") Then
             Dim Pfad As String = Ziel.Replace("\", "/")
-            Ziel = If(IO.File.Exists(Pfad) OrElse IO.Directory.Exists(Pfad), IO.Path.GetFullPath(Pfad), "http://" & Ziel)
+            Ziel = If(IO.Path.IsPathRooted(Pfad) OrElse IO.File.Exists(Pfad) OrElse IO.Directory.Exists(Pfad), IO.Path.GetFullPath(Pfad), "http://" & Ziel)
         End If
         Process.Start(New ProcessStartInfo("xdg-open", """" & Ziel.Replace("""", "%22") & """") With {.UseShellExecute = False})
     End Sub

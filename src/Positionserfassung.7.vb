@@ -88,7 +88,7 @@ Partial Public Class Positionserfassung
             ' Clipboard.SetText rejects an empty string, hence the check.
             Clipboard.SetText(EANTextBox.Text)
         End If
-        Process.Start("www.icecat.de")
+        Oeffnen.Anzeigen("www.icecat.de")
     End Sub
 
     Private Sub Bezeichnung1TextBox_Leave(sender As System.Object, e As System.EventArgs) Handles Bezeichnung1TextBox.Leave
@@ -221,7 +221,7 @@ Partial Public Class Positionserfassung
             Exit Sub
         End If
 
-        Process.Start(liefert)
+        Oeffnen.Anzeigen(liefert)
     End Sub
 
     Private Sub ButtonDruckerkonfig_Click(sender As System.Object, e As System.EventArgs) Handles ButtonDruckerkonfig.Click
