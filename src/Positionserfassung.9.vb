@@ -14,9 +14,11 @@ Partial Public Class Positionserfassung
         CheckStateBindung.Anmelden(Me)
     End Sub
 
-    ' What the code or the user puts into a bound box reaches its row under Mono as well (Eingaben).
+    ' What the code or the user puts into a bound box reaches its row under Mono as well (Eingaben);
+    ' a new position first ends the current one with its changed boxes, as .NET's AddNew does.
     Private Sub EingabenVerfolgen(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Eingaben.Verfolgen(Me)
+        AddHandler VorgangsPositionenBindingSource.AddingNew, Sub() Validate()
         AddHandler VKNettoGesamtTextBox.Validating, AddressOf StatuswortSchliesstNicht
     End Sub
 
