@@ -22,6 +22,7 @@ Public Class LizenzSource
 
     Private Sub LizenzSource_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.FirmaTableAdapter.Fill(Me.SFDataDataSet.Firma)
+        Zahlenfeld.Anmelden(Me)
         Dim Verzeichnis As String = System.Environment.CurrentDirectory
         Download("http://www.software-vendor.example/prs.accdb", Verzeichnis & "\prs.accdb")
         PreislisteTableAdapter.Connection.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\prs.accdb;Persist Security Info=True;" & _
