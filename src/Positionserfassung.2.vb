@@ -394,9 +394,9 @@ Partial Public Class Positionserfassung
                         VorgangsPositionenBindingSource.MoveFirst()
                         For i = 1 To VorgangsPositionenBindingSource.Count Step 1
                             DataGridViewPos.CurrentRow.Cells("SteuersatzNrPos").Value = SteuerSatzNrTextBox.Text
-                            ' Gross equals discounted net times (1 + rate / 100), rounded to 2
+                            ' Gross equals discounted line total times (1 + rate / 100), rounded to 2
                             ' places. For example, 10.55 at 7 gives 11.2885, which becomes 11.29.
-                            DataGridViewPos.CurrentRow.Cells("vkbruttoGesamt").Value = Math.Round(DataGridViewPos.CurrentRow.Cells("vknettorab").Value * ((StSatzTextBox.Text / 100) + 1), 2)
+                            DataGridViewPos.CurrentRow.Cells("vkbruttoGesamt").Value = Math.Round(DataGridViewPos.CurrentRow.Cells("VKNettoGesamt").Value * ((StSatzTextBox.Text / 100) + 1), 2)
                             VKBruttoGesamtTextBox.Text = DataGridViewPos.CurrentRow.Cells("vkbruttoGesamt").Value
                             VorgangsPositionenBindingSource.MoveNext()
                         Next i
