@@ -27,6 +27,7 @@ Partial Public Class Artikelstamm
         CheckStateBindung.Anmelden(Me)
         'Mono: das verborgene, leer gebundene Firmengrid hinge sonst eine leere Zeile an und hätte keine aktuelle Zeile
         FirmaDataGridView.AllowUserToAddRows = False
+        NeueZeile.Anmelden(DataGridView1)
     End Sub
 
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.

@@ -59,4 +59,31 @@ Public Class ArtikelstammTests
         Assert.Equal(3.0, kopie.VKNetto)
     End Sub
 
+    <Fact>
+    Public Sub NewArticleLeavesTheSelectedOne()
+        TestDb.Create()
+        Dim ds As New SFDataDataSet()
+        Dim stamm = ds.Artikel.NewArtikelRow()
+        stamm.Nr = "1001"
+        stamm.Oberbegriff = "Schraube"
+        ds.Artikel.AddArtikelRow(stamm)
+        Dim artikel As New ArtikelTableAdapter()
+        artikel.Update(ds.Artikel)
+        Using d As New Dialoge("OK"), f As New Artikelstamm()
+            f.Show()
+            f.ArtNeuButton.PerformClick()
+            Assert.Equal("", f.OberbegriffTextBox.Text)
+            f.OberbegriffTextBox.Focus()
+            f.OberbegriffTextBox.Text = "Mutter"
+            f.SteuersatzNrTextBox.Focus()
+            f.SteuersatzNrTextBox.Text = "1"
+            f.ArtSpeichernButton.PerformClick()
+            Assert.Equal({"Speichern OK"}, d.Texte)
+            f.EndeButton.PerformClick()
+        End Using
+        Dim alle = artikel.GetData()
+        Assert.Equal("Schraube", alle.Single(Function(a) a.Nr = "1001").Oberbegriff)
+        Assert.Equal("Mutter", alle.Single(Function(a) a.Nr = "1002").Oberbegriff)
+    End Sub
+
 End Class
