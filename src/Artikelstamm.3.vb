@@ -459,7 +459,7 @@ Partial Public Class Artikelstamm
         ' until the number is free.
         If modusneu2 = True And NrTextBox.Text <> "" And ArtikelTableAdapter.NrVorhandenPrüfen(NrTextBox.Text) <> f Then
             MsgBox("Artikelnummer : " & NrTextBox.Text & " ist bereits vorhanden !")
-            NrTextBox.Focus()
+            Eingaben.Zurueck(NrTextBox)
         End If
 
     End Sub

@@ -15,4 +15,22 @@ Friend Module Eingaben
         Next
     End Sub
 
+    ''' <summary>
+    ''' A Leave handler that refuses an entry gives the box the focus back with Focus. Mono goes on
+    ''' to the next control after Leave (a click into a text box tries twice), the box is left again
+    ''' and the refusal comes once more, for ever. Zurueck lets that move end without checking the
+    ''' box, then gives it the focus. A message box shown from a click leaves the mouse caught by
+    ''' the clicked control under Mono, which took the next click: it is let go.
+    ''' </summary>
+    Friend Sub Zurueck(ByVal Feld As Control)
+        Feld.CausesValidation = False
+        Feld.BeginInvoke(New Action(Sub()
+                                        Feld.CausesValidation = True
+                                        Dim Formular As Form = Feld.FindForm()
+                                        If Formular Is Nothing Then Exit Sub
+                                        If Formular.ActiveControl IsNot Nothing Then Formular.ActiveControl.Capture = False
+                                        Feld.Focus()
+                                    End Sub))
+    End Sub
+
 End Module

@@ -176,7 +176,7 @@ Partial Public Class Kundenstamm
 
         ' An empty number keeps the focus in the box.
         If CStr(KNrTextBox.Text) = "" Then
-            KNrTextBox.Focus()
+            Eingaben.Zurueck(KNrTextBox)
             Exit Sub
         End If
 
@@ -184,14 +184,14 @@ Partial Public Class Kundenstamm
         ' inclusive.
         If KNrTextBox.Text < FirmaTableAdapter.HolenErsteKnr Or KNrTextBox.Text > FirmaTableAdapter.HolenLetzteKnr Then
             MsgBox("Fehler : Die eingegebene Nummer liegt nicht im Bereich der Kundennummern!")
-            KNrTextBox.Focus()
+            Eingaben.Zurueck(KNrTextBox)
             Exit Sub
         End If
 
         ' A number already in use is rejected, and the focus stays in the box.
         If KundenTableAdapter.PrüfenVorhandenseinKnr(CInt(KNrTextBox.Text)) > 0 Then
             MsgBox("Ein Kunde mit dieser Nummer existiert bereits!")
-            KNrTextBox.Focus()
+            Eingaben.Zurueck(KNrTextBox)
             Exit Sub
         End If
 

@@ -69,17 +69,17 @@ Partial Public Class Lieferantenstamm
 
             If LNrTextBox.Text = "" Then
 
-                LNrTextBox.Focus()
+                Eingaben.Zurueck(LNrTextBox)
 
             ElseIf LNrTextBox.Text < FirmaTableAdapter.HolenErsteLnr Or LNrTextBox.Text > FirmaTableAdapter.HolenLetzteLnr Then
 
                 MsgBox("Fehler : Die eingegebene Nummer liegt nicht im Bereich der Lieferantennummern!")
-                LNrTextBox.Focus()
+                Eingaben.Zurueck(LNrTextBox)
 
             ElseIf LieferantenTableAdapter.PrüfenVorhandenseinLnr(LNrTextBox.Text) > Nothing Then
 
                 MsgBox("Ein Lieferant mit dieser Nummer existiert bereits!")
-                LNrTextBox.Focus()
+                Eingaben.Zurueck(LNrTextBox)
 
             End If
 

@@ -162,7 +162,7 @@ Partial Public Class OP
     Private Sub ZahlbetragTextBox_Leave(sender As Object, e As System.EventArgs) Handles ZahlbetragTextBox.Leave
         If ZahlbetragTextBox.Text = "" Then
             ' An empty payment amount pulls the focus back, so the field cannot be left blank.
-            ZahlbetragTextBox.Focus()
+            Eingaben.Zurueck(ZahlbetragTextBox)
         Else
             Try
                 ' Remainder and percentage are rounded to 2 places. For example, 100 open and 98

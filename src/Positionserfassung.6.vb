@@ -128,7 +128,7 @@ Partial Public Class Positionserfassung
         ' An empty price is not defaulted. Focus returns to the box and nothing is recalculated
         ' until a value is entered.
         If VKNettoTextBox.Text = "" Then
-            VKNettoTextBox.Focus()
+            Eingaben.Zurueck(VKNettoTextBox)
             Return
         End If
 
@@ -201,7 +201,7 @@ Partial Public Class Positionserfassung
 
         ' An empty discount is handled like an empty price, so no discount has to be entered as 0.
         If RabattTextBox1.Text = "" Then
-            RabattTextBox1.Focus()
+            Eingaben.Zurueck(RabattTextBox1)
             Return
         End If
 
