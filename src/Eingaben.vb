@@ -16,11 +16,11 @@ Friend Module Eingaben
     End Sub
 
     ''' <summary>
-    ''' A Leave handler that refuses an entry gives the box the focus back with Focus. Mono goes on
-    ''' to the next control after Leave (a click into a text box tries twice), the box is left again
-    ''' and the refusal comes once more, for ever. Zurueck lets that move end without checking the
-    ''' box, then gives it the focus. A message box shown from a click leaves the mouse caught by
-    ''' the clicked control under Mono, which took the next click: it is let go.
+    ''' A Leave (or LostFocus) handler that refuses an entry gives the box the focus back with
+    ''' Focus. Mono goes on to the next control afterwards (a click into a text box tries twice), the
+    ''' box is left again and the refusal comes once more, for ever. Zurueck lets that move end
+    ''' without checking the box, then gives it the focus. A message box shown from a click leaves
+    ''' the mouse caught by the clicked control under Mono, which took the next click: it is let go.
     ''' </summary>
     Friend Sub Zurueck(ByVal Feld As Control)
         Feld.CausesValidation = False

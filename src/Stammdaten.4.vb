@@ -84,7 +84,7 @@ Partial Public Class Stammdaten
         If ModusNeu AndAlso BenutzerTableAdapter.BenutzerPruefen(UserKuerzelTextBox.Text) > 0 Then
             My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Exclamation)
             MessageBox.Show("Das Kürzel ist schon vergeben !")
-            UserKuerzelTextBox.Focus()
+            Eingaben.Zurueck(UserKuerzelTextBox)
         End If
     End Sub
 
