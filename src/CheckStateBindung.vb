@@ -4,6 +4,8 @@
 ''' every such binding of a form the conversion (the way back, CheckState to Boolean, Mono does).
 ''' .NET also parses an empty text box bound to a number or date column as an empty value; Mono's
 ''' Binding fails on it and keeps the form from closing, so the text bindings get that parse too.
+''' A text that does not parse (letters, a number too big for its column) leaves the stored value as
+''' under .NET; Mono's Binding threw from TextChanged and ended the program.
 ''' </summary>
 Friend Module CheckStateBindung
 
@@ -24,7 +26,14 @@ Friend Module CheckStateBindung
     End Sub
 
     Private Sub LeerAlsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
-        If e.DesiredType IsNot GetType(String) AndAlso TypeOf e.Value Is String AndAlso e.Value = "" Then e.Value = DBNull.Value
+        If e.DesiredType Is GetType(String) OrElse Not TypeOf e.Value Is String Then Exit Sub
+        Dim Bindung As Binding = sender
+        Try
+            e.Value = If(e.Value = "", DBNull.Value, System.ComponentModel.TypeDescriptor.GetConverter(e.DesiredType).ConvertFrom(e.Value))
+        Catch
+            'wie unter .NET bleibt der gespeicherte Wert
+            e.Value = Bindung.BindingManagerBase.GetItemProperties().Find(Bindung.BindingMemberInfo.BindingField, True).GetValue(Bindung.BindingManagerBase.Current)
+        End Try
     End Sub
 
 End Module

@@ -23,26 +23,7 @@ Partial Public Class Stammdaten
         'Ohne Mailsatz hat der Mailer nichts zu lesen, also einen leeren Satz zum Ausfüllen anlegen
         If MailBindingSource.Count = 0 Then MailBindingSource.AddNew()
         ModusNeu = False
-        LeerAlsNullEinrichten(Me)
-    End Sub
-
-    ''' <summary>
-    ''' The boxes write into their rows as they change. A number column cannot take an empty or
-    ''' unfinished text, so such a text is stored as an empty value until a number is typed.
-    ''' </summary>
-    Private Sub LeerAlsNullEinrichten(ByVal Behälter As Control)
-        For Each Feld As Control In Behälter.Controls
-            For Each Bindung As Binding In Feld.DataBindings
-                AddHandler Bindung.Parse, AddressOf LeerAlsNull
-            Next
-            LeerAlsNullEinrichten(Feld)
-        Next
-    End Sub
-
-    Private Sub LeerAlsNull(sender As Object, e As ConvertEventArgs)
-        If TypeOf e.Value Is String AndAlso e.DesiredType IsNot GetType(String) AndAlso Not IsNumeric(e.Value) Then
-            e.Value = DBNull.Value
-        End If
+        CheckStateBindung.Anmelden(Me)
     End Sub
 
     Private Sub EndeButton_Click(sender As Object, e As EventArgs) Handles EndeButton.Click

@@ -31,6 +31,16 @@ Public Class StammdatenTests
     End Sub
 
     <Fact>
+    Public Sub ZuGrosseZahlLaesstDenGespeichertenWert()
+        Stammdaten.NächsteGSNrTextBox.Text = "40000"
+
+        Stammdaten.SpeichernButton.PerformClick()
+
+        Assert.Equal(1S, New FirmaTableAdapter().GetData()(0).nächsteGSNr)
+        Assert.Equal({"Speichern OK"}, Meldungen.Texte)
+    End Sub
+
+    <Fact>
     Public Sub SteuersatzNeuSpeichernLoeschen()
         Stammdaten.Tabcontrol1.SelectedTab = Stammdaten.Einheiten
         Application.DoEvents()
