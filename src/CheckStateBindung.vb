@@ -31,8 +31,13 @@ Friend Module CheckStateBindung
         Try
             e.Value = If(e.Value = "", DBNull.Value, System.ComponentModel.TypeDescriptor.GetConverter(e.DesiredType).ConvertFrom(e.Value))
         Catch
-            'wie unter .NET bleibt der gespeicherte Wert
-            e.Value = Bindung.BindingManagerBase.GetItemProperties().Find(Bindung.BindingMemberInfo.BindingField, True).GetValue(Bindung.BindingManagerBase.Current)
+            'wie unter .NET bleibt der gespeicherte Wert (auch wenn die Box schon einen Teil der Eingabe geschrieben hat)
+            Dim Zeile As DataRowView = TryCast(Bindung.BindingManagerBase.Current, DataRowView)
+            If Zeile IsNot Nothing AndAlso Zeile.Row.HasVersion(DataRowVersion.Original) Then
+                e.Value = Zeile.Row(Bindung.BindingMemberInfo.BindingField, DataRowVersion.Original)
+            Else
+                e.Value = Bindung.BindingManagerBase.GetItemProperties().Find(Bindung.BindingMemberInfo.BindingField, True).GetValue(Bindung.BindingManagerBase.Current)
+            End If
         End Try
     End Sub
 
