@@ -309,7 +309,7 @@ Partial Public Class Faktura
         NetLocksDataGridView.Visible = Not NetLocksDataGridView.Visible
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+    Private Sub ComboBox1_SelectionChangeCommitted(sender As System.Object, e As System.EventArgs) Handles ComboBox1.SelectionChangeCommitted
         Dim liefert As String = ""
         liefert = ComboBox1.SelectedValue
         If liefert = "" Then
