@@ -319,17 +319,17 @@ Partial Public Class Form1
         End
     End Sub
 
-    'Hilfe: die Dokumente liegen im Programmordner, wie ReadmeFirst.pdf für die Hilfe der Anmeldung
+    'Hilfe: die Dokumente liegen im Programmordner (das Arbeitsverzeichnis steht nach einem Druck im Archiv)
     Private Sub HilfeAnzeigenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HilfeAnzeigenToolStripMenuItem.Click
-        Oeffnen.Anzeigen(Environment.CurrentDirectory + "\ReadmeFirst.pdf")
+        Oeffnen.Anzeigen(My.Application.Info.DirectoryPath + "\ReadmeFirst.pdf")
     End Sub
 
     Private Sub FastReportBeschreibungToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FastReportBeschreibungToolStripMenuItem.Click
-        Oeffnen.Anzeigen(Environment.CurrentDirectory + "\Formularbeschreibung.pdf")
+        Oeffnen.Anzeigen(My.Application.Info.DirectoryPath + "\Formularbeschreibung.pdf")
     End Sub
 
     Private Sub ÄnderungsdokumenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ÄnderungsdokumenToolStripMenuItem.Click
-        Oeffnen.Anzeigen(Environment.CurrentDirectory + "\Aenderungsdokument.pdf")
+        Oeffnen.Anzeigen(My.Application.Info.DirectoryPath + "\Aenderungsdokument.pdf")
     End Sub
 
     Private Sub InfoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles InfoToolStripMenuItem.Click

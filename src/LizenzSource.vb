@@ -3,7 +3,8 @@ Imports System.String
 Imports System.Xml    'wirkt wie eine Bibliothekseinbindung
 
 Public Class LizenzSource
-    Dim Verzeichnis As String = System.Environment.CurrentDirectory
+    'der Ordner, aus dem der Adapter prs.accdb liest (|DataDirectory|): das Arbeitsverzeichnis steht nach einem Druck im Archiv
+    Dim Verzeichnis As String = If(AppDomain.CurrentDomain.GetData("DataDirectory"), AppDomain.CurrentDomain.BaseDirectory)
 
     Public WithEvents WebC As System.Net.WebClient
 
@@ -23,7 +24,6 @@ Public Class LizenzSource
     Private Sub LizenzSource_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.FirmaTableAdapter.Fill(Me.SFDataDataSet.Firma)
         Zahlenfeld.Anmelden(Me)
-        Dim Verzeichnis As String = System.Environment.CurrentDirectory
         Download("http://www.software-vendor.example/prs.accdb", Verzeichnis & "\prs.accdb")
         PreislisteTableAdapter.Connection.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\prs.accdb;Persist Security Info=True;" & _
                                                               "Jet OLEDB:Database Password=<DB_PASSWORD>"

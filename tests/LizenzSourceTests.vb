@@ -6,6 +6,7 @@ Public Class LizenzSourceTests
     <Fact>
     Public Sub DatenGenerierenMitPreisliste()
         Dim Ordner As String = TestDb.Create()
+        Environment.CurrentDirectory = Path.Combine(Ordner, "Archiv")    'nach einem Druck steht das Arbeitsverzeichnis im Archiv
         Using d As New Dialoge("OK"), f As New LizenzSource()
             f.Show()    'der Download beim Öffnen hinterlässt hier eine leere prs.accdb
             Using c As New SqliteConnection("Data Source=" & Path.Combine(Ordner, "prs.accdb"))
@@ -22,6 +23,7 @@ Public Class LizenzSourceTests
             Assert.Contains("Grundmodul" & vbCrLf & "Offene Posten", f.TextBoxLizenzSource.Text)
             Assert.Equal({"JA", "JA"}, f.PrsDataSet.Preisliste.Select(Function(p) p.Bestellen))
             Assert.True(f.ButtonDesigner.Visible)
+            Assert.False(File.Exists(Path.Combine(Ordner, "Archiv", "prs.accdb")))    'der Download landet, wo der Adapter liest
         End Using
     End Sub
 
