@@ -601,12 +601,12 @@ INSERT INTO Firma (ID, Mandant, Oberbegriff, Bezeichnung1, Bruttoerfassung, Stan
   [nächsteRNr], [nächsteAngNr], [nächsteAufNr], [nächsteLSNr], [nächsteGSNr], SteuersatzNr,
   [HistorieFühren], [Währung], Bildpfad, [nächsteArtNummer], [nächsteARRNr], Formularpfad,
   Auswertungpfad, VorgangsArchivpfad, Backuppfad, letztesBackup, BackupErinnerung, AnzahlBackups,
-  DokumentenArchivpfad, ErsteKundenNr, ErsteLiefNr, LetzteKundenNr, LetzteLiefNr)
+  DokumentenArchivpfad, ErsteKundenNr, ErsteLiefNr, LetzteKundenNr, LetzteLiefNr, Strasse, PLZ, Ort)
 VALUES (1, 1, 'Firma', 'Firma', 0, 1,
   1, 1, 1, 1, 1, 1,
   1, 'EUR', '@DIR@\Bilder', '1000', 1, '@DIR@\Formulare',
   '@DIR@\Auswertungen', '@DIR@\Archiv', '@DIR@\Backup', '2000-01-01 00:00:00', 7, 5,
-  '@DIR@\Dokumente', 10000, 70000, 69999, 99999);
+  '@DIR@\Dokumente', 10000, 70000, 69999, 99999, '', '', '');
 
 -- User admin, password admin (character i stored as the typed character plus i).
 INSERT INTO Benutzer (ID, Kuerzel, Vorname, [Name], Admin, Passwort, Nr)
