@@ -19,6 +19,11 @@ Partial Public Class Positionserfassung
     Private Sub EingabenVerfolgen(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Eingaben.Verfolgen(Me)
         AddHandler VorgangsPositionenBindingSource.AddingNew, Sub() Validate()
+        ' .NET also ends the edit when the user moves to another position; the navigation buttons and
+        ' the position grid take the focus before they move, and write the one left then.
+        For Each Ziel As Control In {ButtonPOS1, ButtonUP, ButtonDown, ButtonEND, DataGridViewPos}
+            AddHandler Ziel.Enter, Sub() Validate()
+        Next
         AddHandler VKNettoGesamtTextBox.Validating, AddressOf StatuswortSchliesstNicht
     End Sub
 

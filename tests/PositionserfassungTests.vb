@@ -402,12 +402,16 @@ Public Class PositionserfassungTests
             p.DataGridViewArtDB.CurrentCell = p.DataGridViewArtDB.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
             p.ArtOKButton.PerformClick()
             Assert.Equal("0", p.EANTextBox.Text)
+            ' back to the first position before saving: the one left keeps the document's tax number
+            p.ButtonPOS1.Focus()
+            p.ButtonPOS1.PerformClick()
             p.ButtonSpeichern.PerformClick()
             Assert.Empty(Antworten.Texte)
         End Using
         Dim positionen As New VorgangsPositionenTableAdapter()
         positionen.FillByVorgNrArt(ds.VorgangsPositionen, 1, "Rechnung")
         Assert.Equal({"Schraube", "Dübel 6 mm"}, ds.VorgangsPositionen.Select(Function(r) r.Bezeichnung1).ToArray())
+        Assert.Equal({1S, 1S}, ds.VorgangsPositionen.Select(Function(r) r.SteuersatzNr).ToArray())
         p.Close()
         f.Close()
     End Sub
