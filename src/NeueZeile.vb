@@ -19,7 +19,10 @@ Friend Module NeueZeile
                 If e.ListChangedType = System.ComponentModel.ListChangedType.Reset AndAlso Tabelle.CurrentRow Is Nothing AndAlso Tabelle.RowCount > 0 Then
                     Tabelle.CurrentCell = Tabelle.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(Zelle) Zelle.Visible)
                 End If
-                If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso Tabelle.RowCount > Quelle.Count Then Quelle.ResetBindings(False)
+                If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso Tabelle.RowCount > Quelle.Count Then
+                    'a click into the grid commits the row: bound anew once the grid is done with the click
+                    If Control.MouseButtons = MouseButtons.None Then Quelle.ResetBindings(False) Else Tabelle.BeginInvoke(Sub() Quelle.ResetBindings(False))
+                End If
                 If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded OrElse e.NewIndex < 0 OrElse e.NewIndex >= Quelle.Count Then Exit Sub
                 If TypeOf Quelle(e.NewIndex) Is DataRowView AndAlso Quelle(e.NewIndex).IsNew = False Then Exit Sub
                 Quelle.Position = e.NewIndex
