@@ -618,3 +618,7 @@ INSERT INTO Zahlungsbedingungen (ID, [Text], TgNetto, TgSkto1, TgSkto2, FesterTa
 VALUES (1, 'zahlbar sofort ohne Abzug', 0, 0, 0, 0, 0, 0, 1);
 
 INSERT INTO MEinheiten (ID, [Text], Nr) VALUES (1, 'Stück', 1);
+
+-- OP books a payment with the chosen payment type and bank (both lists from Firmenstamm): one of each.
+INSERT INTO Zahlarten (ID, Zahlart) VALUES (1, 'Bar');
+INSERT INTO Banken (ID, Nummer, Oberbegriff) VALUES (1, 1, 'Kasse');

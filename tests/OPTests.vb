@@ -7,14 +7,6 @@ Public Class OPTests
     Public Sub PaymentOfTheOpenAmountSettlesTheItem()
         TestDb.Create()
         Dim ds As New SFDataDataSet()
-        ds.Zahlarten.AddZahlartenRow("Überweisung")
-        Dim zahlarten As New ZahlartenTableAdapter()
-        zahlarten.Update(ds.Zahlarten)
-        Dim bank = ds.Banken.NewBankenRow()
-        bank.Oberbegriff = "Hausbank"
-        ds.Banken.AddBankenRow(bank)
-        Dim banken As New BankenTableAdapter()
-        banken.Update(ds.Banken)
         ' The open item as Positionserfassung books a printed Rechnung.
         Dim buchungen As New BuchungenTableAdapter()
         Dim faellig As Date = Today.AddDays(-3)
@@ -35,7 +27,7 @@ Public Class OPTests
         Assert.Equal("OK", ds.Buchungen(0).Status)
         Assert.True(ds.Buchungen(0).erledigt)
         Assert.Equal(119.0, ds.Buchungen(0).Zahlbetrag)
-        Assert.Equal("Hausbank", ds.Buchungen(0).Bank)
+        Assert.Equal("Kasse", ds.Buchungen(0).Bank)
         Assert.Null(buchungen.AnzahlOP())
     End Sub
 
