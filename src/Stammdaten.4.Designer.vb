@@ -1406,7 +1406,7 @@ Partial Class Stammdaten
         Me.LetztesBackupDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FirmaBindingSource, "letztesBackup", True))
         Me.LetztesBackupDateTimePicker.Location = New System.Drawing.Point(875, 166)
         Me.LetztesBackupDateTimePicker.Name = "LetztesBackupDateTimePicker"
-        Me.LetztesBackupDateTimePicker.Size = New System.Drawing.Size(150, 20)
+        Me.LetztesBackupDateTimePicker.Size = New System.Drawing.Size(200, 20)
         Me.BackupErinnerungLabel.Location = New System.Drawing.Point(760, 195)
         Me.BackupErinnerungLabel.AutoSize = True
         Me.BackupErinnerungLabel.Text = "Erinnerung (Tage)"
