@@ -27,6 +27,16 @@ Public Class PositionserfassungTests
         Return f
     End Function
 
+    ''' <summary>
+    ''' A new position from the article list: the first article whose description holds the fragment.
+    ''' </summary>
+    Private Sub ArtikelNehmen(ByVal p As Positionserfassung, ByVal Fragment As String)
+        p.PosNeuButton.PerformClick()
+        p.FragmentArt1TextBox.Text = Fragment
+        p.DataGridViewArtDB.CurrentCell = p.DataGridViewArtDB.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+        p.ArtOKButton.PerformClick()
+    End Sub
+
     Private Sub Verlassen(ByVal Feld As TextBox, ByVal Wert As String)
         Feld.Focus()
         Feld.Text = Wert
@@ -283,10 +293,7 @@ Public Class PositionserfassungTests
         Dim p As Positionserfassung
         Using Antworten As New Dialoge("OK")
             p = RechnungMitPosition(f)
-            p.PosNeuButton.PerformClick()
-            p.FragmentArt1TextBox.Text = "Holz"
-            p.DataGridViewArtDB.CurrentCell = p.DataGridViewArtDB.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
-            p.ArtOKButton.PerformClick()
+            ArtikelNehmen(p, "Holz")
             Assert.Equal({"Kundenspezifischer Artikel wird verwendet!"}, Antworten.Texte)
             Assert.Equal("Holzschraube Müller", p.Bezeichnung1TextBox.Text)
             Assert.Equal(8.0, CDbl(p.VKNettoTextBox.Text))
@@ -295,10 +302,7 @@ Public Class PositionserfassungTests
             ' With two versions of the customer the chosen one is taken by a double click.
             ds.Kundenartikel.AddKundenartikelRow("A-1", "Schrauben", "Holzschraube Müller lang", "4 x 60", "", "1", 1, 10001, 5, 1.4, 7, 8.33, 2, 4, 0)
             kundenartikel.Update(ds.Kundenartikel)
-            p.PosNeuButton.PerformClick()
-            p.FragmentArt1TextBox.Text = "Holz"
-            p.DataGridViewArtDB.CurrentCell = p.DataGridViewArtDB.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
-            p.ArtOKButton.PerformClick()
+            ArtikelNehmen(p, "Holz")
             Assert.True(p.DataGridViewKdeArt.Visible)
             Assert.Equal(2, p.DataGridViewKdeArt.RowCount)
             p.DataGridViewKdeArt.CurrentCell = p.DataGridViewKdeArt.Rows(1).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
@@ -397,10 +401,7 @@ Public Class PositionserfassungTests
         Dim p As Positionserfassung
         Using Antworten As New Dialoge("No")
             p = RechnungMitPosition(f)
-            p.PosNeuButton.PerformClick()
-            p.FragmentArt1TextBox.Text = "Dübel"
-            p.DataGridViewArtDB.CurrentCell = p.DataGridViewArtDB.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
-            p.ArtOKButton.PerformClick()
+            ArtikelNehmen(p, "Dübel")
             Assert.Equal("0", p.EANTextBox.Text)
             ' back to the first position before saving: the one left keeps the document's tax number
             p.ButtonPOS1.Focus()
