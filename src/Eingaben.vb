@@ -53,4 +53,20 @@ Friend Module Eingaben
                                     End Sub))
     End Sub
 
+    ''' <summary>
+    ''' The code writes values into a bound grid's current row through its cells. Under .NET the row then
+    ''' tells its bindings, and the boxes bound to that column show the value at once; Mono's bindings
+    ''' read the row only when the position moves. Anzeigen has them read the written column.
+    ''' </summary>
+    Friend Sub Anzeigen(ByVal Tabelle As DataGridView)
+        AddHandler Tabelle.CellValueChanged,
+            Sub(sender As Object, e As DataGridViewCellEventArgs)
+                Dim Verwalter As BindingManagerBase = Tabelle.BindingContext(Tabelle.DataSource, Tabelle.DataMember)
+                If e.ColumnIndex < 0 OrElse e.RowIndex <> Verwalter.Position Then Exit Sub
+                For Each Bindung As Binding In Verwalter.Bindings
+                    If String.Equals(Bindung.BindingMemberInfo.BindingField, Tabelle.Columns(e.ColumnIndex).DataPropertyName, StringComparison.OrdinalIgnoreCase) Then Bindung.ReadValue()
+                Next
+            End Sub
+    End Sub
+
 End Module

@@ -247,6 +247,14 @@ Partial Public Class Lieferantenstamm
         Fragment1TextBox.Focus()
     End Sub
 
+    Private Sub AbbruchButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AbbruchButton.Click
+        Fragment1TextBox.Text = ""
+        Fragment2TextBox.Text = ""
+        Fragment3TextBox.Text = ""
+        SuchBox.Visible = False
+        LieferantenTableAdapter.Fill(Me.SFDataDataSet.Lieferanten)
+    End Sub
+
     Private Sub Fragmentsuche()
 
         Dim Fragment1, Fragment2, Fragment3 As String

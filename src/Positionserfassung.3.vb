@@ -135,6 +135,7 @@ Partial Public Class Positionserfassung
         DataGridViewPos.CurrentRow.Cells("VorgangsartPos").Value = VorgangsartTextBox.Text
         DataGridViewPos.CurrentRow.Cells("Kunde").Value = KNrTextBox.Text
         DFSteuersatzNrTextBox.Text = SteuerSatzNrTextBox.Text
+        RabattTextBox1.Text = RabattTextBox.Text
 
         ' The lookup returns Nothing when the customer has no own version of this article.
         ' Otherwise it returns that entry's ID.

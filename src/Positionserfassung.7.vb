@@ -211,7 +211,7 @@ Partial Public Class Positionserfassung
     End Sub
 
     'Box (unten Links) für Ice-Cat
-    Private Sub ComboBox1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+    Private Sub ComboBox1_SelectionChangeCommitted(sender As System.Object, e As System.EventArgs) Handles ComboBox1.SelectionChangeCommitted
 
         Dim liefert As String = ""
         liefert = ComboBox1.SelectedValue

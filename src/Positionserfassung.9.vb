@@ -14,10 +14,13 @@ Partial Public Class Positionserfassung
         CheckStateBindung.Anmelden(Me)
     End Sub
 
-    ' What the code or the user puts into a bound box reaches its row under Mono as well (Eingaben);
+    ' What the code or the user puts into a bound box reaches its row under Mono as well, and what the
+    ' code writes into a grid's cell its boxes (Eingaben);
     ' a new position first ends the current one with its changed boxes, as .NET's AddNew does.
     Private Sub EingabenVerfolgen(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Eingaben.Verfolgen(Me)
+        Eingaben.Anzeigen(DataGridViewVorg)
+        Eingaben.Anzeigen(DataGridViewPos)
         AddHandler VorgangsPositionenBindingSource.AddingNew, Sub() Validate()
         ' .NET also ends the edit when the user moves to another position; the navigation buttons and
         ' the position grid take the focus before they move, and write the one left then.

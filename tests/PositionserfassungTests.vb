@@ -7,13 +7,13 @@ Public Class PositionserfassungTests
     ''' A database with a customer, a printer setup for this PC (no copies, no preview) and the report
     ''' files in the company's Formularpfad; Faktura shown with Rechnung chosen.
     ''' </summary>
-    Private Function FakturaMitRechnung() As Faktura
+    Private Function FakturaMitRechnung(Optional ByVal Rabatt As Double = 0) As Faktura
         Dim dir As String = TestDb.Create()
         For Each frx As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Formulare"))
             File.Copy(frx, Path.Combine(dir, "Formulare", Path.GetFileName(frx)))
         Next
         Dim ds As New SFDataDataSet()
-        ds.Kunden.AddKundenRow("Müller", "Hans Müller", "", "Herr", "Hauptstr. 1", "D", "12345", "Berlin", "", "", "", "", "", "", "mueller@example.org", "", "", False, 1, 1, 10001, 0)
+        ds.Kunden.AddKundenRow("Müller", "Hans Müller", "", "Herr", "Hauptstr. 1", "D", "12345", "Berlin", "", "", "", "", "", "", "mueller@example.org", "", "", False, 1, 1, 10001, Rabatt)
         Dim kunden As New KundenTableAdapter()
         kunden.Update(ds.Kunden)
         ds.PrintConfig.AddPrintConfigRow(My.Computer.Name, "Rechnung", 0, "", 0, "", False)
@@ -44,10 +44,9 @@ Public Class PositionserfassungTests
     End Sub
 
     ''' <summary>
-    ''' A new Rechnung from Faktura: the customer taken from the search grid by a double click, one
-    ''' manual position of 2 × 12.50 at 19 %, the totals.
+    ''' A new Rechnung from Faktura: the customer taken from the search grid by a double click.
     ''' </summary>
-    Private Function RechnungMitPosition(ByVal f As Faktura, Optional ByVal Nummer As String = "1") As Positionserfassung
+    Private Function RechnungFuerKunde(ByVal f As Faktura, Optional ByVal Nummer As String = "1") As Positionserfassung
         f.VorgNeuButton.PerformClick()
         Dim p As Positionserfassung = SimpleFakt.My.MyProject.Forms.Positionserfassung
         Assert.True(p.DataGridViewKde.Visible)
@@ -60,7 +59,14 @@ Public Class PositionserfassungTests
             .Invoke(p.DataGridViewKde, {New DataGridViewCellEventArgs(0, 0)})
         Assert.Equal("10001", p.KNrTextBox.Text)
         Assert.Equal("19", p.StSatzTextBox.Text)
+        Return p
+    End Function
 
+    ''' <summary>
+    ''' A new Rechnung for the customer with one manual position of 2 × 12.50 at 19 %, the totals.
+    ''' </summary>
+    Private Function RechnungMitPosition(ByVal f As Faktura, Optional ByVal Nummer As String = "1") As Positionserfassung
+        Dim p As Positionserfassung = RechnungFuerKunde(f, Nummer)
         p.PosNeuManButton.PerformClick()
         Verlassen(p.Bezeichnung1TextBox, "Schraube")
         Verlassen(p.MengeTextBox, "2")
@@ -68,6 +74,7 @@ Public Class PositionserfassungTests
         p.VorgangswerteButton.PerformClick()
         Assert.Equal(25.0, CDbl(p.VKSummeRabTextBox.Text))
         Assert.Equal(29.75, CDbl(p.VKSummeBruttoTextBox.Text))
+        Assert.Equal(4.75, CDbl(p.SteuerbetragTextBox.Text))
         Return p
     End Function
 
@@ -152,6 +159,32 @@ Public Class PositionserfassungTests
         Assert.Equal(30.0, ds.VorgangsPositionen(1).VKNettoGesamt)
         p.Close()
         Assert.True(p.IsDisposed)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PositionFromTheArticleListTakesTheCustomersDiscount()
+        Dim f As Faktura = FakturaMitRechnung(5)
+        Dim ds As New SFDataDataSet()
+        ds.Artikel.AddArtikelRow("A-1", "Schrauben", "Holzschraube", "4 x 40", "verzinkt", "1", 1, 2, 5, 10, 11.9, 5, "", 4001234567890D)
+        Dim artikel As New ArtikelTableAdapter()
+        artikel.Update(ds.Artikel)
+        Dim p As Positionserfassung
+        Using Antworten As New Dialoge("No")
+            p = RechnungFuerKunde(f)
+            Assert.Equal("5", p.RabattTextBox.Text)
+            ArtikelNehmen(p, "Holz")
+            Verlassen(p.MengeTextBox, "3")
+            p.VorgangswerteButton.PerformClick()
+            Assert.Equal(30.0, CDbl(p.VKSummeTextBox.Text))
+            Assert.Equal(28.5, CDbl(p.VKSummeRabTextBox.Text))
+            p.ButtonSpeichern.PerformClick()
+        End Using
+        Dim positionen As New VorgangsPositionenTableAdapter()
+        positionen.FillByVorgNrArt(ds.VorgangsPositionen, 1, "Rechnung")
+        Assert.Equal(5.0, ds.VorgangsPositionen(0).Rabatt)
+        Assert.Equal(28.5, ds.VorgangsPositionen(0).VKNettoGesamt)
+        p.Close()
         f.Close()
     End Sub
 
