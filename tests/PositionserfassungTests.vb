@@ -44,6 +44,25 @@ Public Class PositionserfassungTests
     End Sub
 
     ''' <summary>
+    ''' A new manual position, its description, quantity and price typed in and left.
+    ''' </summary>
+    Private Sub ManuellePosition(ByVal p As Positionserfassung, ByVal Bezeichnung As String, ByVal Menge As String, ByVal Preis As String)
+        p.PosNeuManButton.PerformClick()
+        Verlassen(p.Bezeichnung1TextBox, Bezeichnung)
+        Verlassen(p.MengeTextBox, Menge)
+        Verlassen(p.VKNettoTextBox, Preis)
+    End Sub
+
+    ''' <summary>
+    ''' Article A-1, Holzschraube: 10.00 net at 19 %, bought for 5.00.
+    ''' </summary>
+    Private Sub HolzschraubeAnlegen(ByVal ds As SFDataDataSet)
+        ds.Artikel.AddArtikelRow("A-1", "Schrauben", "Holzschraube", "4 x 40", "verzinkt", "1", 1, 2, 5, 10, 11.9, 5, "", 4001234567890D)
+        Dim artikel As New ArtikelTableAdapter()
+        artikel.Update(ds.Artikel)
+    End Sub
+
+    ''' <summary>
     ''' A new Rechnung from Faktura: the customer taken from the search grid by a double click.
     ''' </summary>
     Private Function RechnungFuerKunde(ByVal f As Faktura, Optional ByVal Nummer As String = "1") As Positionserfassung
@@ -67,10 +86,7 @@ Public Class PositionserfassungTests
     ''' </summary>
     Private Function RechnungMitPosition(ByVal f As Faktura, Optional ByVal Nummer As String = "1") As Positionserfassung
         Dim p As Positionserfassung = RechnungFuerKunde(f, Nummer)
-        p.PosNeuManButton.PerformClick()
-        Verlassen(p.Bezeichnung1TextBox, "Schraube")
-        Verlassen(p.MengeTextBox, "2")
-        Verlassen(p.VKNettoTextBox, "12,5")
+        ManuellePosition(p, "Schraube", "2", "12,5")
         p.VorgangswerteButton.PerformClick()
         Assert.Equal(25.0, CDbl(p.VKSummeRabTextBox.Text))
         Assert.Equal(29.75, CDbl(p.VKSummeBruttoTextBox.Text))
@@ -132,9 +148,7 @@ Public Class PositionserfassungTests
     Public Sub PositionFromTheArticleListTakesTheArticlesValues()
         Dim f As Faktura = FakturaMitRechnung()
         Dim ds As New SFDataDataSet()
-        ds.Artikel.AddArtikelRow("A-1", "Schrauben", "Holzschraube", "4 x 40", "verzinkt", "1", 1, 2, 5, 10, 11.9, 5, "", 4001234567890D)
-        Dim artikel As New ArtikelTableAdapter()
-        artikel.Update(ds.Artikel)
+        HolzschraubeAnlegen(ds)
         Dim p As Positionserfassung
         Using Antworten As New Dialoge("No")
             p = RechnungMitPosition(f)
@@ -166,9 +180,7 @@ Public Class PositionserfassungTests
     Public Sub PositionFromTheArticleListTakesTheCustomersDiscount()
         Dim f As Faktura = FakturaMitRechnung(5)
         Dim ds As New SFDataDataSet()
-        ds.Artikel.AddArtikelRow("A-1", "Schrauben", "Holzschraube", "4 x 40", "verzinkt", "1", 1, 2, 5, 10, 11.9, 5, "", 4001234567890D)
-        Dim artikel As New ArtikelTableAdapter()
-        artikel.Update(ds.Artikel)
+        HolzschraubeAnlegen(ds)
         Dim p As Positionserfassung
         Using Antworten As New Dialoge("No")
             p = RechnungFuerKunde(f)
@@ -203,10 +215,7 @@ Public Class PositionserfassungTests
             p = RechnungMitPosition(f)
             Verlassen(p.VKNettoTextBox, "12")
             Verlassen(p.RabattTextBox1, "10")
-            p.PosNeuManButton.PerformClick()
-            Verlassen(p.Bezeichnung1TextBox, "Mutter")
-            Verlassen(p.MengeTextBox, "4")
-            Verlassen(p.VKNettoTextBox, "25")
+            ManuellePosition(p, "Mutter", "4", "25")
             p.VorgangswerteButton.PerformClick()
             Assert.Equal(121.6, CDbl(p.VKSummeRabTextBox.Text))
             Assert.Equal(144.7, CDbl(p.VKSummeBruttoTextBox.Text))
@@ -317,9 +326,7 @@ Public Class PositionserfassungTests
     Public Sub CustomerArticleAndDocumentDiscountGoIntoThePositionsAndClosedOrLockedDocumentsSayWhy()
         Dim f As Faktura = FakturaMitRechnung()
         Dim ds As New SFDataDataSet()
-        ds.Artikel.AddArtikelRow("A-1", "Schrauben", "Holzschraube", "4 x 40", "verzinkt", "1", 1, 2, 5, 10, 11.9, 5, "", 4001234567890D)
-        Dim artikel As New ArtikelTableAdapter()
-        artikel.Update(ds.Artikel)
+        HolzschraubeAnlegen(ds)
         ds.Kundenartikel.AddKundenartikelRow("A-1", "Schrauben", "Holzschraube Müller", "4 x 40", "", "1", 1, 10001, 5, 1.6, 8, 9.52, 3, 3, 0)
         Dim kundenartikel As New KundenartikelTableAdapter()
         kundenartikel.Update(ds.Kundenartikel)
@@ -456,10 +463,7 @@ Public Class PositionserfassungTests
         Dim p As Positionserfassung
         Using Antworten As New Dialoge("No")
             p = RechnungMitPosition(f)
-            p.PosNeuManButton.PerformClick()
-            Verlassen(p.Bezeichnung1TextBox, "Mutter")
-            Verlassen(p.MengeTextBox, "1")
-            Verlassen(p.VKNettoTextBox, "10")
+            ManuellePosition(p, "Mutter", "1", "10")
             p.VorgangswerteButton.PerformClick()
             Assert.Equal(35.0, CDbl(p.VKSummeRabTextBox.Text))
             GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p.CheckBoxAL, {EventArgs.Empty})
