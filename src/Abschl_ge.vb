@@ -7,7 +7,7 @@ Public Class Abschläge
     Private Sub Abschläge_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.AbschlägeTableAdapter.Fill(Me.SFDataDataSet.Abschläge, Positionserfassung.KNrTextBox.Text, Positionserfassung.VorgangsnummerTextBox.Text, Faktura.VorgangsnummerTextBox.Text)
         Me.BuchungenTableAdapter.FillByKnrRechnung(Me.SFDataDataSet.Buchungen, CInt(Positionserfassung.KNrTextBox.Text), CShort(Positionserfassung.VorgangsnummerTextBox.Text))
-        TextBoxOberbegriff.Text = BuchungenBindingSource.Current("oberbegriff")
+        If BuchungenBindingSource.Current IsNot Nothing Then TextBoxOberbegriff.Text = BuchungenBindingSource.Current("oberbegriff")
         AbschlägeBindingSource.MoveFirst()
         GesamtsummeErmitteln()
     End Sub
