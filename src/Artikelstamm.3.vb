@@ -317,6 +317,9 @@ Partial Public Class Artikelstamm
                 End If
 
             Else
+                If VKNettoTextBox.Text = "" Then
+                    VKNettoTextBox.Text = 0
+                End If
                 'Ertrag einfärben , Wenn negativ dann Rot
                 If CDbl(VKNettoTextBox.Text) - CDbl(EKNettoTextBox.Text) < 0 Then
                     ErtragTextBox.ForeColor = Color.Red
@@ -397,7 +400,7 @@ Partial Public Class Artikelstamm
 
             End If
         Else
-            If StSatzTextBox.Text = 0 Then
+            If StSatzTextBox.Text = "0" Then
                 If VKNettoTextBox.Text <> 0 Then
                     VKNettoTextBox.Text = VKBruttoTextBox.Text
                     KalkFaktorTextBox.Text = CDbl(VKNettoTextBox.Text) / CDbl(EKNettoTextBox.Text)
@@ -420,9 +423,10 @@ Partial Public Class Artikelstamm
     End Sub
 
     Private Sub ButtonSuchBildPfad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSuchBildPfad.Click
-        BildpfadTextBox.Text = OpenFileDialog1.ShowDialog
-        BildpfadTextBox.Text = OpenFileDialog1.FileName
-        PictureBox1.ImageLocation = BildpfadTextBox.Text
+        If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            BildpfadTextBox.Text = OpenFileDialog1.FileName
+            PictureBox1.ImageLocation = BildpfadTextBox.Text
+        End If
     End Sub
 
     Private Sub DataGridView1_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView1.SelectionChanged
@@ -430,7 +434,9 @@ Partial Public Class Artikelstamm
         ' picture.
         If InStr(BildpfadTextBox.Text, ":\") Then
             Try
+                Dim altesBild As Image = PictureBox1.Image
                 PictureBox1.Image = Image.FromFile(BildpfadTextBox.Text)
+                If altesBild IsNot Nothing Then altesBild.Dispose()
                 PictureBox1.Show()
             Catch ex As Exception
                 ' A missing or unreadable file only shows a message. The previous picture stays in
