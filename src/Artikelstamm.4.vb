@@ -54,7 +54,7 @@ Partial Public Class Artikelstamm
 
         ' The barcode goes to the clipboard first so it can be pasted into the catalogue site's
         ' search once the browser is open.
-        Clipboard.SetText(EANTextBox.Text)
+        If EANTextBox.Text <> "" Then Clipboard.SetText(EANTextBox.Text)
 
         Oeffnen.Anzeigen("www.icecat.de")
 
@@ -78,7 +78,7 @@ Partial Public Class Artikelstamm
         EKNettoTextBox.KeyPress, VKNettoTextBox.KeyPress, VKBruttoTextBox.KeyPress, EANTextBox.KeyPress
 
 
-        If e.KeyChar = Microsoft.VisualBasic.ChrW(13) Or e.KeyChar = Microsoft.VisualBasic.ChrW(40) Then
+        If e.KeyChar = Microsoft.VisualBasic.ChrW(13) Then
             ' Moves focus forward in tab order, including nested controls, and wraps from the last
             ' control to the first.
             SelectNextControl(ActiveControl, True, True, True, True)
@@ -100,9 +100,10 @@ Partial Public Class Artikelstamm
     Private Sub HistorieDataGridView_SelectionChanged(sender As Object, e As EventArgs) Handles HistorieDataGridView.SelectionChanged
         Try
             ' If the customer number is empty or not numeric, CInt throws before the fill runs,
-            ' and the customer table keeps its previous rows.
+            ' and the customer table is emptied.
             KundenTableAdapter.FillByKnr(SFDataDataSet.Kunden, CInt(TextBoxKNr.Text))
         Catch ex As Exception
+            SFDataDataSet.Kunden.Clear()
         End Try
 
     End Sub
