@@ -36,7 +36,7 @@ Public Class DokArch
         If Kundenstamm.DokNeu = False Then
             DokArchivTableAdapter.FillByID(SFDataDataSet.DokArchiv, Kundenstamm.DokArchivDataGridView.CurrentRow.Cells("IDA").Value)
             ' The extension is matched as a substring of this joined list, not entry by entry.
-            If InStr(".pdf.png.jpg.jpeg.bmp.txt", Kundenstamm.DateiTyp.ToLower) <> 0 Then
+            If Kundenstamm.DateiTyp <> "" AndAlso InStr(".pdf.png.jpg.jpeg.bmp.txt", Kundenstamm.DateiTyp.ToLower) <> 0 Then
                 WebBrowser1.Show()
                 WebBrowser1.Url = New System.Uri(Kundenstamm.KundeArchiv & "\" & Kundenstamm.DokArchivDataGridView.CurrentRow.Cells("DateinameA").Value)
             ElseIf InStr(".docx.doc.odt.rtf.odg", Kundenstamm.DateiTyp.ToLower) <> 0 Then
@@ -59,9 +59,9 @@ Public Class DokArch
                 FileName = My.Computer.FileSystem.GetName(file)
                 FileInform = My.Computer.FileSystem.GetFileInfo(file)
                 FileXtention = FileInform.Extension
-                ' This is a case-sensitive comparison that includes the dot, so DateiTyp must have
+                ' This is a case-insensitive comparison that includes the dot, so DateiTyp must have
                 ' the form ".docx".
-                If FileXtention = Kundenstamm.DateiTyp Then
+                If String.Equals(FileXtention, Kundenstamm.DateiTyp, StringComparison.OrdinalIgnoreCase) Then
                     ListBoxVorlagen.Items.Add(i)
                     ListBoxVorlagen.Items.Item(i) = FileName
                     i = i + 1
@@ -87,9 +87,9 @@ Public Class DokArch
             ' This strips the extension by length, for example "Angebot.docx" minus ".docx" gives
             ' "Angebot".
             BezeichnungTextBox.Text = Mid(ListBoxVorlagen.Items.Item(0), 1, Len(ListBoxVorlagen.Items.Item(0)) - Len(Kundenstamm.DateiTyp))
-            ' The parts are not zero-padded, so 1:23:04 and 12:03:04 both give "1234". Only the
+            ' The parts are zero-padded, so 1:23:04 and 12:03:04 give different names. Only the
             ' first 8 characters of Bezeichnung are kept.
-            DateinameTextBox.Text = Mid(BezeichnungTextBox.Text, 1, 8) & DateTime.Today.Year.ToString & DateTime.Today.Month.ToString & DateTime.Today.Day.ToString & Date.Now.Hour.ToString + Date.Now.Minute.ToString + Date.Now.Second.ToString + Kundenstamm.DateiTyp
+            DateinameTextBox.Text = Mid(BezeichnungTextBox.Text, 1, 8) & DateTime.Today.Year.ToString & DateTime.Today.Month.ToString("00") & DateTime.Today.Day.ToString("00") & Date.Now.Hour.ToString("00") + Date.Now.Minute.ToString("00") + Date.Now.Second.ToString("00") + Kundenstamm.DateiTyp
             ' The row exists from here on, even if no file is ever copied.
             Kundenstamm.DokArchivTableAdapter.InsertArchEintrag(Kundenstamm.KNrTextBox.Text, BezeichnungTextBox.Text, "", DateinameTextBox.Text, Date.Today.ToShortDateString, "")
             Kundenstamm.DokArchivTableAdapter.Fill(Me.SFDataDataSet.DokArchiv, Kundenstamm.KNrTextBox.Text)
@@ -122,12 +122,13 @@ Public Class DokArch
     Private Sub ButtonDokNeu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDokNeu.Click
         ' A Bezeichnung longer than 8 characters never matches, so the name is rebuilt every time.
         If Not Mid(DateinameTextBox.Text, 1, Len(BezeichnungTextBox.Text)) = BezeichnungTextBox.Text Then
-            DateinameTextBox.Text = Mid(BezeichnungTextBox.Text, 1, 8) & DateTime.Today.Year.ToString & DateTime.Today.Month.ToString & DateTime.Today.Day.ToString & Date.Now.Hour.ToString + Date.Now.Minute.ToString + Date.Now.Second.ToString + Kundenstamm.DateiTyp
+            DateinameTextBox.Text = Mid(BezeichnungTextBox.Text, 1, 8) & DateTime.Today.Year.ToString & DateTime.Today.Month.ToString("00") & DateTime.Today.Day.ToString("00") & Date.Now.Hour.ToString("00") + Date.Now.Minute.ToString("00") + Date.Now.Second.ToString("00") + Kundenstamm.DateiTyp
 
         End If
         Vorlage = ListBoxVorlagen.SelectedItem
+        Dim VorlagePfad As String = My.Computer.FileSystem.GetFiles(Verzeichnis & "\Vorlagen\", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, Vorlage)(0)
         ' Without overwrite, this throws if the target file already exists.
-        My.Computer.FileSystem.CopyFile(Verzeichnis & "\Vorlagen\" & Vorlage, Verzeichnis & "\Kunden\" & KNrTextBox.Text & "\" & DateinameTextBox.Text)
+        My.Computer.FileSystem.CopyFile(VorlagePfad, Verzeichnis & "\Kunden\" & KNrTextBox.Text & "\" & DateinameTextBox.Text)
         Oeffnen.Anzeigen(Verzeichnis & "\Kunden\" & KNrTextBox.Text & "\" & DateinameTextBox.Text)
         Kundenstamm.DokNeu = False
         ButtonÖffnen.Show()
