@@ -51,7 +51,7 @@ Partial Public Class Kundenstamm
     End Sub
 
     Private Sub DataGridView1_Dataerror(sender As Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView1.DataError
-        If e.Context = DataGridViewDataErrorContexts.Commit Or DataGridViewDataErrorContexts.Parsing Then
+        If (e.Context And (DataGridViewDataErrorContexts.Commit Or DataGridViewDataErrorContexts.Parsing)) <> 0 Then
             My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Exclamation)
             MessageBox.Show("Hier sind nur Zahlen erlaubt! Jede Nummer darf nur einmal vorkommen!" _
                             & vbNewLine & "Drücken Sie 'ESC' zum Verlassen.")
@@ -382,7 +382,7 @@ Partial Public Class Kundenstamm
             AnsprechpartnerKundeBindingSource.RemoveAt(iLoeschPosition)
             ' The customer number is read before saving, so only that customer's contact persons
             ' are reloaded afterwards.
-            Dim KNr As String = DataGridView1.CurrentRow.Cells(0).Value
+            Dim KNr As String = DataGridView1.CurrentRow.Cells("KNr").Value
 
             Try
                 Me.Validate()
