@@ -137,10 +137,14 @@ Partial Public Class Kundenstamm
         ' InStrRev finds the last dot, so Mid returns only the final extension, e.g.
         ' Scan.Seite1.pdf gives position 12 and ".pdf".
         Argument = InStrRev(MailJournalDataGridView.CurrentRow.Cells("Anlage").Value, ".")
-        DateiTyp = Mid(MailJournalDataGridView.CurrentRow.Cells("Anlage").Value, Argument)
+        If Argument > 0 Then
+            DateiTyp = Mid(MailJournalDataGridView.CurrentRow.Cells("Anlage").Value, Argument)
+        Else
+            DateiTyp = ""
+        End If
         'Achtung : WebBrowser kann keine Excel.xls und Word-Docuents (.docx) darstellen !
 
-        If InStr(".pdf.png.jpg.jpeg.bmp.txt", DateiTyp.ToLower) Then
+        If DateiTyp <> "" AndAlso InStr(".pdf.png.jpg.jpeg.bmp.txt", DateiTyp.ToLower) > 0 Then
             WebBrowser1.Show()
             ' A local path becomes a file URI, which the browser loads and displays.
             WebBrowser1.Url = New Uri(MailJournalDataGridView.CurrentRow.Cells("Anlage").Value)
@@ -200,8 +204,8 @@ Partial Public Class Kundenstamm
     Private Sub KNrTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles KNrTextBox.KeyUp
 
         ' Key codes 48 to 57 are the top-row digits and 96 to 105 the numpad digits. After any
-        ' other key the last character is removed.
-        If InStr("48,49,50,51,52,53,54,55,56,57,96,97,98,99,100,101,102,103,104,105", CStr(e.KeyValue)) = 0 AndAlso Len(KNrTextBox.Text) > 0 Then
+        ' other key the last character is removed if it is not a digit.
+        If InStr("48,49,50,51,52,53,54,55,56,57,96,97,98,99,100,101,102,103,104,105", CStr(e.KeyValue)) = 0 AndAlso Len(KNrTextBox.Text) > 0 AndAlso Not Char.IsDigit(KNrTextBox.Text, Len(KNrTextBox.Text) - 1) Then
             KNrTextBox.Text = Mid(KNrTextBox.Text, 1, Len(KNrTextBox.Text) - 1)
         End If
 
