@@ -92,7 +92,7 @@ Public Class Login
     End Sub
 
     Private Sub ButtonHelp_Click(sender As Object, e As EventArgs) Handles ButtonHelp.Click
-        Dim mypath As String = Environment.CurrentDirectory
+        Dim mypath As String = System.Windows.Forms.Application.StartupPath
         Oeffnen.Anzeigen(mypath + "\ReadmeFirst.pdf")
 
     End Sub
