@@ -73,6 +73,7 @@ Public Class Mailer
             SmtpMail.EnableSsl = smtpSSL
             SmtpMail.Credentials = New System.Net.NetworkCredential(smtpBenutzer, smtpPasswort)
         Catch ex As Exception
+            MailMessage.Dispose()
             MessageBox.Show(ex.Message.ToString, "Fehler" & vbCrLf & "*** ABBRUCH ***")
             Exit Sub
         End Try
@@ -85,6 +86,9 @@ Public Class Mailer
             TextBoxMailVersand.Text = "Mail konnte nicht versandt werden !"
             MessageBox.Show(ex.Message.ToString, "Info")
             Exit Sub
+        Finally
+            MailMessage.Dispose()
+            SmtpMail.Dispose()
         End Try
 
 
