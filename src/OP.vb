@@ -142,10 +142,10 @@ Partial Public Class OP
     End Sub
 
     Private Sub KeyUPs_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles ZahlbetragTextBox.KeyUp
-        ' Key codes outside the digit keys (48-57, numpad 96-105), numpad decimal (110), comma
-        ' (188) and period (190) restore the last accepted text from Merksmal. A single stray
+        ' Key codes outside Backspace (8), Tab (9), the digit keys (48-57, numpad 96-105), numpad
+        ' decimal (110), comma (188) and period (190) restore the last accepted text from Merksmal. A single stray
         ' character just clears the field.
-        If InStr("48,49,50,51,52,53,54,55,56,57,96,97,98,99,100,101,102,103,104,105,110,188,190", CStr(e.KeyCode)) = 0 Then
+        If InStr(",8,9,48,49,50,51,52,53,54,55,56,57,96,97,98,99,100,101,102,103,104,105,110,188,190,", "," & CStr(e.KeyCode) & ",") = 0 Then
             If Len(ZahlbetragTextBox.Text) = 0 Then Exit Sub
             If Len(ZahlbetragTextBox.Text) = 1 Then
                 ZahlbetragTextBox.Clear() : Exit Sub
@@ -214,8 +214,8 @@ Partial Public Class OP
             Me.KundenTableAdapter.FillByKnr(Me.SFDataDataSet.Kunden, Me.BuchungenDataGridView.CurrentRow.Cells("KundenNr").Value) 'alten KndBst aus Zeile übernehmen
 
             ' The sum of partial payments is turned into a gross amount with the row's tax rate.
-            ' For example, 1000 at 19 becomes 1190. If any value is missing, the empty Catch
-            ' leaves the fields as they were.
+            ' For example, 1000 at 19 becomes 1190. If any value is missing, the Catch
+            ' clears the sum and hides its group.
             TextBoxSummeAbschläge.Text = Math.Round(AbschlägeTableAdapter.SummeAbschläge(CInt(KNrTextBox.Text), CInt(BuchungenDataGridView.CurrentRow.Cells("Vorgangsnummer").Value)) * (1 + (BuchungenDataGridView.CurrentRow.Cells("Steuersatz").Value / 100)), 2) 'Eingabefeld Summe der Abschläge
             If TextBoxSummeAbschläge.Text <> "" Then
                 GroupBoxAbschläge.Visible = True
@@ -224,7 +224,8 @@ Partial Public Class OP
             End If
 
         Catch ex As Exception
-
+            TextBoxSummeAbschläge.Clear()
+            GroupBoxAbschläge.Visible = False
         End Try
     End Sub
 
@@ -272,7 +273,7 @@ Partial Public Class OP
         ' The new reminder level is only displayed here. It is written by ButtonMSReset.
         MahnstufeNeu = CInt(MahnstufeTextBox1.Text) + 1
         TextBoxMSNeu.Text = MahnstufeNeu 'Anzeige neue Mahnstufe
-        TextBoxTageÜberfällig.Text = CDate(DatumNettoTextBox1.Text).DayOfYear - Date.Today.DayOfYear 'nur Anzeige, ohne Funktion
+        TextBoxTageÜberfällig.Text = (CDate(DatumNettoTextBox1.Text).Date - Date.Today).Days 'nur Anzeige, ohne Funktion
     End Sub
 
     Private Sub ButtonMSReset_Click(sender As System.Object, e As System.EventArgs) Handles ButtonMSReset.Click
