@@ -79,6 +79,7 @@ Partial Public Class Positionserfassung
     End Sub
 
     Private Sub ArtOKButton_Click(sender As System.Object, e As System.EventArgs) Handles ArtOKButton.Click
+        If DataGridViewArtDB.CurrentRow Is Nothing Then Exit Sub
 
         ' The first position goes straight to the database and is reloaded, so that CurrentRow
         ' exists for the cell writes further down.
@@ -440,9 +441,9 @@ Partial Public Class Positionserfassung
             Report1.Load(verzeichnis + "\" + ListBoxFormulare.SelectedItem)
             ReportParamErmittelnSetzen()
             EnvironmentSettings1.PreviewSettings.Buttons = PreviewButtons.Close
-            EnvironmentSettings1.PreviewSettings.Buttons = PreviewButtons.Find
-            EnvironmentSettings1.PreviewSettings.Buttons = PreviewButtons.Navigator
-            EnvironmentSettings1.PreviewSettings.Buttons = PreviewButtons.Find
+            EnvironmentSettings1.PreviewSettings.Buttons = EnvironmentSettings1.PreviewSettings.Buttons Or PreviewButtons.Find
+            EnvironmentSettings1.PreviewSettings.Buttons = EnvironmentSettings1.PreviewSettings.Buttons Or PreviewButtons.Navigator
+            EnvironmentSettings1.PreviewSettings.Buttons = EnvironmentSettings1.PreviewSettings.Buttons Or PreviewButtons.Find
             Report1.Show()
             Me.ZahlungsbedingungenTableAdapter.Fill(Me.SFDataDataSet.Zahlungsbedingungen)
         End If
