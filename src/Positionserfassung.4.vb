@@ -128,10 +128,10 @@ Partial Public Class Positionserfassung
                     HistorieTableAdapter.FillBVorgNrArt(SFDataDataSet.Historie, VorgangsnummerTextBox.Text, VorgangsartTextBox.Text)
                     HistorieBindingSource.MoveFirst()
                     Dim MaxHischAnzahl As Integer = HistorieBindingSource.Count
-                    ' A history row is deleted when its position index appears anywhere in the
-                    ' LöschPos text.
+                    ' A history row is deleted when its position index appears as a whole entry of
+                    ' the comma-separated LöschPos text.
                     For I = 0 To MaxHischAnzahl - 1
-                        If InStr(LöschPos, HistorieDataGridView.CurrentRow.Cells("Positionsindex").Value) <> 0 Then
+                        If InStr("," & LöschPos, "," & CStr(HistorieDataGridView.CurrentRow.Cells("Positionsindex").Value) & ",") <> 0 Then
                             HistorieTableAdapter.DeletePosition(HistorieDataGridView.CurrentRow.Cells("Positionsindex").Value)
                         End If
                         HistorieBindingSource.MoveNext()
