@@ -14,9 +14,9 @@ Partial Public Class Positionserfassung
         If VorgangsPositionenBindingSource.Count = 0 Then
             Exit Sub
         End If
-        ' The text is compared as a number, so it must be numeric. A cost of zero skips the
-        ' recalculation, and the row keeps its old prices.
-        If DFEKNettoTextBox.Text <> 0 Then
+        ' The text is compared as a number only when it is numeric. A cost of zero or a
+        ' non-numeric cost skips the recalculation, and the row keeps its old prices.
+        If IsNumeric(DFEKNettoTextBox.Text) AndAlso DFEKNettoTextBox.Text <> 0 Then
             DataGridViewPos.CurrentRow.Cells("Kalkfaktor").Value = DFKalkFaktorTextBox.Text
             DataGridViewPos.CurrentRow.Cells("VKNetto").Value = Math.Round(CDbl(DFKalkFaktorTextBox.Text) * CDbl(DFEKNettoTextBox.Text), 2)
             ' Each text box is refilled from the rounded cell before the next step reads it, so
@@ -57,7 +57,7 @@ Partial Public Class Positionserfassung
         If VorgangsPositionenBindingSource.Count = 0 Then
             Exit Sub
         End If
-        If DFEKNettoTextBox.Text <> 0 Then
+        If IsNumeric(DFEKNettoTextBox.Text) AndAlso DFEKNettoTextBox.Text <> 0 Then
             DataGridViewPos.CurrentRow.Cells("EKNetto").Value = DFEKNettoTextBox.Text
             DataGridViewPos.CurrentRow.Cells("VKNetto").Value = Math.Round(CDbl(DFKalkFaktorTextBox.Text) * CDbl(DFEKNettoTextBox.Text), 2)
             VKNettoTextBox.Text = DataGridViewPos.CurrentRow.Cells("VKNetto").Value
@@ -147,7 +147,7 @@ Partial Public Class Positionserfassung
 
 
         WerDenn.backcolor = Color.WhiteSmoke
-        Me.AutoSize = True
+        WerDenn.autosize = False
         WerDenn.size = New Size(Breite, Höhe)
 
 
@@ -344,10 +344,9 @@ Partial Public Class Positionserfassung
 
     Private Sub KeyUps(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DFEKNettoTextBox.KeyUp, DFKalkFaktorTextBox.KeyUp, VKNettoTextBox.KeyUp, RabattTextBox1.KeyUp, VKNettoGesamtTextBox.KeyUp, VKNettoGesamtTextBox1.KeyUp, VKBruttoGesamtTextBox.KeyUp, DFVKNettoTextBox.KeyUp, PosNummerTextBox.KeyUp, MengeTextBox.KeyUp
         Dim i As String = Chr(e.KeyCode())
-        ' InStr matches the key code as a substring of this list. Digits, numpad digits, the
-        ' decimal key, comma and period pass, and so does any code whose digits occur inside the
-        ' list, such as 8 (Backspace) or 9 (Tab).
-        If InStr("48,49,50,51,52,53,54,55,56,57,96,97,98,99,100,101,102,103,104,105,110,188,190", e.KeyCode()) Then
+        ' InStr matches the key code as a whole entry of this list. Digits, numpad digits, the
+        ' decimal key, comma and period pass, and so do 8 (Backspace) and 9 (Tab).
+        If InStr(",8,9,48,49,50,51,52,53,54,55,56,57,96,97,98,99,100,101,102,103,104,105,110,188,190,", "," & CStr(CInt(e.KeyCode())) & ",") Then
             Exit Sub
         End If
         ' KeyUp fires after the key has taken effect. Any other key therefore discards everything
