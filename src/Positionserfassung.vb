@@ -199,7 +199,7 @@ Partial Public Class Positionserfassung
 
     Private Sub Keypressed(ByVal o As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles PosNummerTextBox.KeyPress, DFOberbegriffTextBox.KeyPress, Bezeichnung1TextBox.KeyPress, MengeneinheitTextBox.KeyPress, MengeTextBox.KeyPress, DFEKNettoTextBox.KeyPress, DFKalkFaktorTextBox.KeyPress, VKNettoTextBox.KeyPress, VKNettoGesamtTextBox.KeyPress, DFVKNettoTextBox.KeyPress, RabattTextBox1.KeyPress, VKBruttoGesamtTextBox.KeyPress, DataGridViewKde.KeyPress
 
-        If e.KeyChar = Chr(13) Or e.KeyChar = Chr(40) Then 'Bei Enter in das nächste Eingabefeld 
+        If e.KeyChar = Chr(13) Then 'Bei Enter in das nächste Eingabefeld 
             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
         End If
 
