@@ -428,7 +428,7 @@ Partial Class Support
         '
         'VorgaengeDataGridView
         '
-        Me.VorgaengeDataGridView.AccessibleRole = System.Windows.Forms.AccessibleRole.Grip
+        Me.VorgaengeDataGridView.AccessibleRole = System.Windows.Forms.AccessibleRole.Table
         Me.VorgaengeDataGridView.AllowUserToOrderColumns = True
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.VorgaengeDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
