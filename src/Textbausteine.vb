@@ -8,11 +8,12 @@ Public Class Textbausteine
     End Sub
 
     ''' <summary>
-    ''' Needs a selected row, because CurrentRow is Nothing on an empty grid. The module is appended
+    ''' Appends nothing without a selected row, because CurrentRow is Nothing on an empty grid. The module is appended
     ''' directly, with no separator.
     ''' </summary>
     Private Sub ButtonÜbernahme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonÜbernahme.Click
         'Text einfügen
+        If TextbausteineDataGridView.CurrentRow Is Nothing Then Return
         TextbausteintTextBox.Text += TextbausteineDataGridView.CurrentRow.Cells("Textbaustein").Value
     End Sub
 
