@@ -285,9 +285,8 @@ Public Class UpdateDB
             TextBoxErgebnis.ForeColor = Color.Lime
         ElseIf (UpdateNötigDB = True Or UpdateNötigTab = True) And UpdateNichtMgl = False Then
             TextBoxErgebnis.Text = "DB- Update notwendig."
-        ElseIf UpdateNichtMgl = False Then
+        ElseIf UpdateNichtMgl = True Then
             TextBoxErgebnis.Text = "Kein DB- Update möglich - Bitte Hersteller kontaktieren."
-            End
         End If
         If UpdateNötigDB = False And UpdateNötigTab = False And UpdateNichtMgl = False Then
             k = k + 1
@@ -341,7 +340,9 @@ Public Class UpdateDB
                 ProgressBar2.PerformStep()
                 ' Neue Tabelle(n) kopieren
                 If i >= ListBox1.Items.Count OrElse ListBox1.Items(i) <> ListBox2.Items(i) Then
-                    CopyDBTable(QuellDB, ListBox2.Items(i), ZielDB, ListBox2.Items(i))
+                    If Not CopyDBTable(QuellDB, ListBox2.Items(i), ZielDB, ListBox2.Items(i)) Then
+                        Exit Sub
+                    End If
                     k = k + 1
                     ListBox4.Items.Add(k)
                     ListBox4.Items(k) = "*****  Tabelle eingefügt : " + ListBox2.Items(i)
@@ -466,9 +467,11 @@ Public Class UpdateDB
                 Catch ex As OleDb.OleDbException
                     MessageBox.Show(ex.Message, "OleDbException", _
                               MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Exit Sub
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "Exception", _
                               MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Exit Sub
                 Finally
                     oleCmd.CommandText = "DROP TABLE [" + ListBox2.Items(m) + "];"
 
