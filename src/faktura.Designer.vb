@@ -1296,7 +1296,7 @@ Partial Class Faktura
         '
         'BebuchtCheckBox
         '
-        Me.BebuchtCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.VorgaengeBindingSource, "abgeschlossen", True))
+        Me.BebuchtCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.VorgaengeBindingSource, "Gebucht", True))
         Me.BebuchtCheckBox.Enabled = False
         Me.BebuchtCheckBox.Location = New System.Drawing.Point(738, 104)
         Me.BebuchtCheckBox.Name = "BebuchtCheckBox"
