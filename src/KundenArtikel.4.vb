@@ -3,7 +3,7 @@ Partial Public Class KundenArtikel
 
     'Bei Enter in das nächste Eingabefeld
     Private Sub Keypressed(ByVal o As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If e.KeyChar = Microsoft.VisualBasic.ChrW(13) Or e.KeyChar = Microsoft.VisualBasic.ChrW(40) Then
+        If e.KeyChar = Microsoft.VisualBasic.ChrW(13) Then
             SelectNextControl(ActiveControl, True, True, True, True)
         End If
     End Sub
