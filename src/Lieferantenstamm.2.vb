@@ -90,8 +90,8 @@ Partial Public Class Lieferantenstamm
     Private Sub LNrTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles LNrTextBox.KeyUp
 
         ' 48 to 57 are the digit-row key codes and 96 to 105 the numeric keypad codes. A key whose
-        ' code is not found in this list clears the whole box.
-        If InStr("48,49,50,51,52,53,54,55,56,57,96,97,98,99,100,101,102,103,104,105", e.KeyData) = 0 Then
+        ' code is not found in this list clears the whole box if it holds more than a number.
+        If InStr("48,49,50,51,52,53,54,55,56,57,96,97,98,99,100,101,102,103,104,105", e.KeyData) = 0 AndAlso Not IsNumeric(LNrTextBox.Text) Then
 
             LNrTextBox.Clear()
 
