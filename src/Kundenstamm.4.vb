@@ -366,7 +366,7 @@ Partial Class Kundenstamm
         If DokArchivBindingSource.Count = 0 Then
         Else
             Dim Position As Integer = InStrRev(DokArchivDataGridView.CurrentRow.Cells("DateinameA").Value, ".")
-            DateiTyp = Mid(DokArchivDataGridView.CurrentRow.Cells("DateinameA").Value, Position)
+            If Position > 0 Then DateiTyp = Mid(DokArchivDataGridView.CurrentRow.Cells("DateinameA").Value, Position) Else DateiTyp = ""
             KundeArchiv = FirmaTableAdapter.HolenDokArchPfad & "\Kunden\" & KNrTextBox.Text
             DokArch.ShowDialog()
 
