@@ -154,7 +154,9 @@ Partial Public Class Positionserfassung
             Try
 
 
+                Dim altesBild As Image = PictureBox1.Image
                 PictureBox1.Image = System.Drawing.Image.FromFile(BildpfadTextBox.Text)
+                If altesBild IsNot Nothing Then altesBild.Dispose()
                 PictureBox1.Show()
             Catch ex As Exception
                 MsgBox(ex.Message & " : Datei nicht vorhanden!")
