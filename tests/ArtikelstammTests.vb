@@ -106,4 +106,29 @@ Public Class ArtikelstammTests
         Assert.Equal("Mutter", alle.Single(Function(a) a.Nr = "1002").Oberbegriff)
     End Sub
 
+    <Fact>
+    Public Sub EmptyPricesAndAMissingTaxRateAreLeftWithoutError()
+        TestDb.Create()
+        Using d As New Dialoge("OK"), f As New Artikelstamm()
+            f.Show()
+            f.ArtNeuButton.PerformClick()
+            f.SteuersatzNrTextBox.Focus()
+            f.SteuersatzNrTextBox.Text = "1"
+            f.EKNettoTextBox.Text = ""
+            f.VKNettoTextBox.Text = ""
+            f.KalkFaktorTextBox.Focus()
+            f.OberbegriffTextBox.Focus()
+            Assert.Equal("0", f.ErtragTextBox.Text)
+
+            ' Without a tax rate the gross price opens the tax rate picker, as the other prices do.
+            f.SteuersatzNrTextBox.Text = ""
+            f.DataGridView8.Visible = False
+            f.VKBruttoTextBox.Focus()
+            f.VKBruttoTextBox.Text = "50"
+            f.EANTextBox.Focus()
+            Assert.True(f.DataGridView8.Visible)
+            f.EndeButton.PerformClick()
+        End Using
+    End Sub
+
 End Class

@@ -167,6 +167,36 @@ Public Class KundenstammTests
         Assert.Equal("Rechnung", Kundenstamm.MailJournalDataGridView.Rows(0).Cells("DataGridViewTextBoxColumn67").Value)
     End Sub
 
+    <Fact>
+    Public Sub DateiOhneEndungWirdAngezeigt()
+        NeuerKunde("Muster")
+        Kundenstamm.MailJournalTableAdapter.InsertEintrag(10000, "Muster", Now, "a@b.de", "c@d.de", "Notiz", "Text", "Notiz")
+        Kundenstamm.TabControl1.SelectedTab = Kundenstamm.TabPage5
+        GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(Kundenstamm.MailJournalDataGridView, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Assert.Equal("", Kundenstamm.DateiTyp)
+
+        My.Computer.FileSystem.CreateDirectory(Archiv)
+        My.Computer.FileSystem.WriteAllText(Archiv & "\Notiz", "Hallo", False)
+        Kundenstamm.TabControl1.SelectedTab = Kundenstamm.TabPage4
+        Kundenstamm.ButtonAusVerzeichnis.PerformClick()
+        Using Zeitgeber As New Timer With {.Interval = 100}
+            AddHandler Zeitgeber.Tick, Sub() Application.OpenForms.OfType(Of DokArch).FirstOrDefault()?.Close()
+            Zeitgeber.Start()
+            Kundenstamm.ButtonDokÖffnen.PerformClick()
+        End Using
+        Assert.Equal("", Kundenstamm.DateiTyp)
+    End Sub
+
+    <Fact>
+    Public Sub KundennummerBleibtBeiPfeiltaste()
+        Kundenstamm.KundeNeuButton.PerformClick()
+        Kundenstamm.KNrTextBox.Text = "10005"
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(Kundenstamm.KNrTextBox, {New KeyEventArgs(Keys.Left)})
+        Assert.Equal("10005", Kundenstamm.KNrTextBox.Text)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Kundenstamm.Close()
         Meldungen.Dispose()

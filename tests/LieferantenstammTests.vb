@@ -51,4 +51,17 @@ Public Class LieferantenstammTests
         Assert.Empty(lieferanten.GetData())
     End Sub
 
+    <Fact>
+    Public Sub SupplierNumberStaysOnAnArrowKey()
+        TestDb.Create()
+        Using d As New Dialoge("OK"), f As New Lieferantenstamm()
+            f.Show()
+            f.LieferantNeuButton.PerformClick()
+            Assert.Equal("70000", f.LNrTextBox.Text)
+            GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                .Invoke(f.LNrTextBox, {New KeyEventArgs(Keys.Left)})
+            Assert.Equal("70000", f.LNrTextBox.Text)
+        End Using
+    End Sub
+
 End Class

@@ -282,6 +282,44 @@ Public Class PositionserfassungTests
     End Sub
 
     <Fact>
+    Public Sub EmptyListsLeaveTheInvoiceAsItIs()
+        Dim f As Faktura = FakturaMitRechnung()
+        Dim p As Positionserfassung
+        Dim Oberbegriff As String = Nothing
+        Using Antworten As New Dialoge("No")
+            p = RechnungMitPosition(f)
+            ' The customer has no invoices to take as partial payments, and there are no text modules.
+            ' A closed dialog stays hidden as the default instance and is never Shown again: each goes after use.
+            Dim d As Abschläge = SimpleFakt.My.MyProject.Forms.Abschläge
+            AddHandler d.Shown,
+                Sub()
+                    Oberbegriff = d.TextBoxOberbegriff.Text
+                    d.ButtonEnde.PerformClick()
+                End Sub
+            p.ButtonAbschläge.PerformClick()
+            d.Dispose()
+            Assert.Equal("", Oberbegriff)
+            Dim t As Textbausteine = SimpleFakt.My.MyProject.Forms.Textbausteine
+            AddHandler t.Shown,
+                Sub()
+                    t.ButtonÜbernahme.PerformClick()
+                    t.ButtonSpeichern.PerformClick()
+                End Sub
+            p.ButtonTXBaustein.PerformClick()
+            t.Dispose()
+            Assert.Equal("", p.LangtextTextBox.Text)
+            ' An article search without a hit takes nothing into the new position.
+            p.PosNeuButton.PerformClick()
+            p.FragmentArt1TextBox.Text = "Nichts"
+            p.ArtOKButton.PerformClick()
+            Assert.Equal("", p.Bezeichnung1TextBox.Text)
+            p.Close()
+            Assert.Empty(Antworten.Texte)
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub TextModuleGoesIntoThePositionAndIntroAndClosingTextsAreSaved()
         Dim f As Faktura = FakturaMitRechnung()
         Dim ds As New SFDataDataSet()
