@@ -8,8 +8,8 @@ Public Class Textbausteine
     End Sub
 
     ''' <summary>
-    ''' Appends nothing without a selected row, because CurrentRow is Nothing on an empty grid. The module is appended
-    ''' directly, with no separator.
+    ''' Appends nothing without a selected row, because CurrentRow is Nothing on an empty grid. The
+    ''' module is appended directly, with no separator.
     ''' </summary>
     Private Sub ButtonÜbernahme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonÜbernahme.Click
         'Text einfügen
