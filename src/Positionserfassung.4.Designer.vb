@@ -1,4 +1,0 @@
-Partial Class Positionserfassung
-    Inherits System.Windows.Forms.Form
-
-End Class
