@@ -1,4 +1,0 @@
-Partial Class KundenArtikel
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class Stammdaten
-    Inherits System.Windows.Forms.Form
-
-End Class
