@@ -46,7 +46,6 @@ Public Class Mailer
 
         ' EMail Ausgangsbox füllen erst mal
         Dim MailMessage As MailMessage = New MailMessage
-        MailMessage = New MailMessage
         Try
             MailMessage.From = New MailAddress(TextBoxAbsender.Text)
             MailMessage.To.Add(TextBoxEmpfänger.Text)
