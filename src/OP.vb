@@ -143,8 +143,8 @@ Partial Public Class OP
 
     Private Sub KeyUPs_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles ZahlbetragTextBox.KeyUp
         ' Key codes outside Backspace (8), Tab (9), the digit keys (48-57, numpad 96-105), numpad
-        ' decimal (110), comma (188) and period (190) restore the last accepted text from Merksmal. A single stray
-        ' character just clears the field.
+        ' decimal (110), comma (188) and period (190) restore the last accepted text from
+        ' Merksmal. A single stray character just clears the field.
         If InStr(",8,9,48,49,50,51,52,53,54,55,56,57,96,97,98,99,100,101,102,103,104,105,110,188,190,", "," & CStr(e.KeyCode) & ",") = 0 Then
             If Len(ZahlbetragTextBox.Text) = 0 Then Exit Sub
             If Len(ZahlbetragTextBox.Text) = 1 Then

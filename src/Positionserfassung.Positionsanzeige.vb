@@ -346,7 +346,7 @@ Partial Public Class Positionserfassung
         Dim i As String = Chr(e.KeyCode())
         ' InStr matches the key code as a whole entry of this list. Digits, numpad digits, the
         ' decimal key, comma and period pass, and so do 8 (Backspace) and 9 (Tab).
-        If InStr(",8,9,48,49,50,51,52,53,54,55,56,57,96,97,98,99,100,101,102,103,104,105,110,188,190,", "," & CStr(CInt(e.KeyCode())) & ",") Then
+        If InStr(",8,9,48,49,50,51,52,53,54,55,56,57,96,97,98,99,100,101,102,103,104,105,110,188,190,", "," & CStr(e.KeyCode()) & ",") Then
             Exit Sub
         End If
         ' KeyUp fires after the key has taken effect. Any other key therefore discards everything
