@@ -90,7 +90,8 @@ Public Class DokArch
             ' The parts are zero-padded, so 1:23:04 and 12:03:04 give different names. Only the
             ' first 8 characters of Bezeichnung are kept.
             DateinameTextBox.Text = Mid(BezeichnungTextBox.Text, 1, 8) & DateTime.Today.Year.ToString & DateTime.Today.Month.ToString("00") & DateTime.Today.Day.ToString("00") & Date.Now.Hour.ToString("00") + Date.Now.Minute.ToString("00") + Date.Now.Second.ToString("00") + Kundenstamm.DateiTyp
-            ' The row exists from here on, even if no file is ever copied.
+            ' The row exists from here on. If no file is copied from the template, FormClosing
+            ' deletes it again.
             Kundenstamm.DokArchivTableAdapter.InsertArchEintrag(Kundenstamm.KNrTextBox.Text, BezeichnungTextBox.Text, "", DateinameTextBox.Text, Date.Today.ToShortDateString, "")
             Kundenstamm.DokArchivTableAdapter.Fill(Me.SFDataDataSet.DokArchiv, Kundenstamm.KNrTextBox.Text)
             Kundenstamm.DokArchivBindingSource.MoveLast()
@@ -104,7 +105,11 @@ Public Class DokArch
     Private Sub DokArch_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
             ' Errors are swallowed so the form always closes. SelectedItem may be Nothing.
-            DokArchivTableAdapter.UpdateArcheintrag(KNrTextBox.Text, BezeichnungTextBox.Text, DokArtComboBox.SelectedItem, DateinameTextBox.Text, DatumDateTimePicker.Value.ToShortDateString, BemerkungTextBox.Text, IDTextBox.Text)
+            If Kundenstamm.DokNeu = True Then
+                DokArchivTableAdapter.DeleteArchEintrag(IDTextBox.Text)
+            Else
+                DokArchivTableAdapter.UpdateArcheintrag(KNrTextBox.Text, BezeichnungTextBox.Text, DokArtComboBox.SelectedItem, DateinameTextBox.Text, DatumDateTimePicker.Value.ToShortDateString, BemerkungTextBox.Text, IDTextBox.Text)
+            End If
         Catch ex As Exception
 
         End Try

@@ -31,6 +31,8 @@ Partial Class Kundenstamm
 
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         Verzeichnis = FirmaDataGridView.CurrentRow.Cells("VorgangsArchivpfad").Value
+        If KNrTextBox.Text = "" Then Exit Sub
+        KundeArchiv = FirmaTableAdapter.HolenDokArchPfad & "\Kunden\" & KNrTextBox.Text
 
         If My.Computer.FileSystem.DirectoryExists(KundeArchiv) = False Then
             My.Computer.FileSystem.CreateDirectory(KundeArchiv)
@@ -48,7 +50,7 @@ Partial Class Kundenstamm
 
     Private Sub TextBoxFragment_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxFragment.TextChanged
         Me.BindingSourceFiles.MoveFirst()
-        For i = 0 To Me.BindingSourceFiles.Count
+        For i = 0 To Me.BindingSourceFiles.Count - 1
             If InStr(DataGridViewFiles.CurrentRow.Cells("Dateiname").Value, TextBoxFragment.Text) <> 0 Then
                 Exit For
             End If
@@ -115,7 +117,7 @@ Partial Class Kundenstamm
     End Sub
 
     Private Sub ButtonGutschriften_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonGutschriften.Click
-        HolenVorgänge("")
+        HolenVorgänge("Gutschrift")
         Label10.Text = "Gutschrift"
     End Sub
 
@@ -393,7 +395,7 @@ Partial Class Kundenstamm
             If TreeView2.SelectedNode Is Nothing Then
                 Me.DokArchivTableAdapter.Fill(Me.SFDataDataSet.DokArchiv, KNrTextBox.Text)
             Else
-                Me.DokArchivTableAdapter.FillByDokArt(Me.SFDataDataSet.DokArchiv, TreeView2.SelectedNode.Text, KNrTextBox.Text)
+                TreeView2_AfterSelect(TreeView2, Nothing)
             End If
             DokArchivBindingSource.Position = Gridindex
         End If

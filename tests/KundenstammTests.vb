@@ -197,6 +197,45 @@ Public Class KundenstammTests
         Assert.Equal("10005", Kundenstamm.KNrTextBox.Text)
     End Sub
 
+    <Fact>
+    Public Sub VorgangsarchivZeigtGutschriften()
+        ' Ohne Kunden und ohne Dateien: Reiter und Suchfeld.
+        Kundenstamm.TabControl1.SelectedTab = Kundenstamm.TabPage3
+        Kundenstamm.TextBoxFragment.Text = "Rechnung"
+        NeuerKunde("Muster")
+        Dim Vorgaenge As String = New FirmaTableAdapter().HolenVorgangArchivPfad()
+        My.Computer.FileSystem.WriteAllText(Vorgaenge & "\Rechnung_Vorgang 1_Kde_10000.pdf", "R", False)
+        My.Computer.FileSystem.WriteAllText(Vorgaenge & "\Gutschrift_Vorgang 2_Kde_10000.pdf", "G", False)
+        Kundenstamm.TabControl1.SelectedTab = Kundenstamm.TabPage4
+        Kundenstamm.TabControl1.SelectedTab = Kundenstamm.TabPage3
+
+        Kundenstamm.ButtonGutschriften.PerformClick()
+
+        Assert.Equal({"Gutschrift_Vorgang 2_Kde_10000.pdf"}, Kundenstamm.DataGridViewFiles.Rows.Cast(Of DataGridViewRow).Select(Function(z) z.Cells("DateiName").Value))
+    End Sub
+
+    <Fact>
+    Public Sub DokumentarchivLoeschenUndNeuesDokumentOhneDatei()
+        NeuerKunde("Muster")
+        Kundenstamm.DokArchivTableAdapter.InsertArchEintrag("10000", "Brief", "", "Brief.txt", Today.ToShortDateString, "")
+        Kundenstamm.DokArchivTableAdapter.InsertArchEintrag("10000", "Notiz", "", "Notiz.txt", Today.ToShortDateString, "")
+        Kundenstamm.TabControl1.SelectedTab = Kundenstamm.TabPage4
+        Kundenstamm.TreeView2.SelectedNode = Kundenstamm.TreeView2.Nodes(0)    'alle Dokumente
+        Kundenstamm.ButtonDokLöschen.PerformClick()
+        Assert.Equal(1, Kundenstamm.DokArchivBindingSource.Count)
+
+        ' Eine Vorlage gewählt, der Dialog ohne "neues Dokument" geschlossen: kein Eintrag bleibt.
+        Dim Vorlagen As String = New FirmaTableAdapter().HolenDokArchPfad() & "\Vorlagen"
+        My.Computer.FileSystem.CreateDirectory(Vorlagen)
+        My.Computer.FileSystem.WriteAllText(Vorlagen & "\Vorlage.txt", "", False)
+        Using Zeitgeber As New Timer With {.Interval = 100}
+            AddHandler Zeitgeber.Tick, Sub() Application.OpenForms.OfType(Of DokArch).FirstOrDefault()?.Close()
+            Zeitgeber.Start()
+            Kundenstamm.ButtonEditor.PerformClick()
+        End Using
+        Assert.Equal(1, Kundenstamm.DokArchivBindingSource.Count)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Kundenstamm.Close()
         Meldungen.Dispose()
