@@ -163,7 +163,7 @@ Partial Public Class Kundenstamm
 
     End Sub
 
-    Private Sub TextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OberbegriffTextBox.TextChanged, Name1TextBox.TextChanged, Name2TextBox.TextChanged, AnredeTextBox.TextChanged, StrasseTextBox.TextChanged, LKZTextBox.TextChanged, PLZTextBox.TextChanged, OrtTextBox.TextChanged, PLZPostfachTextBox.TextChanged, PostfachTextBox.TextChanged, Tel1TextBox.TextChanged, Tel2TextBox.TextChanged, FunkTextBox.TextChanged, FaxTextBox.TextChanged, MailTextBox.TextChanged, WebTextBox.TextChanged, UstIdTextBox.TextChanged, BruttoerfassungCheckBox.TextChanged, StandardZBNrTextBox.TextChanged, SteuersatzNrTextBox.TextChanged, RabattTextBox.TextChanged
+    Private Sub TextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OberbegriffTextBox.TextChanged, Name1TextBox.TextChanged, Name2TextBox.TextChanged, AnredeTextBox.TextChanged, StrasseTextBox.TextChanged, LKZTextBox.TextChanged, PLZTextBox.TextChanged, OrtTextBox.TextChanged, PLZPostfachTextBox.TextChanged, PostfachTextBox.TextChanged, Tel1TextBox.TextChanged, Tel2TextBox.TextChanged, FunkTextBox.TextChanged, FaxTextBox.TextChanged, MailTextBox.TextChanged, WebTextBox.TextChanged, UstIdTextBox.TextChanged, BruttoerfassungCheckBox.CheckedChanged, StandardZBNrTextBox.TextChanged, SteuersatzNrTextBox.TextChanged, RabattTextBox.TextChanged
 
         ' Any edit to a customer field offers saving and hides copying.
         KundeSpeichernButton.Show()
@@ -217,12 +217,14 @@ Partial Public Class Kundenstamm
         KundeSpeichernButton.Hide()     'Der Speichern-Button wird ausgeblendet
         KundenBindingSource.MoveLast()
 
-        If KundeCopy = True Then       'Beim kopieren eines Kunden ist es sinnvoll die Änderungen rückgängig zu machen
-            ' Reloading the customers discards the values copied into the new customer.
+        If KundeCopy = True Or KundeNeuGeclickt = True Then       'Beim kopieren eines Kunden ist es sinnvoll die Änderungen rückgängig zu machen
+            ' Reloading the customers discards the values copied into the new customer, and a new
+            ' customer's added row.
             KundenTableAdapter.Fill(Me.SFDataDataSet.Kunden)
         End If
 
         KundeCopy = False   'KundeCopy wird falsch gesetzt, falls er irrtümlich =True wurde
+        KundeNeuGeclickt = False
 
         TextfelderEinAus("An")
 

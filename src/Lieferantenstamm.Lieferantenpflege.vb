@@ -56,7 +56,7 @@ Partial Public Class Lieferantenstamm
     ''' Any change in these bound fields shows the save button. SelectionChanged hides it again, and
     ''' EndeButton uses its visibility to decide whether to ask about saving.
     ''' </summary>
-    Private Sub LNrTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PLZPostfachTextBox.TextChanged, PostfachTextBox.TextChanged, AnredeTextBox.TextChanged, OrtTextBox.TextChanged, FunkTextBox.TextChanged, FaxTextBox.TextChanged, EigenKnrTextBox.TextChanged, Web3UserTextBox.TextChanged, Web3PWTextBox.TextChanged, Web3NameTextBox.TextChanged, Web3DomainTextBox.TextChanged, Web2UserTextBox.TextChanged, Web2PWTextBox.TextChanged, Web2NameTextBox.TextChanged, Web2DomainTextBox.TextChanged, Web1UserTextBox.TextChanged, Web1PWTextBox.TextChanged, Web1NameTextBox.TextChanged, Web1DomainTextBox.TextChanged, UstIdTextBox.TextChanged, Tel2TextBox.TextChanged, Tel1TextBox.TextChanged, SteuersatzNrTextBox.TextChanged, StrasseTextBox.TextChanged, StandardZBNrTextBox.TextChanged, RabattTextBox.TextChanged, PLZTextBox.TextChanged, OberbegriffTextBox.TextChanged, Name2TextBox.TextChanged, Name1TextBox.TextChanged, MailTextBox.TextChanged, LKZTextBox.TextChanged, BruttoerfassungCheckBox.TextChanged, WebTextBox.TextChanged
+    Private Sub LNrTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PLZPostfachTextBox.TextChanged, PostfachTextBox.TextChanged, AnredeTextBox.TextChanged, OrtTextBox.TextChanged, FunkTextBox.TextChanged, FaxTextBox.TextChanged, EigenKnrTextBox.TextChanged, Web3UserTextBox.TextChanged, Web3PWTextBox.TextChanged, Web3NameTextBox.TextChanged, Web3DomainTextBox.TextChanged, Web2UserTextBox.TextChanged, Web2PWTextBox.TextChanged, Web2NameTextBox.TextChanged, Web2DomainTextBox.TextChanged, Web1UserTextBox.TextChanged, Web1PWTextBox.TextChanged, Web1NameTextBox.TextChanged, Web1DomainTextBox.TextChanged, UstIdTextBox.TextChanged, Tel2TextBox.TextChanged, Tel1TextBox.TextChanged, SteuersatzNrTextBox.TextChanged, StrasseTextBox.TextChanged, StandardZBNrTextBox.TextChanged, RabattTextBox.TextChanged, PLZTextBox.TextChanged, OberbegriffTextBox.TextChanged, Name2TextBox.TextChanged, Name1TextBox.TextChanged, MailTextBox.TextChanged, LKZTextBox.TextChanged, BruttoerfassungCheckBox.CheckedChanged, WebTextBox.TextChanged
 
         LieferantSpeichernButton.Show()
 
@@ -108,13 +108,13 @@ Partial Public Class Lieferantenstamm
     Private Sub ButtonAbbruch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAbbruch.Click
         LieferantenBindingSource.MoveLast()
         LieferantSpeichernButton.Hide()
-        ' Only a copy refills the table, discarding the added row. A cancelled new supplier just
-        ' moves to the last row.
-        If LieferantCopy = True Then
+        ' A copy or a new supplier refills the table, discarding the added row.
+        If LieferantCopy = True Or LieferantneuGeclickt = True Then
             LieferantenTableAdapter.Fill(Me.SFDataDataSet.Lieferanten)
         End If
 
         LieferantCopy = False
+        LieferantneuGeclickt = False
         TextfelderEinAus("An")
 
     End Sub

@@ -198,6 +198,19 @@ Public Class KundenstammTests
     End Sub
 
     <Fact>
+    Public Sub NeuerKundeAbgebrochenUndBruttoerfassungGeaendert()
+        NeuerKunde("Muster")
+        Kundenstamm.KundeNeuButton.PerformClick()
+        Kundenstamm.ButtonAbbruch.PerformClick()
+        Kundenstamm.BruttoerfassungCheckBox.Checked = Not Kundenstamm.BruttoerfassungCheckBox.Checked
+        Assert.True(Kundenstamm.KundeSpeichernButton.Visible)
+        Kundenstamm.KundeSpeichernButton.PerformClick()
+
+        Assert.Equal({"10000 Muster"}, Kunden.GetData().Select(Function(k) k.KNr & " " & k.Oberbegriff))
+        Assert.Equal({"Speichern OK", "Speichern OK"}, Meldungen.Texte)
+    End Sub
+
+    <Fact>
     Public Sub VorgangsarchivZeigtGutschriften()
         ' Ohne Kunden und ohne Dateien: Reiter und Suchfeld.
         Kundenstamm.TabControl1.SelectedTab = Kundenstamm.TabPage3

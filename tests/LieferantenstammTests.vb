@@ -64,4 +64,29 @@ Public Class LieferantenstammTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CancelledNewSupplierIsNotSavedAndTheGrossEntryBoxOffersSaving()
+        TestDb.Create()
+        Dim ds As New SFDataDataSet()
+        Dim lieferant = ds.Lieferanten.NewLieferantenRow()
+        lieferant.LNr = 70000
+        lieferant.Name1 = "Holz Meier"
+        lieferant.Bruttoerfassung = False
+        ds.Lieferanten.AddLieferantenRow(lieferant)
+        Dim lieferanten As New LieferantenTableAdapter()
+        lieferanten.Update(ds.Lieferanten)
+
+        Using d As New Dialoge("OK"), f As New Lieferantenstamm()
+            f.Show()
+            f.LieferantNeuButton.PerformClick()
+            f.ButtonAbbruch.PerformClick()
+            Assert.False(f.LieferantSpeichernButton.Visible)
+            f.BruttoerfassungCheckBox.Checked = True
+            Assert.True(f.LieferantSpeichernButton.Visible)
+            f.LieferantSpeichernButton.PerformClick()
+            Assert.Equal({"Speichern OK"}, d.Texte)
+        End Using
+        Assert.Equal({"Holz Meier"}, lieferanten.GetData().Select(Function(l) l.Name1))
+    End Sub
+
 End Class
