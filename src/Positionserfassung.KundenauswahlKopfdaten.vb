@@ -271,17 +271,17 @@ Partial Public Class Positionserfassung
         SuchBoxKunde.Visible = False
         DataGridViewKde.Hide()
         ButtonDFZu.Visible = True
-        ' A missing column or a DBNull cell throws on assignment to Text, and the fields after it
-        ' keep their old values.
+        ' A missing column throws on assignment to Text, and the fields after it keep their old
+        ' values. An empty (DBNull) cell gives an empty field.
         Try
             KNrTextBox.Text = DataGridViewKde.CurrentRow.Cells("KNrDataGridViewTextBoxColumn").Value
-            AnredeTextBox.Text = DataGridViewKde.CurrentRow.Cells("Anrede").Value
-            Name1TextBox.Text = DataGridViewKde.CurrentRow.Cells("Name1DataGridViewTextBoxColumn").Value
-            StrasseTextBox.Text = DataGridViewKde.CurrentRow.Cells("StrasseDataGridViewTextBoxColumn").Value
-            PLZTextBox.Text = DataGridViewKde.CurrentRow.Cells("plzDataGridViewTextBoxColumn").Value
-            OrtTextBox.Text = DataGridViewKde.CurrentRow.Cells("ortDataGridViewTextBoxColumn").Value
-            MailTextBox.Text = DataGridViewKde.CurrentRow.Cells("MailDataGridViewTextBoxColumn").Value
-            Name2TextBox.Text = DataGridViewKde.CurrentRow.Cells("Name2DataGridViewTextBoxColumn").Value
+            AnredeTextBox.Text = DataGridViewKde.CurrentRow.Cells("Anrede").Value.ToString
+            Name1TextBox.Text = DataGridViewKde.CurrentRow.Cells("Name1DataGridViewTextBoxColumn").Value.ToString
+            StrasseTextBox.Text = DataGridViewKde.CurrentRow.Cells("StrasseDataGridViewTextBoxColumn").Value.ToString
+            PLZTextBox.Text = DataGridViewKde.CurrentRow.Cells("plzDataGridViewTextBoxColumn").Value.ToString
+            OrtTextBox.Text = DataGridViewKde.CurrentRow.Cells("ortDataGridViewTextBoxColumn").Value.ToString
+            MailTextBox.Text = DataGridViewKde.CurrentRow.Cells("MailDataGridViewTextBoxColumn").Value.ToString
+            Name2TextBox.Text = DataGridViewKde.CurrentRow.Cells("Name2DataGridViewTextBoxColumn").Value.ToString
         Catch ex As Exception
         End Try
         ' Tax rate, payment terms and discount come from the Stamm boxes, not from the grid row.

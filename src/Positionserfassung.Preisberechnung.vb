@@ -180,7 +180,7 @@ Partial Public Class Positionserfassung
         '--------------------------------------------------------------------------------------------------------
         '   Wenn Ertrag negativ, in rot zeigen
         '--------------------------------------------------------------------------------------------------------
-
+        Call Vorgangswerte()
         If DFErtragTextBox.Text > 0 Then
             DFErtragTextBox.BackColor = Color.LightGreen
         Else

@@ -83,6 +83,8 @@ Partial Public Class Positionserfassung
             My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Hand)
             MessageBox.Show("Es ist ein Fehler aufgetreten - Speichern Vorgangsdaten, bitte an Hersteller melden!")
             ' die Vorgangsnummer wurde schon bei Vortextanzeige inkrementiert, darum muss sie hier gleich dekrementiert werden
+            ' Only a new document drew a number; an existing one leaves the counter as it is.
+            If VorgangModusneu = False Then Exit Sub
             If Faktura.VArt = "Angebot" Then
                 FirmaTableAdapter.SchreibenANGNummer(CInt(VorgangsnummerTextBox.Text))
             ElseIf Faktura.VArt = "Auftrag" Then

@@ -523,4 +523,37 @@ Public Class PositionserfassungTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub ChangedListPriceRecalculatesTheTotals()
+        Dim f As Faktura = FakturaMitRechnung()
+        Dim p As Positionserfassung
+        Using Antworten As New Dialoge("No")
+            p = RechnungMitPosition(f)
+            Verlassen(p.VKNettoTextBox, "12")
+            Assert.Equal({24.0, 24.0}, {CDbl(p.VKSummeTextBox.Text), CDbl(p.VKSummeRabTextBox.Text)})
+            p.Close()
+        End Using
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CustomerWithoutName1IsTakenWithTheRestOfTheAddress()
+        Dim f As Faktura = FakturaMitRechnung()
+        Dim ds As New SFDataDataSet()
+        ds.Kunden.AddKundenRow("Schulz", Nothing, "", "Firma", "Am Markt 2", "D", "54321", "Bonn", "", "", "", "", "", "", "", "", "", False, 1, 1, 10002, 0)
+        Dim kunden As New KundenTableAdapter()
+        kunden.Update(ds.Kunden)
+        Using Antworten As New Dialoge("No")
+            f.VorgNeuButton.PerformClick()
+            Dim p As Positionserfassung = SimpleFakt.My.MyProject.Forms.Positionserfassung
+            p.Fragment1TextBox.Text = "Schulz"
+            p.DataGridViewKde.CurrentCell = p.DataGridViewKde.Rows(0).Cells(0)
+            GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                .Invoke(p.DataGridViewKde, {New DataGridViewCellEventArgs(0, 0)})
+            Assert.Equal({"10002", "", "Am Markt 2", "54321", "Bonn"}, {p.KNrTextBox.Text, p.Name1TextBox.Text, p.StrasseTextBox.Text, p.PLZTextBox.Text, p.OrtTextBox.Text})
+            p.Close()
+        End Using
+        f.Close()
+    End Sub
+
 End Class
