@@ -31,6 +31,17 @@ Public Class KundenstammTests
         End Get
     End Property
 
+    ''' <summary>
+    ''' Clicks a button that opens DokArch as a modal dialog; a timer closes the dialog once it is open.
+    ''' </summary>
+    Private Sub MitDokArch(ByVal Knopf As Button)
+        Using Zeitgeber As New Timer With {.Interval = 100}
+            AddHandler Zeitgeber.Tick, Sub() Application.OpenForms.OfType(Of DokArch).FirstOrDefault()?.Close()
+            Zeitgeber.Start()
+            Knopf.PerformClick()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub NeuerKundeWirdGespeichert()
         NeuerKunde("Muster")
@@ -180,11 +191,7 @@ Public Class KundenstammTests
         My.Computer.FileSystem.WriteAllText(Archiv & "\Notiz", "Hallo", False)
         Kundenstamm.TabControl1.SelectedTab = Kundenstamm.TabPage4
         Kundenstamm.ButtonAusVerzeichnis.PerformClick()
-        Using Zeitgeber As New Timer With {.Interval = 100}
-            AddHandler Zeitgeber.Tick, Sub() Application.OpenForms.OfType(Of DokArch).FirstOrDefault()?.Close()
-            Zeitgeber.Start()
-            Kundenstamm.ButtonDokÖffnen.PerformClick()
-        End Using
+        MitDokArch(Kundenstamm.ButtonDokÖffnen)
         Assert.Equal("", Kundenstamm.DateiTyp)
     End Sub
 
@@ -219,8 +226,6 @@ Public Class KundenstammTests
         Dim Vorgaenge As String = New FirmaTableAdapter().HolenVorgangArchivPfad()
         My.Computer.FileSystem.WriteAllText(Vorgaenge & "\Rechnung_Vorgang 1_Kde_10000.pdf", "R", False)
         My.Computer.FileSystem.WriteAllText(Vorgaenge & "\Gutschrift_Vorgang 2_Kde_10000.pdf", "G", False)
-        Kundenstamm.TabControl1.SelectedTab = Kundenstamm.TabPage4
-        Kundenstamm.TabControl1.SelectedTab = Kundenstamm.TabPage3
 
         Kundenstamm.ButtonGutschriften.PerformClick()
 
@@ -241,11 +246,7 @@ Public Class KundenstammTests
         Dim Vorlagen As String = New FirmaTableAdapter().HolenDokArchPfad() & "\Vorlagen"
         My.Computer.FileSystem.CreateDirectory(Vorlagen)
         My.Computer.FileSystem.WriteAllText(Vorlagen & "\Vorlage.txt", "", False)
-        Using Zeitgeber As New Timer With {.Interval = 100}
-            AddHandler Zeitgeber.Tick, Sub() Application.OpenForms.OfType(Of DokArch).FirstOrDefault()?.Close()
-            Zeitgeber.Start()
-            Kundenstamm.ButtonEditor.PerformClick()
-        End Using
+        MitDokArch(Kundenstamm.ButtonEditor)
         Assert.Equal(1, Kundenstamm.DokArchivBindingSource.Count)
     End Sub
 

@@ -3,8 +3,10 @@ Imports SimpleFakt.SFDataDataSetTableAdapters
 
 Public Class LieferantenstammTests
 
-    <Fact>
-    Public Sub SupplierIsCopied()
+    ''' <summary>
+    ''' A fresh database with supplier 70000, Holz Meier in Bonn.
+    ''' </summary>
+    Private Function HolzMeierAnlegen() As LieferantenTableAdapter
         TestDb.Create()
         Dim ds As New SFDataDataSet()
         Dim lieferant = ds.Lieferanten.NewLieferantenRow()
@@ -16,6 +18,12 @@ Public Class LieferantenstammTests
         ds.Lieferanten.AddLieferantenRow(lieferant)
         Dim lieferanten As New LieferantenTableAdapter()
         lieferanten.Update(ds.Lieferanten)
+        Return lieferanten
+    End Function
+
+    <Fact>
+    Public Sub SupplierIsCopied()
+        Dim lieferanten As LieferantenTableAdapter = HolzMeierAnlegen()
 
         Using d As New Dialoge("OK"), f As New Lieferantenstamm()
             f.Show()
@@ -32,15 +40,7 @@ Public Class LieferantenstammTests
 
     <Fact>
     Public Sub SupplierIsDeleted()
-        TestDb.Create()
-        Dim ds As New SFDataDataSet()
-        Dim lieferant = ds.Lieferanten.NewLieferantenRow()
-        lieferant.LNr = 70000
-        lieferant.Name1 = "Holz Meier"
-        lieferant.Bruttoerfassung = False
-        ds.Lieferanten.AddLieferantenRow(lieferant)
-        Dim lieferanten As New LieferantenTableAdapter()
-        lieferanten.Update(ds.Lieferanten)
+        Dim lieferanten As LieferantenTableAdapter = HolzMeierAnlegen()
 
         Using d As New Dialoge("OK"), f As New Lieferantenstamm()
             f.Show()
@@ -66,15 +66,7 @@ Public Class LieferantenstammTests
 
     <Fact>
     Public Sub CancelledNewSupplierIsNotSavedAndTheGrossEntryBoxOffersSaving()
-        TestDb.Create()
-        Dim ds As New SFDataDataSet()
-        Dim lieferant = ds.Lieferanten.NewLieferantenRow()
-        lieferant.LNr = 70000
-        lieferant.Name1 = "Holz Meier"
-        lieferant.Bruttoerfassung = False
-        ds.Lieferanten.AddLieferantenRow(lieferant)
-        Dim lieferanten As New LieferantenTableAdapter()
-        lieferanten.Update(ds.Lieferanten)
+        Dim lieferanten As LieferantenTableAdapter = HolzMeierAnlegen()
 
         Using d As New Dialoge("OK"), f As New Lieferantenstamm()
             f.Show()
